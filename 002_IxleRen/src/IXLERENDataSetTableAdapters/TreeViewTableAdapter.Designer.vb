@@ -1,0 +1,10 @@
+Namespace IXLERENDataSetTableAdapters
+    
+    Public Class TreeViewTableAdapter
+        
+        Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+End Namespace
