@@ -170,7 +170,7 @@ Partial Public Class frmStart
     ''' Answering No to any one prompt cancels closing and skips the checks for the remaining lists.
     ''' All three lists must be non-null, or Count throws.
     ''' </summary>
-    Private Sub frmStart_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmStart_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         'Alle geöffneten Dokumente müssen geschlossen sein.
         If myOpenWord.Count > 0 Then
             If MsgBox(" Word Dokumete noch zum Bearbeiten geöffnet. Alle Word Dokumete automatusch OHNE speichern schließen?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -347,7 +347,7 @@ Partial Public Class frmStart
 #End Region
 
 #Region "--frmStart Resize"
-    Private Sub frmStart_Resize(sender As Object, e As System.EventArgs)
+    Private Sub frmStart_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
         PanelControlStart.Width = Me.Width
         ' Centres the panel vertically and moves it 200 px upward. For example, a height of 800
         ' and a panel height of 300 give 400 - 150 - 200 = 50. CInt rounds halves to even.
