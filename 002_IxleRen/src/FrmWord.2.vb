@@ -230,7 +230,7 @@ Partial Public Class FrmWord
         _myArbeitspapier.UpdateInhaltSucheArbeitshilfen()
 
     End Sub
-    Private Sub FileSaveItem1_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub FileSaveItem1_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FileSaveItem1.ItemClick
         Try
             Dim doc As Document = RichEditControl1.Document
             If _myArbeitspapier Is Nothing Then

@@ -2,11 +2,20 @@
 // only the types and members that the program uses.
 namespace DevExpress.XtraTreeList.ViewInfo
 {
+    // The row under a point (the program only tests it against Nothing).
     public class RowInfo
     {
+        internal RowInfo() { }
     }
+
     public class TreeListViewInfo
     {
-        public object GetRowInfoByPoint(System.Drawing.Point p0) { return default(object); }
+        private readonly TreeList treeList;
+        internal TreeListViewInfo(TreeList treeList) { this.treeList = treeList; }
+
+        public RowInfo GetRowInfoByPoint(System.Drawing.Point pt)
+        {
+            return treeList.NodeAt(pt) != null ? new RowInfo() : null;
+        }
     }
 }
