@@ -1,8 +1,6 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Commands,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Commands.
 namespace DevExpress.XtraRichEdit.Commands
 {
-    public class RichEditCommandId
-    {
-    }
+    // Identifies a rich edit command; here only the type argument of RichEditBarController's base.
+    public class RichEditCommandId { }
 }

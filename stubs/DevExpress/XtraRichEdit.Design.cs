@@ -1,10 +1,9 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Design,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Design.
 namespace DevExpress.XtraRichEdit.Design
 {
-    public class RepositoryItemRichEditFontSizeEdit : global::DevExpress.XtraEditors.Repository.RepositoryItem
+    // Font size combo of the ribbon (designer only).
+    public class RepositoryItemRichEditFontSizeEdit : global::DevExpress.XtraEditors.Repository.RepositoryItemComboBox
     {
-        private global::DevExpress.XtraRichEdit.RichEditControl _Control;
-        public global::DevExpress.XtraRichEdit.RichEditControl Control { get { return _Control ?? (_Control = new global::DevExpress.XtraRichEdit.RichEditControl()); } set { _Control = value; } }
+        public RichEditControl Control { get; set; }
     }
 }

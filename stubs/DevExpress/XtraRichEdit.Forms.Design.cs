@@ -1,20 +1,17 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Forms.Design,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Forms.Design.
+// Border and outline combos of the ribbon's table and picture tools (designer only).
 namespace DevExpress.XtraRichEdit.Forms.Design
 {
-    public class RepositoryItemBorderLineStyle : global::DevExpress.XtraEditors.Repository.RepositoryItem
+    public class RepositoryItemBorderLineStyle : global::DevExpress.XtraEditors.Repository.RepositoryItemComboBox
     {
-        private global::DevExpress.XtraRichEdit.RichEditControl _Control;
-        public global::DevExpress.XtraRichEdit.RichEditControl Control { get { return _Control ?? (_Control = new global::DevExpress.XtraRichEdit.RichEditControl()); } set { _Control = value; } }
+        public RichEditControl Control { get; set; }
     }
-    public class RepositoryItemBorderLineWeight : global::DevExpress.XtraEditors.Repository.RepositoryItem
+    public class RepositoryItemBorderLineWeight : global::DevExpress.XtraEditors.Repository.RepositoryItemComboBox
     {
-        private global::DevExpress.XtraRichEdit.RichEditControl _Control;
-        public global::DevExpress.XtraRichEdit.RichEditControl Control { get { return _Control ?? (_Control = new global::DevExpress.XtraRichEdit.RichEditControl()); } set { _Control = value; } }
+        public RichEditControl Control { get; set; }
     }
-    public class RepositoryItemFloatingObjectOutlineWeight : global::DevExpress.XtraEditors.Repository.RepositoryItem
+    public class RepositoryItemFloatingObjectOutlineWeight : global::DevExpress.XtraEditors.Repository.RepositoryItemComboBox
     {
-        private global::DevExpress.XtraRichEdit.RichEditControl _Control;
-        public global::DevExpress.XtraRichEdit.RichEditControl Control { get { return _Control ?? (_Control = new global::DevExpress.XtraRichEdit.RichEditControl()); } set { _Control = value; } }
+        public RichEditControl Control { get; set; }
     }
 }

@@ -1,14 +1,24 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Internal,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Internal.
+using DevExpress.XtraRichEdit.Mouse;
+
 namespace DevExpress.XtraRichEdit.Internal
 {
+    // Implemented by RichEditControl: the control that owns an inner control.
     public interface IInnerRichEditControlOwner { }
+
+    // The editor's engine behind RichEditControl (RichEditControl.CreateInnerControl makes it). Here it holds
+    // the view and the mouse cursor calculator.
     public class InnerRichEditControl
     {
-        public InnerRichEditControl(global::DevExpress.XtraRichEdit.Internal.IInnerRichEditControlOwner p0) { }
-        public InnerRichEditControl() { }
-        private global::DevExpress.XtraRichEdit.RichEditView _ActiveView;
-        public global::DevExpress.XtraRichEdit.RichEditView ActiveView { get { return _ActiveView ?? (_ActiveView = new global::DevExpress.XtraRichEdit.RichEditView()); } set { _ActiveView = value; } }
-        // override: CreateMouseCursorCalculator Protected Overrides×1 () As DevExpress.XtraRichEdit.Mouse.MouseCursorCalculator×1
+        MouseCursorCalculator cursorCalculator;
+        public InnerRichEditControl(IInnerRichEditControlOwner owner)
+        {
+            Owner = owner;
+            ActiveView = new RichEditView(owner as RichEditControl);
+        }
+        internal IInnerRichEditControlOwner Owner { get; }
+        public RichEditView ActiveView { get; }
+        protected virtual MouseCursorCalculator CreateMouseCursorCalculator() => new MouseCursorCalculator(ActiveView);
+        internal MouseCursorCalculator MouseCursorCalculator => cursorCalculator ?? (cursorCalculator = CreateMouseCursorCalculator());
     }
 }

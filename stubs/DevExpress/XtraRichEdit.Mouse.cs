@@ -1,14 +1,21 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Mouse,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.Mouse.
+using System.Drawing;
+using DevExpress.Portable.Input;
+using DevExpress.XtraRichEdit.Layout;
+using DevExpress.XtraRichEdit.Utils;
+
 namespace DevExpress.XtraRichEdit.Mouse
 {
+    // Picks the mouse cursor over the editor; RichEditControl asks it on every mouse move.
     public class MouseCursorCalculator
     {
-        public MouseCursorCalculator(global::DevExpress.XtraRichEdit.RichEditView p0) { }
-        public MouseCursorCalculator() { }
-        private global::DevExpress.XtraRichEdit.RichEditView _View;
-        public global::DevExpress.XtraRichEdit.RichEditView View { get { return _View ?? (_View = new global::DevExpress.XtraRichEdit.RichEditView()); } set { _View = value; } }
-        public object Calculate(global::DevExpress.XtraRichEdit.Layout.RichEditHitTestResultCore p0, System.Drawing.Point p1) { return default(object); }
-        // override: Calculate Public Overrides×1 (DevExpress.XtraRichEdit.Layout.RichEditHitTestResultCore, Point) As DevExpress.Portable.Input.IPortableCursor×1
+        public MouseCursorCalculator(RichEditView view) { View = view; }
+        public RichEditView View { get; }
+        public virtual IPortableCursor Calculate(RichEditHitTestResultCore hitTestResult, Point physicalPoint)
+        {
+            if (hitTestResult != null && View?.Control != null && View.Control.IsCheckBoxAt(hitTestResult.Position))
+                return RichEditCursors.Hand;
+            return hitTestResult != null && hitTestResult.Position >= 0 ? RichEditCursors.IBeam : RichEditCursors.Default;
+        }
     }
 }

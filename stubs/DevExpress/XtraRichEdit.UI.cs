@@ -1,945 +1,366 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.UI,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraRichEdit.UI.
+// The ribbon items, pages, groups and categories that FrmWord's designer creates. They are inert: each is the
+// plain bar item, page or group its name implies (commands are not wired to the document). Pages, groups,
+// categories and sub menus accept the designer's ISupportInitialize calls.
+using System.ComponentModel;
+using DevExpress.XtraBars;
+using DevExpress.XtraBars.Ribbon;
+using DevExpress.XtraRichEdit.Commands;
+
 namespace DevExpress.XtraRichEdit.UI
 {
-    public class AcceptAndMoveToNextSubItem : global::DevExpress.XtraBars.BarItem
+    // Binds the ribbon's command items to a RichEditControl (designer: BarItems.Add, Control).
+    public class RichEditBarController : global::DevExpress.XtraBars.Commands.ControlCommandBarControllerBase<RichEditControl, RichEditCommandId>, ISupportInitialize
     {
-    }
-    public class AddParagraphsToTableOfContentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class AddSpacingAfterParagraphItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class AddSpacingBeforeParagraphItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class CapitalizeEachWordCaseItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class CaptionsRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class ChangeDisplayForReviewModeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeFloatingObjectAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeFloatingObjectFillColorItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeFloatingObjectOutlineColorItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeFloatingObjectOutlineWeightItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeFloatingObjectTextWrapTypeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeFontColorItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeFontHighlightColorItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeFontNameItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeFontSizeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeHyphenationOptionsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeLanguageItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangePageColorItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeParagraphBackColorItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeParagraphLineSpacingItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeRangeEditingPermissionsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeSectionColumnsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeSectionLineNumberingItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeSectionPageMarginsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeSectionPageOrientationItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeSectionPaperKindItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeTableBorderColorItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeTableBorderLineStyleItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeTableBorderLineWeightItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeTableBordersItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeTableCellsShadingItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ChangeTextCaseItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class CheckSpellingItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ClearFormattingItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ClipboardRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class ClosePageHeaderFooterItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class CommonRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class CopyItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class CutItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DecreaseIndentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DeleteAllCommentsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DeleteAllCommentsShownItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DeleteCommentsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DeleteOneCommentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DeleteTableColumnsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DeleteTableElementsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DeleteTableItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DeleteTableRowsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class DisplayForReviewModeComboBox : global::DevExpress.XtraEditors.Repository.RepositoryItem
-    {
-    }
-    public class DocumentChangesRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class DocumentCommentRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class DocumentProofingRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class DocumentProtectionRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class DocumentTrackingRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class DocumentViewsRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class EditPageFooterItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class EditPageHeaderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class EditingRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class EncryptDocumentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FileNewItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FileOpenItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FileRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class FileSaveAsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FileSaveItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FindItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FloatingObjectBringForwardItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FloatingObjectBringForwardSubItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FloatingObjectBringInFrontOfTextItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FloatingObjectBringToFrontItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FloatingObjectSendBackwardItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FloatingObjectSendBackwardSubItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FloatingObjectSendBehindTextItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FloatingObjectSendToBackItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FloatingPictureToolsArrangePageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class FloatingPictureToolsFormatPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class FloatingPictureToolsRibbonPageCategory : global::DevExpress.XtraBars.Ribbon.RibbonPageCategory
-    {
-    }
-    public class FloatingPictureToolsShapeStylesPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class FontRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class FontSizeDecreaseItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class FontSizeIncreaseItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class GalleryChangeStyleItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class GalleryChangeTableStyleItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class GoToNextHeaderFooterItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class GoToPageFooterItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class GoToPageHeaderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class GoToPreviousHeaderFooterItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class HeaderFooterRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class HeaderFooterToolsDesignCloseRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class HeaderFooterToolsDesignNavigationRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class HeaderFooterToolsDesignOptionsRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class HeaderFooterToolsDesignRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class HeaderFooterToolsRibbonPageCategory : global::DevExpress.XtraBars.Ribbon.RibbonPageCategory
-    {
-    }
-    public class HomeRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class IllustrationsRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class IncreaseIndentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InfoRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class InsertBookmarkItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertBreakItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertCaptionPlaceholderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertColumnBreakItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertEquationsCaptionItems : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertFiguresCaptionItems : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertFloatingPictureItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertHyperlinkItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertMergeFieldItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertPageBreakItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertPageBreakItem2 : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertPageCountItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertPageNumberItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class InsertSectionBreakContinuousItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertSectionBreakEvenPageItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertSectionBreakNextPageItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertSectionBreakOddPageItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertSymbolItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableColumnToLeftItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableColumnToRightItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableOfContentsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableOfEquationsItems : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableOfFiguresItems : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableOfFiguresPlaceholderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableOfTablesItems : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableRowAboveItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTableRowBelowItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTablesCaptionItems : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class InsertTextBoxItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class LinksRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class MailMergeRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class MailingsRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class MakeTextLowerCaseItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class MakeTextUpperCaseItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class MergeTableCellsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class NewCommentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class NextChangeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class NextCommentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class PageBackgroundRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class PageLayoutRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class PageSetupRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class PagesRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class ParagraphRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class PasteItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class PasteSpecialItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class PreviousChangeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class PreviousCommentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class PrintItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class PrintPreviewItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ProtectDocumentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class QuickPrintItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class RedoItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ReferencesRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class RejectAndMoveToNextSubItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class RemoveSpacingAfterParagraphItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class RemoveSpacingBeforeParagraphItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ReplaceItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ResetTableCellsAllBordersItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ReviewRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class ReviewingPaneItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class RichEditBarController : DevExpress.XtraBars.Commands.ControlCommandBarControllerBase<global::DevExpress.XtraRichEdit.RichEditControl, global::DevExpress.XtraRichEdit.Commands.RichEditCommandId>
-    {
-        public RichEditBarController(System.ComponentModel.IContainer p0) { }
         public RichEditBarController() { }
-    }
-    public class RichEditRibbonPageCategoryBase
-    {
-        private global::DevExpress.XtraRichEdit.RichEditControl _Control;
-        public global::DevExpress.XtraRichEdit.RichEditControl Control { get { return _Control ?? (_Control = new global::DevExpress.XtraRichEdit.RichEditControl()); } set { _Control = value; } }
-        public object ResumeLayout(bool p0) { return default(object); }
-        public object SuspendLayout() { return default(object); }
-    }
-    public class RtlDecreaseIndentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class RtlIncreaseIndentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class RtlToggleBulletedListItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class RtlToggleMultiLevelListItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class RtlToggleNumberingListItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SelectTableCellItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SelectTableColumnItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SelectTableElementsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SelectTableItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SelectTableRowItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetDoubleParagraphSpacingItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectBehindTextWrapTypeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectBottomCenterAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectBottomLeftAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectBottomRightAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectInFrontOfTextWrapTypeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectInlineTextWrapTypeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectMiddleCenterAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectMiddleLeftAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectMiddleRightAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectSquareTextWrapTypeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectThroughTextWrapTypeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectTightTextWrapTypeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectTopAndBottomTextWrapTypeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectTopCenterAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectTopLeftAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetFloatingObjectTopRightAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetHyphenateDocumentAutomaticItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetHyphenateDocumentNoneItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetLandscapePageOrientationItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetModerateSectionPageMarginsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetNarrowSectionPageMarginsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetNormalSectionPageMarginsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetParagraphHeadingLevelItem : global::DevExpress.XtraBars.BarItem
-    {
-        public int OutlineLevel { get; set; }
-    }
-    public class SetPortraitPageOrientationItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetSectionLineNumberingContinuousItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetSectionLineNumberingNoneItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetSectionLineNumberingRestartNewPageItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetSectionLineNumberingRestartNewSectionItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetSectionOneColumnItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetSectionThreeColumnsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetSectionTwoColumnsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetSesquialteralParagraphSpacingItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetSingleParagraphSpacingItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SetWideSectionPageMarginsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowAllFieldCodesItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowAllFieldResultsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowColumnsSetupFormItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowDeleteTableCellsFormItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowDocumentPropertiesFormItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowHyphenationOptionsFormItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowLineNumberingFormItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowLineSpacingFormItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowMarkupSubItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowPageMarginsSetupFormItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class ShowSplitTableCellsForm : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowTableOptionsFormItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ShowTablePropertiesFormItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SplitTableItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class StylesRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class SwitchToDraftViewItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SwitchToPrintLayoutViewItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SwitchToSimpleViewItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class SymbolsRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableAlignmentRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableCellSizeRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableDesignRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class TableDrawBordersRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableLayoutRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class TableMergeRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableOfContentsRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableRowsAndColumnsRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableStyleOptionsRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableStylesRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableTableRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TableToolsRibbonPageCategory : global::DevExpress.XtraBars.Ribbon.RibbonPageCategory
-    {
-    }
-    public class TablesRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class TextRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
-    public class ToggleBandedColumnsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleBandedRowsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleBulletedListItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleDifferentFirstPageItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleDifferentOddAndEvenPagesItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFirstColumnItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFirstRowItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFontBoldItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFontDoubleStrikeoutItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFontDoubleUnderlineItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFontItalicItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFontStrikeoutItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFontSubscriptItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFontSuperscriptItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleFontUnderlineItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleLastColumnItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleLastRowItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleLinkToPreviousItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleMultiLevelListItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleNumberingListItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentArabicJustifyGroupItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentArabicJustifyItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentCenterItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentDistributeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentJustifyHighItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentJustifyItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentJustifyLowItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentJustifyMediumItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentLeftItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentRightItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphAlignmentThaiDistributeItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphLeftToRightItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphRightToLeftItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleParagraphSuppressLineNumbersItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleShowHorizontalRulerItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleShowTableGridLinesItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleShowVerticalRulerItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleShowWhitespaceItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableAutoFitContentsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableAutoFitItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableAutoFitWindowItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsAllBordersItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsBottomBorderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsBottomCenterAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsBottomLeftAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsBottomRightAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsInsideBorderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsInsideHorizontalBorderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsInsideVerticalBorderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsLeftBorderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsMiddleCenterAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsMiddleLeftAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsMiddleRightAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsOutsideBorderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsRightBorderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsTopBorderItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsTopCenterAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsTopLeftAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableCellsTopRightAlignmentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTableFixedColumnWidthItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTextCaseItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleTrackChangesBarItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ToggleViewMergedDataItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class UndoItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class UnprotectDocumentItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class UpdateTableOfContentsItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class UpdateTableOfFiguresItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ViewRibbonPage : global::DevExpress.XtraBars.Ribbon.RibbonPage
-    {
-    }
-    public class ZoomInItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ZoomOutItem : global::DevExpress.XtraBars.BarItem
-    {
-    }
-    public class ZoomRibbonPageGroup : global::DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    {
-    }
+        public RichEditBarController(IContainer container) { container?.Add(this); }
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
+    }
+
+    // Contextual tool categories (header/footer, table, picture) shown while such content is being edited.
+    public class HeaderFooterToolsRibbonPageCategory : RibbonPageCategory, ISupportInitialize
+    {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
+        public RichEditControl Control { get; set; }
+        public void SuspendLayout() { }
+        public void ResumeLayout(bool performLayout) { }
+    }
+    public class TableToolsRibbonPageCategory : RibbonPageCategory, ISupportInitialize
+    {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
+        public RichEditControl Control { get; set; }
+        public void SuspendLayout() { }
+        public void ResumeLayout(bool performLayout) { }
+    }
+    public class FloatingPictureToolsRibbonPageCategory : RibbonPageCategory, ISupportInitialize
+    {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
+        public RichEditControl Control { get; set; }
+        public void SuspendLayout() { }
+        public void ResumeLayout(bool performLayout) { }
+    }
+    public class SetParagraphHeadingLevelItem : BarButtonItem { public int OutlineLevel { get; set; } }
+    public class DisplayForReviewModeComboBox : global::DevExpress.XtraEditors.Repository.RepositoryItemComboBox { }
+
+    // Pages
+    public class FileRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class FloatingPictureToolsFormatPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class HeaderFooterToolsDesignRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class HomeRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class InsertRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class MailingsRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class PageLayoutRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ReferencesRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ReviewRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableDesignRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableLayoutRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ViewRibbonPage : RibbonPage, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+
+    // Page groups
+    public class CaptionsRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ClipboardRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class CommonRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class DocumentChangesRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class DocumentCommentRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class DocumentProofingRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class DocumentProtectionRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class DocumentTrackingRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class DocumentViewsRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class EditingRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class FloatingPictureToolsArrangePageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class FloatingPictureToolsShapeStylesPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class FontRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class HeaderFooterRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class HeaderFooterToolsDesignCloseRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class HeaderFooterToolsDesignNavigationRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class HeaderFooterToolsDesignOptionsRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class IllustrationsRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class InfoRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class LinksRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class MailMergeRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class PageBackgroundRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class PageSetupRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class PagesRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ParagraphRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ShowRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class StylesRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class SymbolsRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableAlignmentRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableCellSizeRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableDrawBordersRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableMergeRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableOfContentsRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableRowsAndColumnsRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableStyleOptionsRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableStylesRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TableTableRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TablesRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class TextRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ZoomRibbonPageGroup : RibbonPageGroup, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+
+    // Command buttons
+    public class AcceptAndMoveToNextSubItem : BarButtonItem { }
+    public class AddSpacingAfterParagraphItem : BarButtonItem { }
+    public class AddSpacingBeforeParagraphItem : BarButtonItem { }
+    public class CapitalizeEachWordCaseItem : BarButtonItem { }
+    public class ChangeFloatingObjectFillColorItem : BarButtonItem { }
+    public class ChangeFloatingObjectOutlineColorItem : BarButtonItem { }
+    public class ChangeFontColorItem : BarButtonItem { }
+    public class ChangeFontHighlightColorItem : BarButtonItem { }
+    public class ChangeLanguageItem : BarButtonItem { }
+    public class ChangePageColorItem : BarButtonItem { }
+    public class ChangeParagraphBackColorItem : BarButtonItem { }
+    public class ChangeRangeEditingPermissionsItem : BarButtonItem { }
+    public class ChangeSectionPaperKindItem : BarButtonItem { }
+    public class ChangeTableBorderColorItem : BarButtonItem { }
+    public class ChangeTableCellsShadingItem : BarButtonItem { }
+    public class CheckSpellingItem : BarButtonItem { }
+    public class ClearFormattingItem : BarButtonItem { }
+    public class ClosePageHeaderFooterItem : BarButtonItem { }
+    public class CopyItem : BarButtonItem { }
+    public class CutItem : BarButtonItem { }
+    public class DecreaseIndentItem : BarButtonItem { }
+    public class DeleteAllCommentsItem : BarButtonItem { }
+    public class DeleteAllCommentsShownItem : BarButtonItem { }
+    public class DeleteOneCommentItem : BarButtonItem { }
+    public class DeleteTableColumnsItem : BarButtonItem { }
+    public class DeleteTableItem : BarButtonItem { }
+    public class DeleteTableRowsItem : BarButtonItem { }
+    public class EditPageFooterItem : BarButtonItem { }
+    public class EditPageHeaderItem : BarButtonItem { }
+    public class EncryptDocumentItem : BarButtonItem { }
+    public class FileNewItem : BarButtonItem { }
+    public class FileOpenItem : BarButtonItem { }
+    public class FileSaveAsItem : BarButtonItem { }
+    public class FileSaveItem : BarButtonItem { }
+    public class FindItem : BarButtonItem { }
+    public class FloatingObjectBringForwardItem : BarButtonItem { }
+    public class FloatingObjectBringInFrontOfTextItem : BarButtonItem { }
+    public class FloatingObjectBringToFrontItem : BarButtonItem { }
+    public class FloatingObjectSendBackwardItem : BarButtonItem { }
+    public class FloatingObjectSendBehindTextItem : BarButtonItem { }
+    public class FloatingObjectSendToBackItem : BarButtonItem { }
+    public class FontSizeDecreaseItem : BarButtonItem { }
+    public class FontSizeIncreaseItem : BarButtonItem { }
+    public class GoToNextHeaderFooterItem : BarButtonItem { }
+    public class GoToPageFooterItem : BarButtonItem { }
+    public class GoToPageHeaderItem : BarButtonItem { }
+    public class GoToPreviousHeaderFooterItem : BarButtonItem { }
+    public class IncreaseIndentItem : BarButtonItem { }
+    public class InsertBookmarkItem : BarButtonItem { }
+    public class InsertColumnBreakItem : BarButtonItem { }
+    public class InsertEquationsCaptionItems : BarButtonItem { }
+    public class InsertFiguresCaptionItems : BarButtonItem { }
+    public class InsertFloatingPictureItem : BarButtonItem { }
+    public class InsertHyperlinkItem : BarButtonItem { }
+    public class InsertMergeFieldItem : BarButtonItem { }
+    public class InsertPageBreakItem : BarButtonItem { }
+    public class InsertPageBreakItem2 : BarButtonItem { }
+    public class InsertPageCountItem : BarButtonItem { }
+    public class InsertPageNumberItem : BarButtonItem { }
+    public class InsertSectionBreakContinuousItem : BarButtonItem { }
+    public class InsertSectionBreakEvenPageItem : BarButtonItem { }
+    public class InsertSectionBreakNextPageItem : BarButtonItem { }
+    public class InsertSectionBreakOddPageItem : BarButtonItem { }
+    public class InsertSymbolItem : BarButtonItem { }
+    public class InsertTableColumnToLeftItem : BarButtonItem { }
+    public class InsertTableColumnToRightItem : BarButtonItem { }
+    public class InsertTableItem : BarButtonItem { }
+    public class InsertTableOfContentsItem : BarButtonItem { }
+    public class InsertTableOfEquationsItems : BarButtonItem { }
+    public class InsertTableOfFiguresItems : BarButtonItem { }
+    public class InsertTableOfTablesItems : BarButtonItem { }
+    public class InsertTableRowAboveItem : BarButtonItem { }
+    public class InsertTableRowBelowItem : BarButtonItem { }
+    public class InsertTablesCaptionItems : BarButtonItem { }
+    public class InsertTextBoxItem : BarButtonItem { }
+    public class MakeTextLowerCaseItem : BarButtonItem { }
+    public class MakeTextUpperCaseItem : BarButtonItem { }
+    public class MergeTableCellsItem : BarButtonItem { }
+    public class NewCommentItem : BarButtonItem { }
+    public class NextChangeItem : BarButtonItem { }
+    public class NextCommentItem : BarButtonItem { }
+    public class PasteItem : BarButtonItem { }
+    public class PasteSpecialItem : BarButtonItem { }
+    public class PreviousChangeItem : BarButtonItem { }
+    public class PreviousCommentItem : BarButtonItem { }
+    public class PrintItem : BarButtonItem { }
+    public class PrintPreviewItem : BarButtonItem { }
+    public class ProtectDocumentItem : BarButtonItem { }
+    public class QuickPrintItem : BarButtonItem { }
+    public class RedoItem : BarButtonItem { }
+    public class RejectAndMoveToNextSubItem : BarButtonItem { }
+    public class RemoveSpacingAfterParagraphItem : BarButtonItem { }
+    public class RemoveSpacingBeforeParagraphItem : BarButtonItem { }
+    public class ReplaceItem : BarButtonItem { }
+    public class ResetTableCellsAllBordersItem : BarButtonItem { }
+    public class ReviewingPaneItem : BarButtonItem { }
+    public class RtlDecreaseIndentItem : BarButtonItem { }
+    public class RtlIncreaseIndentItem : BarButtonItem { }
+    public class RtlToggleBulletedListItem : BarButtonItem { }
+    public class RtlToggleMultiLevelListItem : BarButtonItem { }
+    public class RtlToggleNumberingListItem : BarButtonItem { }
+    public class SelectTableCellItem : BarButtonItem { }
+    public class SelectTableColumnItem : BarButtonItem { }
+    public class SelectTableItem : BarButtonItem { }
+    public class SelectTableRowItem : BarButtonItem { }
+    public class SetDoubleParagraphSpacingItem : BarButtonItem { }
+    public class SetFloatingObjectBehindTextWrapTypeItem : BarButtonItem { }
+    public class SetFloatingObjectBottomCenterAlignmentItem : BarButtonItem { }
+    public class SetFloatingObjectBottomLeftAlignmentItem : BarButtonItem { }
+    public class SetFloatingObjectBottomRightAlignmentItem : BarButtonItem { }
+    public class SetFloatingObjectInFrontOfTextWrapTypeItem : BarButtonItem { }
+    public class SetFloatingObjectInlineTextWrapTypeItem : BarButtonItem { }
+    public class SetFloatingObjectMiddleCenterAlignmentItem : BarButtonItem { }
+    public class SetFloatingObjectMiddleLeftAlignmentItem : BarButtonItem { }
+    public class SetFloatingObjectMiddleRightAlignmentItem : BarButtonItem { }
+    public class SetFloatingObjectSquareTextWrapTypeItem : BarButtonItem { }
+    public class SetFloatingObjectThroughTextWrapTypeItem : BarButtonItem { }
+    public class SetFloatingObjectTightTextWrapTypeItem : BarButtonItem { }
+    public class SetFloatingObjectTopAndBottomTextWrapTypeItem : BarButtonItem { }
+    public class SetFloatingObjectTopCenterAlignmentItem : BarButtonItem { }
+    public class SetFloatingObjectTopLeftAlignmentItem : BarButtonItem { }
+    public class SetFloatingObjectTopRightAlignmentItem : BarButtonItem { }
+    public class SetHyphenateDocumentAutomaticItem : BarButtonItem { }
+    public class SetHyphenateDocumentNoneItem : BarButtonItem { }
+    public class SetLandscapePageOrientationItem : BarButtonItem { }
+    public class SetModerateSectionPageMarginsItem : BarButtonItem { }
+    public class SetNarrowSectionPageMarginsItem : BarButtonItem { }
+    public class SetNormalSectionPageMarginsItem : BarButtonItem { }
+    public class SetPortraitPageOrientationItem : BarButtonItem { }
+    public class SetSectionLineNumberingContinuousItem : BarButtonItem { }
+    public class SetSectionLineNumberingNoneItem : BarButtonItem { }
+    public class SetSectionLineNumberingRestartNewPageItem : BarButtonItem { }
+    public class SetSectionLineNumberingRestartNewSectionItem : BarButtonItem { }
+    public class SetSectionOneColumnItem : BarButtonItem { }
+    public class SetSectionThreeColumnsItem : BarButtonItem { }
+    public class SetSectionTwoColumnsItem : BarButtonItem { }
+    public class SetSesquialteralParagraphSpacingItem : BarButtonItem { }
+    public class SetSingleParagraphSpacingItem : BarButtonItem { }
+    public class SetWideSectionPageMarginsItem : BarButtonItem { }
+    public class ShowAllFieldCodesItem : BarButtonItem { }
+    public class ShowAllFieldResultsItem : BarButtonItem { }
+    public class ShowColumnsSetupFormItem : BarButtonItem { }
+    public class ShowDeleteTableCellsFormItem : BarButtonItem { }
+    public class ShowDocumentPropertiesFormItem : BarButtonItem { }
+    public class ShowHyphenationOptionsFormItem : BarButtonItem { }
+    public class ShowLineNumberingFormItem : BarButtonItem { }
+    public class ShowLineSpacingFormItem : BarButtonItem { }
+    public class ShowMarkupSubItem : BarButtonItem { }
+    public class ShowPageMarginsSetupFormItem : BarButtonItem { }
+    public class ShowSplitTableCellsForm : BarButtonItem { }
+    public class ShowTableOptionsFormItem : BarButtonItem { }
+    public class ShowTablePropertiesFormItem : BarButtonItem { }
+    public class SplitTableItem : BarButtonItem { }
+    public class ToggleTextCaseItem : BarButtonItem { }
+    public class ToggleTrackChangesBarItem : BarButtonItem { }
+    public class UndoItem : BarButtonItem { }
+    public class UnprotectDocumentItem : BarButtonItem { }
+    public class UpdateTableOfContentsItem : BarButtonItem { }
+    public class UpdateTableOfFiguresItem : BarButtonItem { }
+    public class ZoomInItem : BarButtonItem { }
+    public class ZoomOutItem : BarButtonItem { }
+
+    // Toggle (check) items
+    public class SwitchToDraftViewItem : BarCheckItem { }
+    public class SwitchToPrintLayoutViewItem : BarCheckItem { }
+    public class SwitchToSimpleViewItem : BarCheckItem { }
+    public class ToggleBandedColumnsItem : BarCheckItem { }
+    public class ToggleBandedRowsItem : BarCheckItem { }
+    public class ToggleBulletedListItem : BarCheckItem { }
+    public class ToggleDifferentFirstPageItem : BarCheckItem { }
+    public class ToggleDifferentOddAndEvenPagesItem : BarCheckItem { }
+    public class ToggleFirstColumnItem : BarCheckItem { }
+    public class ToggleFirstRowItem : BarCheckItem { }
+    public class ToggleFontBoldItem : BarCheckItem { }
+    public class ToggleFontDoubleStrikeoutItem : BarCheckItem { }
+    public class ToggleFontDoubleUnderlineItem : BarCheckItem { }
+    public class ToggleFontItalicItem : BarCheckItem { }
+    public class ToggleFontStrikeoutItem : BarCheckItem { }
+    public class ToggleFontSubscriptItem : BarCheckItem { }
+    public class ToggleFontSuperscriptItem : BarCheckItem { }
+    public class ToggleFontUnderlineItem : BarCheckItem { }
+    public class ToggleLastColumnItem : BarCheckItem { }
+    public class ToggleLastRowItem : BarCheckItem { }
+    public class ToggleLinkToPreviousItem : BarCheckItem { }
+    public class ToggleMultiLevelListItem : BarCheckItem { }
+    public class ToggleNumberingListItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentArabicJustifyItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentCenterItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentDistributeItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentJustifyHighItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentJustifyItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentJustifyLowItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentJustifyMediumItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentLeftItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentRightItem : BarCheckItem { }
+    public class ToggleParagraphAlignmentThaiDistributeItem : BarCheckItem { }
+    public class ToggleParagraphLeftToRightItem : BarCheckItem { }
+    public class ToggleParagraphRightToLeftItem : BarCheckItem { }
+    public class ToggleParagraphSuppressLineNumbersItem : BarCheckItem { }
+    public class ToggleShowHorizontalRulerItem : BarCheckItem { }
+    public class ToggleShowTableGridLinesItem : BarCheckItem { }
+    public class ToggleShowVerticalRulerItem : BarCheckItem { }
+    public class ToggleShowWhitespaceItem : BarCheckItem { }
+    public class ToggleTableAutoFitContentsItem : BarCheckItem { }
+    public class ToggleTableAutoFitWindowItem : BarCheckItem { }
+    public class ToggleTableCellsAllBordersItem : BarCheckItem { }
+    public class ToggleTableCellsBottomBorderItem : BarCheckItem { }
+    public class ToggleTableCellsBottomCenterAlignmentItem : BarCheckItem { }
+    public class ToggleTableCellsBottomLeftAlignmentItem : BarCheckItem { }
+    public class ToggleTableCellsBottomRightAlignmentItem : BarCheckItem { }
+    public class ToggleTableCellsInsideBorderItem : BarCheckItem { }
+    public class ToggleTableCellsInsideHorizontalBorderItem : BarCheckItem { }
+    public class ToggleTableCellsInsideVerticalBorderItem : BarCheckItem { }
+    public class ToggleTableCellsLeftBorderItem : BarCheckItem { }
+    public class ToggleTableCellsMiddleCenterAlignmentItem : BarCheckItem { }
+    public class ToggleTableCellsMiddleLeftAlignmentItem : BarCheckItem { }
+    public class ToggleTableCellsMiddleRightAlignmentItem : BarCheckItem { }
+    public class ToggleTableCellsOutsideBorderItem : BarCheckItem { }
+    public class ToggleTableCellsRightBorderItem : BarCheckItem { }
+    public class ToggleTableCellsTopBorderItem : BarCheckItem { }
+    public class ToggleTableCellsTopCenterAlignmentItem : BarCheckItem { }
+    public class ToggleTableCellsTopLeftAlignmentItem : BarCheckItem { }
+    public class ToggleTableCellsTopRightAlignmentItem : BarCheckItem { }
+    public class ToggleTableFixedColumnWidthItem : BarCheckItem { }
+    public class ToggleViewMergedDataItem : BarCheckItem { }
+
+    // Drop-down sub menus
+    public class AddParagraphsToTableOfContentItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeFloatingObjectAlignmentItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeFloatingObjectTextWrapTypeItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeHyphenationOptionsItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeParagraphLineSpacingItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeSectionColumnsItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeSectionLineNumberingItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeSectionPageMarginsItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeSectionPageOrientationItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeTableBordersItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ChangeTextCaseItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class DeleteCommentsItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class DeleteTableElementsItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class FloatingObjectBringForwardSubItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class FloatingObjectSendBackwardSubItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class InsertBreakItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class InsertCaptionPlaceholderItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class InsertTableOfFiguresPlaceholderItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class SelectTableElementsItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ToggleParagraphAlignmentArabicJustifyGroupItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+    public class ToggleTableAutoFitItem : BarSubItem, ISupportInitialize { void ISupportInitialize.BeginInit() { } void ISupportInitialize.EndInit() { } }
+
+    // Edit items (font name/size, border line style/weight, review mode)
+    public class ChangeDisplayForReviewModeItem : BarEditItem { }
+    public class ChangeFloatingObjectOutlineWeightItem : BarEditItem { }
+    public class ChangeFontNameItem : BarEditItem { }
+    public class ChangeFontSizeItem : BarEditItem { }
+    public class ChangeTableBorderLineStyleItem : BarEditItem { }
+    public class ChangeTableBorderLineWeightItem : BarEditItem { }
+
+    // Style galleries
+    public class GalleryChangeStyleItem : RibbonGalleryBarItem { }
+    public class GalleryChangeTableStyleItem : RibbonGalleryBarItem { }
 }

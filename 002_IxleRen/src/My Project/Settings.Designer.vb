@@ -97,6 +97,17 @@ Namespace My
                 Me("F1Size") = Value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Public Property SplitterPositions() As Global.System.Collections.Specialized.StringCollection
+            Get
+                Return CType(Me("SplitterPositions"), Global.System.Collections.Specialized.StringCollection)
+            End Get
+            Set
+                Me("SplitterPositions") = Value
+            End Set
+        End Property
     End Class
 End Namespace
 
