@@ -1,8 +1,6 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.Data.Mask,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.Data.Mask.
+// NumericMaskManager only names the mask kind in MaskSettings.Set; masks are not enforced.
 namespace DevExpress.Data.Mask
 {
-    public class NumericMaskManager
-    {
-    }
+    public class NumericMaskManager { }
 }

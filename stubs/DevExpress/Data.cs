@@ -1,7 +1,6 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.Data,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.Data.
 namespace DevExpress.Data
 {
-    public enum ColumnSortOrder { Ascending, None }
+    public enum ColumnSortOrder { None, Ascending }
     public interface IDataColumnInfo { }
 }

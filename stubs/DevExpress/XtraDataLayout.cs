@@ -1,8 +1,6 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraDataLayout,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.XtraDataLayout.
+// The program uses DataLayoutControl only as a LayoutControl that holds another one.
 namespace DevExpress.XtraDataLayout
 {
-    public class DataLayoutControl : global::DevExpress.XtraLayout.LayoutControl
-    {
-    }
+    public class DataLayoutControl : DevExpress.XtraLayout.LayoutControl { }
 }

@@ -1,10 +1,10 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraEditors.Mask,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.XtraEditors.Mask.
+// The input masks are kept as settings only; the editors don't enforce them.
 namespace DevExpress.XtraEditors.Mask
 {
     public class MaskSettings
     {
-        public object Set(string p0, string p1) { return default(object); }
-        public object Set(string p0, System.Type p1) { return default(object); }
+        readonly System.Collections.Generic.Dictionary<string, object> values = new System.Collections.Generic.Dictionary<string, object>();
+        public void Set(string name, object value) { values[name] = value; }
     }
 }

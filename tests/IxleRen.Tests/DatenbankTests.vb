@@ -1,0 +1,61 @@
+Imports System.Data.SqlClient
+Imports IxleRen
+
+''' <summary>
+''' The data layer against the shipped schema: login, the database update, the licence check and a
+''' document's bytes.
+''' </summary>
+Public Class DatenbankTests
+
+    <Fact>
+    Public Sub Anmeldung_AdministratorMitAllenRechten_FalschesPasswortAbgewiesen()
+        Dim falsch As New Benutzer
+        Assert.Equal("Passwort nicht korrekt!", falsch.ladeBenutzer(1, "falsch"))
+        Assert.False(falsch.istAngemeldet)
+
+        Dim admin As New Benutzer
+        Assert.Equal("", admin.ladeBenutzer(1, "admin"))
+        Assert.True(admin.istAngemeldet)
+        For Each recht As Benutzer.enumBerechtigungsOptionen In [Enum].GetValues(GetType(Benutzer.enumBerechtigungsOptionen))
+            Assert.True(admin.hatBerechtigung(recht), recht.ToString())
+        Next
+        Assert.True(Benutzer.bereitsAngemeldet(1))
+        admin.abmelden()
+        Assert.False(Benutzer.bereitsAngemeldet(1))
+    End Sub
+
+    <Fact>
+    Public Sub DBUpdate_AktuellesSchemaBleibt_FehlendeVersionstabelleWirdNachgezogen()
+        modUpdateDB.DBUpdate()
+        Assert.Equal("2.0.13", CStr(Abfrage("select Version from Datenbank")).Trim())
+
+        Abfrage("drop table Datenbank")
+        modUpdateDB.DBUpdate()
+        Assert.Equal("2.0.13", CStr(Abfrage("select Version from Datenbank")).Trim())
+        Assert.Equal(1, CInt(Abfrage("select count(*) from Datenbank")))
+    End Sub
+
+    <Fact>
+    Public Sub VersionCheck_OhneLizenzBleibtDieDemo()
+        Assert.False(modLizenzverwaltung.versionCheck())
+        Assert.Equal(1, modLizenzverwaltung.meineLizenz.licUser)
+        Assert.Equal(" ", modLizenzverwaltung.meineLizenz.regNumber)
+    End Sub
+
+    <Fact>
+    Public Sub Vorlage_LaedtDieGespeichertenBytesUnveraendert()
+        Dim daten(4999) As Byte
+        Dim zufall As New Random(7)
+        zufall.NextBytes(daten)
+        Dim id As Integer = CInt(Abfrage("insert into Vorlagen (Daten, Anzeigename, Art, Dateiname, Endung, Eingespielt, VersionUp, VersionLo, Kommentar, istFreigegeben, Sortierung) values (@p0, 'Test', 0, 'test.docx', '.docx', 1, 1, 0, '', 1, 'Test'); select SCOPE_IDENTITY()", daten))
+        Dim vorlage As New Vorlage(id, "admin", True)
+        Assert.Equal("test.docx", vorlage.Dateiname)
+        Assert.Equal(daten, File.ReadAllBytes(vorlage.Dateipfad))
+    End Sub
+
+    <Fact>
+    Public Sub SqlFehler_KommtAlsSqlException()
+        Dim fehler = Assert.Throws(Of SqlException)(Function() Abfrage("select Spalte_gibt_es_nicht from Benutzer"))
+        Assert.Contains("Spalte_gibt_es_nicht", fehler.Message)
+    End Sub
+End Class
