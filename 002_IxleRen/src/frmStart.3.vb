@@ -120,7 +120,7 @@ Partial Public Class frmStart
     Private Sub BarButtonItemGARRIBEXInhaltVerwalten_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemGARRIBEXInhaltVerwalten.ItemClick
         setButtonDown(BarButtonItemGARRIBEXInhaltVerwalten)
         RibbonPageCategoryGARRIBEXDatenBearbeiten.Visible = True
-        AnzeigeListeGARRIBEXBearbeiten.ReloadData()
+        AnzeigeListeGARRIBEXBearbeiten.RefreshTreeList()
         AnzeigeListeGARRIBEXBearbeiten.Show()
         ribbonControl1.SelectedPage = RibbonPageGARRIBEXVorlageBearbeiten
     End Sub
@@ -145,6 +145,7 @@ Partial Public Class frmStart
 
     Private Sub BarButtonItemIxleRenBearbeiten_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemIxleRenBearbeiten.ItemClick
         setButtonDown(BarButtonItemIxleRenBearbeiten)
+        AnzeigeListeIxleRen_Edit.reloadTreelist()
         AnzeigeListeIxleRen_Edit.Show()
     End Sub
 

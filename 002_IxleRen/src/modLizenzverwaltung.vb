@@ -187,7 +187,7 @@ Module modLizenzverwaltung
                     meineLizenz.licMdt = getZahlAusMD5(Right(freischaltCode, 5), 10, 5)
 
                 Case "9" ' freigabe demo
-                    zeittest = Val(Right(Year(Now), 2)) + Val(Month(Now)) + Val(Day(Now)) + Val(Hour(Now))
+                    zeittest = Val(Right(Year(Now), 2)) + Val(Month(Now)) + Val(DateAndTime.Day(Now)) + Val(Hour(Now))
                     If Val(zeittest) - Val(Right(freischaltCode, 2)) < 2 Then
                         bDemo = True
                         ' OK, freischalten

@@ -1,15 +1,17 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.LookAndFeel,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.LookAndFeel.
+using System.Drawing;
+
 namespace DevExpress.LookAndFeel
 {
-    public class DXSkinColors
+    // The skin settings of a form or control (XtraForm.LookAndFeel); the plain Windows Forms look is used.
+    public class UserLookAndFeel : Skins.ISkinProvider { }
+
+    public static class DXSkinColors
     {
-    public class FillColors
-    {
-        public static System.Drawing.Color Question { get; set; }
-    }
-    }
-    public class UserLookAndFeel : global::DevExpress.Skins.ISkinProvider
-    {
+        // Fill colours of the skin palette.
+        public static class FillColors
+        {
+            public static Color Question => Color.FromArgb(165, 108, 198);
+        }
     }
 }

@@ -1,29 +1,95 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.Utils,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.Utils.
+// Appearance settings (stored; the controls that own them read them), text options, image collections, tool tips.
+using System;
+using System.Collections.Generic;
+using System.Collections.ObjectModel;
+using System.ComponentModel;
+using System.Drawing;
+using System.IO;
+using System.Windows.Forms;
+using DevExpress.Utils.Drawing;
+
 namespace DevExpress.Utils
 {
+    public enum DefaultBoolean { Default, False, True }
+    public enum HorzAlignment { Default, Near, Center, Far }
+    public enum VertAlignment { Default, Top, Center, Bottom }
+    public enum WordWrap { Default, Wrap, NoWrap }
+    public enum Trimming { Default, None, Character, Word, EllipsisCharacter, EllipsisWord, EllipsisPath }
+    public enum FormatType { None, Numeric, DateTime, Custom }
+    public enum Locations { Default, Left, Top, Right, Bottom }
+
+    // Colours, font and text layout of an element. A value that is not set comes from the parent appearance
+    // (constructor argument), else from the Windows Forms defaults. Setting a value turns its Use* option on.
     public class AppearanceObject
     {
-        public AppearanceObject(global::DevExpress.Utils.AppearanceObject p0) { }
+        readonly AppearanceObject parent;
+        Color backColor = Color.Empty, backColor2 = Color.Empty, borderColor = Color.Empty, foreColor = Color.Empty;
+        Font font; AppearanceOptions options; TextOptions textOptions;
+
         public AppearanceObject() { }
-        public System.Drawing.Color BackColor { get; set; }
-        public System.Drawing.Color BackColor2 { get; set; }
-        public System.Drawing.Color BorderColor { get; set; }
-        public System.Drawing.Font Font { get; set; }
-        public System.Drawing.Color ForeColor { get; set; }
-        private global::DevExpress.Utils.AppearanceOptions _Options;
-        public global::DevExpress.Utils.AppearanceOptions Options { get { return _Options ?? (_Options = new global::DevExpress.Utils.AppearanceOptions()); } set { _Options = value; } }
-        private global::DevExpress.Utils.TextOptions _TextOptions;
-        public global::DevExpress.Utils.TextOptions TextOptions { get { return _TextOptions ?? (_TextOptions = new global::DevExpress.Utils.TextOptions()); } set { _TextOptions = value; } }
-        public object CalcDefaultTextSize(System.Drawing.Graphics p0) { return default(object); }
-        public object DrawBackground(global::DevExpress.Utils.Drawing.GraphicsCache p0, System.Drawing.Rectangle p1) { return default(object); }
-        public object DrawString(global::DevExpress.Utils.Drawing.GraphicsCache p0, string p1, System.Drawing.Rectangle p2) { return default(object); }
-        public object GetForeBrush(global::DevExpress.Utils.Drawing.GraphicsCache p0) { return default(object); }
-        public object GetStringFormat() { return default(object); }
+        public AppearanceObject(AppearanceObject parentAppearance) { parent = parentAppearance; }
+
+        public AppearanceOptions Options => options ?? (options = new AppearanceOptions());
+        public TextOptions TextOptions => textOptions ?? (textOptions = new TextOptions(parent?.TextOptions));
+
+        public Color BackColor { get => !backColor.IsEmpty ? backColor : parent?.BackColor ?? Color.Empty; set { backColor = value; Options.UseBackColor = !value.IsEmpty; } }
+        public Color BackColor2 { get => !backColor2.IsEmpty ? backColor2 : parent?.BackColor2 ?? Color.Empty; set => backColor2 = value; }
+        public Color BorderColor { get => !borderColor.IsEmpty ? borderColor : parent?.BorderColor ?? Color.Empty; set { borderColor = value; Options.UseBorderColor = !value.IsEmpty; } }
+        public Color ForeColor { get => !foreColor.IsEmpty ? foreColor : parent?.ForeColor ?? Color.Empty; set { foreColor = value; Options.UseForeColor = !value.IsEmpty; } }
+        public Font Font { get => font ?? parent?.Font ?? Control.DefaultFont; set { font = value; Options.UseFont = value != null; } }
+
+        // Fills the rectangle with the back colour (nothing when none is set).
+        public void DrawBackground(GraphicsCache cache, Rectangle bounds)
+        {
+            if (BackColor.IsEmpty || cache?.Graphics == null) return;
+            cache.FillRectangle(BackColor, bounds);
+        }
+
+        public void DrawString(GraphicsCache cache, string text, Rectangle bounds)
+        {
+            if (cache?.Graphics == null || string.IsNullOrEmpty(text)) return;
+            using (var brush = new SolidBrush(ForeColorOrDefault))
+            using (var format = GetStringFormat())
+                cache.Graphics.DrawString(text, Font, brush, bounds, format);
+        }
+
+        public Size CalcDefaultTextSize(Graphics g)
+        {
+            var size = g != null ? g.MeasureString("Wg", Font) : (SizeF)TextRenderer.MeasureText("Wg", Font);
+            return new Size((int)Math.Ceiling(size.Width), (int)Math.Ceiling(size.Height));
+        }
+
+        public Brush GetForeBrush(GraphicsCache cache) => cache != null ? cache.GetSolidBrush(ForeColorOrDefault) : new SolidBrush(ForeColorOrDefault);
+
+        public StringFormat GetStringFormat()
+        {
+            var t = TextOptions;
+            var f = new StringFormat();
+            f.Alignment = t.HAlignment == HorzAlignment.Center ? StringAlignment.Center : t.HAlignment == HorzAlignment.Far ? StringAlignment.Far : StringAlignment.Near;
+            f.LineAlignment = t.VAlignment == VertAlignment.Top ? StringAlignment.Near : t.VAlignment == VertAlignment.Bottom ? StringAlignment.Far : StringAlignment.Center;
+            if (t.WordWrap == WordWrap.NoWrap) f.FormatFlags |= StringFormatFlags.NoWrap;
+            switch (t.Trimming)
+            {
+                case Trimming.None: f.Trimming = StringTrimming.None; break;
+                case Trimming.Character: f.Trimming = StringTrimming.Character; break;
+                case Trimming.Word: f.Trimming = StringTrimming.Word; break;
+                case Trimming.EllipsisWord: f.Trimming = StringTrimming.EllipsisWord; break;
+                case Trimming.EllipsisPath: f.Trimming = StringTrimming.EllipsisPath; break;
+                default: f.Trimming = StringTrimming.EllipsisCharacter; break;
+            }
+            return f;
+        }
+
+        Color ForeColorOrDefault => ForeColor.IsEmpty ? SystemColors.ControlText : ForeColor;
     }
-    public class AppearanceObjectEx
+
+    public class AppearanceObjectEx : AppearanceObject
     {
+        public AppearanceObjectEx() { }
+        public AppearanceObjectEx(AppearanceObject parentAppearance) : base(parentAppearance) { }
     }
+
     public class AppearanceOptions
     {
         public bool UseBackColor { get; set; }
@@ -32,57 +98,70 @@ namespace DevExpress.Utils
         public bool UseForeColor { get; set; }
         public bool UseTextOptions { get; set; }
     }
-    public enum DefaultBoolean { Default, False, True }
-    public class FormatInfo
-    {
-        public global::DevExpress.Utils.FormatType FormatType { get; set; }
-    }
-    public enum FormatType { DateTime, None, Numeric }
-    public enum HorzAlignment { Center, Far, Near }
-    public class ImageCollection : System.ComponentModel.Component
-    {
-        public ImageCollection(System.ComponentModel.IContainer p0) { }
-        public ImageCollection() { }
-        private global::DevExpress.Utils.ImageCollectionStreamer _ImageStream;
-        public global::DevExpress.Utils.ImageCollectionStreamer ImageStream { get { return _ImageStream ?? (_ImageStream = new global::DevExpress.Utils.ImageCollectionStreamer()); } set { _ImageStream = value; } }
-        private global::DevExpress.Utils.Images _Images;
-        public global::DevExpress.Utils.Images Images { get { return _Images ?? (_Images = new global::DevExpress.Utils.Images()); } set { _Images = value; } }
-    }
-    public class ImageCollectionStreamer
-    {
-    }
-    public class Images
-    {
-        public object SetKeyName(int p0, string p1) { return default(object); }
-        public System.Drawing.Image this[int p0] { get { return default(System.Drawing.Image); } }
-        public System.Drawing.Image this[short p0] { get { return default(System.Drawing.Image); } }
-    }
-    public enum Locations { Left, Top }
-    public class SuperToolTip
-    {
-        private global::DevExpress.Utils.ToolTipItemCollection _Items;
-        public global::DevExpress.Utils.ToolTipItemCollection Items { get { return _Items ?? (_Items = new global::DevExpress.Utils.ToolTipItemCollection()); } set { _Items = value; } }
-    }
+
     public class TextOptions
     {
-        public global::DevExpress.Utils.HorzAlignment HAlignment { get; set; }
-        public global::DevExpress.Utils.Trimming Trimming { get; set; }
-        public global::DevExpress.Utils.VertAlignment VAlignment { get; set; }
-        public global::DevExpress.Utils.WordWrap WordWrap { get; set; }
+        readonly TextOptions parent;
+        HorzAlignment hAlignment; VertAlignment vAlignment; WordWrap wordWrap; Trimming trimming;
+        public TextOptions() { }
+        internal TextOptions(TextOptions parent) { this.parent = parent; }
+        public HorzAlignment HAlignment { get => hAlignment != HorzAlignment.Default ? hAlignment : parent?.HAlignment ?? HorzAlignment.Default; set => hAlignment = value; }
+        public VertAlignment VAlignment { get => vAlignment != VertAlignment.Default ? vAlignment : parent?.VAlignment ?? VertAlignment.Default; set => vAlignment = value; }
+        public WordWrap WordWrap { get => wordWrap != WordWrap.Default ? wordWrap : parent?.WordWrap ?? WordWrap.Default; set => wordWrap = value; }
+        public Trimming Trimming { get => trimming != Trimming.Default ? trimming : parent?.Trimming ?? Trimming.Default; set => trimming = value; }
     }
-    public class ToolTipItem
+
+    public class FormatInfo
     {
-        public string Text { get; set; }
+        public FormatType FormatType { get; set; }
     }
-    public class ToolTipItemCollection
+
+    // Images of an ImageCollection. Images(i) never returns Nothing: an index without an image gives a blank one.
+    public class ImageCollection : Component, ISupportInitialize
     {
-        public object Add(global::DevExpress.Utils.ToolTipItem p0) { return default(object); }
-        public object Add(global::DevExpress.Utils.ToolTipTitleItem p0) { return default(object); }
+        Images images; ImageCollectionStreamer imageStream;
+        public ImageCollection() { }
+        public ImageCollection(IContainer container) { container?.Add(this); }
+        public Images Images => images ?? (images = new Images());
+        public ImageCollectionStreamer ImageStream
+        {
+            get => imageStream;
+            set { imageStream = value; if (value?.image != null) { Images.list.Clear(); Images.list.Add(value.image); } }
+        }
+        public void BeginInit() { }
+        public void EndInit() { }
     }
-    public class ToolTipTitleItem
+
+    // The designer's serialized image list (a resource). Here the stream holds one picture (or none).
+    public class ImageCollectionStreamer
     {
+        internal readonly Image image;
+        public ImageCollectionStreamer() { }
+        public ImageCollectionStreamer(Stream stream)
+        {
+            try { using (var img = Image.FromStream(stream)) image = new Bitmap(img); } catch (ArgumentException) { }
+        }
     }
-    public enum Trimming { EllipsisCharacter }
-    public enum VertAlignment { Bottom, Center, Top }
-    public enum WordWrap { NoWrap, Wrap }
+
+    public class Images
+    {
+        static Image blank;
+        internal readonly List<Image> list = new List<Image>();
+        readonly Dictionary<int, string> keys = new Dictionary<int, string>();
+        public void SetKeyName(int index, string name) { keys[index] = name; }
+        public Image this[int index] => index >= 0 && index < list.Count && list[index] != null ? list[index] : Blank;
+        static Image Blank => blank ?? (blank = new Bitmap(16, 16));
+    }
+
+    // Tool tips (designer only; not shown).
+    public class SuperToolTip
+    {
+        ToolTipItemCollection items;
+        public ToolTipItemCollection Items => items ?? (items = new ToolTipItemCollection());
+    }
+
+    public class BaseToolTipItem { }
+    public class ToolTipItem : BaseToolTipItem { public string Text { get; set; } }
+    public class ToolTipTitleItem : BaseToolTipItem { public string Text { get; set; } }
+    public class ToolTipItemCollection : Collection<BaseToolTipItem> { }
 }

@@ -1,10 +1,11 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraBars.Docking2010.Views.NoDocuments,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraBars.Docking2010.Views.NoDocuments.
+using System.ComponentModel;
+
 namespace DevExpress.XtraBars.Docking2010.Views.NoDocuments
 {
-    public class NoDocumentsView : global::DevExpress.XtraBars.Docking2010.Views.BaseView
+    public class NoDocumentsView : BaseView
     {
-        public NoDocumentsView(System.ComponentModel.IContainer p0) { }
         public NoDocumentsView() { }
+        public NoDocumentsView(IContainer container) { container?.Add(this); }
     }
 }

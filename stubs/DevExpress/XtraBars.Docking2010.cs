@@ -1,18 +1,23 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraBars.Docking2010,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraBars.Docking2010.
+// The document manager of a form (designer only, inert).
+using System.Collections.ObjectModel;
+using System.ComponentModel;
+
 namespace DevExpress.XtraBars.Docking2010
 {
-    public class BaseViewCollection : System.Collections.Generic.List<global::DevExpress.XtraBars.Docking2010.Views.BaseView>
+    public class DocumentManager : Component, ISupportInitialize
     {
-        public object AddRange(global::DevExpress.XtraBars.Docking2010.Views.BaseView[] p0) { return default(object); }
-    }
-    public class DocumentManager : System.ComponentModel.Component
-    {
-        public DocumentManager(System.ComponentModel.IContainer p0) { }
+        BaseViewCollection viewCollection;
         public DocumentManager() { }
-        private global::DevExpress.XtraBars.Docking2010.Views.BaseView _View;
-        public global::DevExpress.XtraBars.Docking2010.Views.BaseView View { get { return _View ?? (_View = new global::DevExpress.XtraBars.Docking2010.Views.BaseView()); } set { _View = value; } }
-        private global::DevExpress.XtraBars.Docking2010.BaseViewCollection _ViewCollection;
-        public global::DevExpress.XtraBars.Docking2010.BaseViewCollection ViewCollection { get { return _ViewCollection ?? (_ViewCollection = new global::DevExpress.XtraBars.Docking2010.BaseViewCollection()); } set { _ViewCollection = value; } }
+        public DocumentManager(IContainer container) { container?.Add(this); }
+        public Views.BaseView View { get; set; }
+        public BaseViewCollection ViewCollection => viewCollection ?? (viewCollection = new BaseViewCollection());
+        public void BeginInit() { }
+        public void EndInit() { }
+    }
+
+    public class BaseViewCollection : Collection<Views.BaseView>
+    {
+        public void AddRange(Views.BaseView[] views) { foreach (var v in views) Add(v); }
     }
 }

@@ -1,113 +1,249 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraBars.Ribbon,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraBars.Ribbon.
+// RibbonControl is a control docked at the top: a tool strip of page tabs (the visible pages, then the pages of
+// the visible categories) above a tool strip with the selected page's groups and item links as buttons.
+using System;
+using System.Collections.Generic;
+using System.Collections.ObjectModel;
+using System.ComponentModel;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+
 namespace DevExpress.XtraBars.Ribbon
 {
-    public class GalleryItemGroup
+    [Flags] public enum RibbonItemStyles { Default = 0, Large = 1, SmallWithText = 2, SmallWithoutText = 4, All = 7 }
+    public enum RibbonPageGroupItemsLayout { Default, OneRow, TwoRows, ThreeRows }
+    public enum ReduceOperationBehavior { Single, UntilAvailable }
+    public enum ReduceOperationType { LargeButtons, SmallButtonsWithText, ButtonGroups, Gallery, CollapseGroup }
+
+    public class RibbonForm : XtraEditors.XtraForm
     {
+        public RibbonControl Ribbon { get; set; }
     }
-    public class GalleryItemGroupCollection : System.Collections.Generic.List<global::DevExpress.XtraBars.Ribbon.GalleryItemGroup>
+
+    public class RibbonControl : Control, ISupportInitialize, Utils.Menu.IDXMenuManager
     {
-        public object AddRange(global::DevExpress.XtraBars.Ribbon.GalleryItemGroup[] p0) { return default(object); }
+        readonly ToolStrip tabStrip, itemStrip;
+        readonly BarButtonItem expandCollapseItem = new BarButtonItem();
+        readonly BarEditItem searchEditItem = new BarEditItem();
+        BarItems items; RibbonPageCollection pages; RibbonPageCategoryCollection pageCategories;
+        XtraEditors.Repository.RepositoryItemCollection repositoryItems;
+        RibbonPage selectedPage;
+        int initCount; bool rebuildPending;
+        Font groupFont, tabFont;
+
+        public RibbonControl()
+        {
+            TabStop = false;
+            tabStrip = new ToolStrip { Dock = DockStyle.Top, GripStyle = ToolStripGripStyle.Hidden, CanOverflow = true, TabStop = false };
+            itemStrip = new ToolStrip
+            {
+                Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, ImageScalingSize = new Size(16, 16),
+                LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow, TabStop = false,
+            };
+            Controls.Add(itemStrip);
+            Controls.Add(tabStrip);
+            Dock = DockStyle.Top;
+            Height = RibbonHeight;
+        }
+
+        public BarItems Items => items ?? (items = new BarItems());
+        public RibbonPageCollection Pages => pages ?? (pages = new RibbonPageCollection(this));
+        public RibbonPageCategoryCollection PageCategories => pageCategories ?? (pageCategories = new RibbonPageCategoryCollection(this));
+        public XtraEditors.Repository.RepositoryItemCollection RepositoryItems => repositoryItems ?? (repositoryItems = new XtraEditors.Repository.RepositoryItemCollection());
+        public BarButtonItem ExpandCollapseItem => expandCollapseItem;
+        public BarEditItem SearchEditItem => searchEditItem;
+        public int MaxItemId { get; set; }
+        public int OptionsMenuMinWidth { get; set; }
+        public Utils.DefaultBoolean ShowApplicationButton { get; set; }
+
+        // The selected page; only a page that is shown can be selected. Without a selection the first shown page is.
+        public RibbonPage SelectedPage
+        {
+            get { var shown = ShownPages(); return selectedPage != null && shown.Contains(selectedPage) ? selectedPage : shown.FirstOrDefault(); }
+            set
+            {
+                if (value == selectedPage || value != null && initCount == 0 && !ShownPages().Contains(value)) return;
+                selectedPage = value;
+                Rebuild();
+            }
+        }
+
+        internal List<RibbonPage> ShownPages() =>
+            Pages.Where(p => p.Visible)
+                .Concat(PageCategories.Where(c => c.Visible).SelectMany(c => c.Pages.Where(p => p.Visible))).ToList();
+
+        public void BeginInit() { initCount++; }
+        public void EndInit() { if (initCount > 0 && --initCount == 0) Rebuild(); }
+
+        int RibbonHeight => tabStrip.PreferredSize.Height + Math.Max(itemStrip.ImageScalingSize.Height, Font.Height) + 16;
+
+        protected override void SetBoundsCore(int x, int y, int width, int height, BoundsSpecified specified)
+        {
+            base.SetBoundsCore(x, y, width, tabStrip == null ? height : RibbonHeight, specified);
+        }
+
+        // Shows the tabs and the selected page's groups again. Inside a click on one of the ribbon's own buttons
+        // the rebuild waits until the click has finished, so the clicked button is not disposed under it.
+        internal void Rebuild()
+        {
+            if (initCount > 0) return;
+            if (BarViews.clickDepth > 0 && IsHandleCreated)
+            {
+                if (!rebuildPending) { rebuildPending = true; BeginInvoke((Action)Rebuild); }
+                return;
+            }
+            rebuildPending = false;
+            var shown = ShownPages();
+            if (selectedPage == null || !shown.Contains(selectedPage)) selectedPage = shown.FirstOrDefault();
+
+            tabStrip.SuspendLayout();
+            Clear(tabStrip);
+            foreach (var page in shown)
+            {
+                var tab = new ToolStripButton(page.Text) { Tag = page, Checked = page == selectedPage, Name = page.Name };
+                var category = page.parent as RibbonPageCategory;
+                if (category != null)
+                {
+                    tab.ToolTipText = category.Text;
+                    if (category.Appearance.Options.UseBackColor) tab.BackColor = category.Appearance.BackColor;
+                }
+                if (tab.Checked) tab.Font = tabFont ?? (tabFont = new Font(tabStrip.Font, FontStyle.Bold));
+                var p = page;
+                tab.Click += (s, e) => { BarViews.clickDepth++; try { SelectedPage = p; } finally { BarViews.clickDepth--; } };
+                tabStrip.Items.Add(tab);
+            }
+            tabStrip.ResumeLayout();
+
+            itemStrip.SuspendLayout();
+            Clear(itemStrip);
+            groupFont = groupFont ?? new Font(itemStrip.Font, FontStyle.Italic);
+            if (selectedPage != null)
+                foreach (var group in selectedPage.Groups)
+                {
+                    if (group.ItemLinks.Count == 0) continue;
+                    if (itemStrip.Items.Count > 0) itemStrip.Items.Add(new ToolStripSeparator());
+                    if (!string.IsNullOrEmpty(group.Text))
+                        itemStrip.Items.Add(new ToolStripLabel(group.Text) { ForeColor = SystemColors.HotTrack, Font = groupFont, Name = group.Name });
+                    BarViews.FillStrip(itemStrip.Items, group.ItemLinks);
+                }
+            itemStrip.ResumeLayout();
+            Height = RibbonHeight;
+        }
+
+        static void Clear(ToolStrip strip) { BarViews.Clear(strip.Items); }
     }
-    public class InRibbonGallery
+
+    public class RibbonPage : Component
     {
-        public int ColumnCount { get; set; }
-        private global::DevExpress.XtraBars.Ribbon.GalleryItemGroupCollection _Groups;
-        public global::DevExpress.XtraBars.Ribbon.GalleryItemGroupCollection Groups { get { return _Groups ?? (_Groups = new global::DevExpress.XtraBars.Ribbon.GalleryItemGroupCollection()); } set { _Groups = value; } }
-        public System.Drawing.Size ImageSize { get; set; }
+        bool visible = true; string text; RibbonPageGroupCollection groups; ReduceOperationCollection reduceOperations;
+        internal object parent;   // RibbonControl or RibbonPageCategory
+        public string Name { get; set; }
+        public string Text { get => text ?? ""; set { text = value; Notify(); } }
+        public bool Visible { get => visible; set { if (visible == value) return; visible = value; Notify(); } }
+        public RibbonPageGroupCollection Groups => groups ?? (groups = new RibbonPageGroupCollection(this));
+        public ReduceOperationCollection ReduceOperations => reduceOperations ?? (reduceOperations = new ReduceOperationCollection());
+        internal RibbonControl Ribbon => parent as RibbonControl ?? (parent as RibbonPageCategory)?.ribbon;
+        internal void Notify() { Ribbon?.Rebuild(); }
     }
-    public class PopupGalleryEditGallery
+
+    public class RibbonPageCategory : Component
     {
+        bool visible = true; string text; RibbonPageCollection pages; Utils.AppearanceObject appearance;
+        internal RibbonControl ribbon;
+        public string Name { get; set; }
+        public string Text { get => text ?? ""; set { text = value; ribbon?.Rebuild(); } }
+        public bool Visible { get => visible; set { if (visible == value) return; visible = value; ribbon?.Rebuild(); } }
+        public RibbonPageCollection Pages => pages ?? (pages = new RibbonPageCollection(this));
+        public Utils.AppearanceObject Appearance => appearance ?? (appearance = new Utils.AppearanceObject());
     }
+
+    public class RibbonPageGroup : Component
+    {
+        string text; BarItemLinkCollection itemLinks; RibbonPageGroupImageOptions imageOptions;
+        internal RibbonPage page;
+        public string Name { get; set; }
+        public string Text { get => text ?? ""; set { text = value; page?.Notify(); } }
+        public bool AllowTextClipping { get; set; } = true;
+        public Utils.DefaultBoolean CaptionButtonVisible { get; set; }
+        public RibbonPageGroupItemsLayout ItemsLayout { get; set; }
+        public RibbonPageGroupImageOptions ImageOptions => imageOptions ?? (imageOptions = new RibbonPageGroupImageOptions());
+        public BarItemLinkCollection ItemLinks
+        {
+            get
+            {
+                if (itemLinks == null)
+                {
+                    itemLinks = new BarItemLinkCollection(this);
+                    itemLinks.CollectionChanged += (s, e) => page?.Notify();
+                }
+                return itemLinks;
+            }
+        }
+    }
+
+    public class RibbonPageGroupImageOptions
+    {
+        public Image Image { get; set; }
+    }
+
+    public class RibbonPageCollection : Collection<RibbonPage>
+    {
+        readonly object owner;
+        internal RibbonPageCollection(object owner) { this.owner = owner; }
+        public void AddRange(RibbonPage[] pages) { foreach (var p in pages) Add(p); }
+        protected override void InsertItem(int index, RibbonPage page) { base.InsertItem(index, page); page.parent = owner; Changed(); }
+        protected override void RemoveItem(int index) { this[index].parent = null; base.RemoveItem(index); Changed(); }
+        protected override void ClearItems() { foreach (var p in this) p.parent = null; base.ClearItems(); Changed(); }
+        void Changed() { (owner as RibbonControl ?? (owner as RibbonPageCategory)?.ribbon)?.Rebuild(); }
+    }
+
+    public class RibbonPageCategoryCollection : Collection<RibbonPageCategory>
+    {
+        readonly RibbonControl owner;
+        internal RibbonPageCategoryCollection(RibbonControl owner) { this.owner = owner; }
+        public void AddRange(RibbonPageCategory[] categories) { foreach (var c in categories) Add(c); }
+        protected override void InsertItem(int index, RibbonPageCategory c) { base.InsertItem(index, c); c.ribbon = owner; owner.Rebuild(); }
+        protected override void RemoveItem(int index) { this[index].ribbon = null; base.RemoveItem(index); owner.Rebuild(); }
+        protected override void ClearItems() { foreach (var c in this) c.ribbon = null; base.ClearItems(); owner.Rebuild(); }
+    }
+
+    public class RibbonPageGroupCollection : Collection<RibbonPageGroup>
+    {
+        readonly RibbonPage owner;
+        internal RibbonPageGroupCollection(RibbonPage owner) { this.owner = owner; }
+        public void AddRange(RibbonPageGroup[] groups) { foreach (var g in groups) Add(g); }
+        protected override void InsertItem(int index, RibbonPageGroup g) { base.InsertItem(index, g); g.page = owner; owner.Notify(); }
+        protected override void RemoveItem(int index) { this[index].page = null; base.RemoveItem(index); owner.Notify(); }
+        protected override void ClearItems() { foreach (var g in this) g.page = null; base.ClearItems(); owner.Notify(); }
+    }
+
+    // Ribbon layout hints and galleries (designer only).
     public class ReduceOperation
     {
-        public global::DevExpress.XtraBars.Ribbon.ReduceOperationBehavior Behavior { get; set; }
+        public ReduceOperationBehavior Behavior { get; set; }
         public string GroupName { get; set; }
         public int ItemLinkIndex { get; set; }
         public int ItemLinksCount { get; set; }
-        public global::DevExpress.XtraBars.Ribbon.ReduceOperationType Operation { get; set; }
+        public ReduceOperationType Operation { get; set; }
     }
-    public enum ReduceOperationBehavior { UntilAvailable }
-    public class ReduceOperationCollection
+
+    public class ReduceOperationCollection : Collection<ReduceOperation> { }
+
+    public class GalleryItemGroup { }
+
+    public class GalleryItemGroupCollection : Collection<GalleryItemGroup>
     {
-        public object Add(global::DevExpress.XtraBars.Ribbon.ReduceOperation p0) { return default(object); }
+        public void AddRange(GalleryItemGroup[] groups) { foreach (var g in groups) Add(g); }
     }
-    public enum ReduceOperationType { Gallery }
-    public class RibbonControl : System.Windows.Forms.Control, global::DevExpress.Utils.Menu.IDXMenuManager
+
+    public class InRibbonGallery
     {
-        private global::DevExpress.XtraBars.BarButtonItem _ExpandCollapseItem;
-        public global::DevExpress.XtraBars.BarButtonItem ExpandCollapseItem { get { return _ExpandCollapseItem ?? (_ExpandCollapseItem = new global::DevExpress.XtraBars.BarButtonItem()); } set { _ExpandCollapseItem = value; } }
-        private global::DevExpress.XtraBars.BarItems _Items;
-        public global::DevExpress.XtraBars.BarItems Items { get { return _Items ?? (_Items = new global::DevExpress.XtraBars.BarItems()); } set { _Items = value; } }
-        public int MaxItemId { get; set; }
-        public int OptionsMenuMinWidth { get; set; }
-        private global::DevExpress.XtraBars.Ribbon.RibbonPageCategoryCollection _PageCategories;
-        public global::DevExpress.XtraBars.Ribbon.RibbonPageCategoryCollection PageCategories { get { return _PageCategories ?? (_PageCategories = new global::DevExpress.XtraBars.Ribbon.RibbonPageCategoryCollection()); } set { _PageCategories = value; } }
-        private global::DevExpress.XtraBars.Ribbon.RibbonPageCollection _Pages;
-        public global::DevExpress.XtraBars.Ribbon.RibbonPageCollection Pages { get { return _Pages ?? (_Pages = new global::DevExpress.XtraBars.Ribbon.RibbonPageCollection()); } set { _Pages = value; } }
-        private global::DevExpress.XtraEditors.Repository.RepositoryItemCollection _RepositoryItems;
-        public global::DevExpress.XtraEditors.Repository.RepositoryItemCollection RepositoryItems { get { return _RepositoryItems ?? (_RepositoryItems = new global::DevExpress.XtraEditors.Repository.RepositoryItemCollection()); } set { _RepositoryItems = value; } }
-        private global::DevExpress.XtraBars.BarEditItem _SearchEditItem;
-        public global::DevExpress.XtraBars.BarEditItem SearchEditItem { get { return _SearchEditItem ?? (_SearchEditItem = new global::DevExpress.XtraBars.BarEditItem()); } set { _SearchEditItem = value; } }
-        private global::DevExpress.XtraBars.Ribbon.RibbonPage _SelectedPage;
-        public global::DevExpress.XtraBars.Ribbon.RibbonPage SelectedPage { get { return _SelectedPage ?? (_SelectedPage = new global::DevExpress.XtraBars.Ribbon.RibbonPage()); } set { _SelectedPage = value; } }
-        public global::DevExpress.Utils.DefaultBoolean ShowApplicationButton { get; set; }
+        GalleryItemGroupCollection groups;
+        public int ColumnCount { get; set; }
+        public Size ImageSize { get; set; }
+        public GalleryItemGroupCollection Groups => groups ?? (groups = new GalleryItemGroupCollection());
     }
-    public class RibbonForm : global::DevExpress.XtraEditors.XtraForm
-    {
-        public global::DevExpress.XtraBars.Ribbon.RibbonControl Ribbon { get; set; }
-    }
-    public enum RibbonItemStyles { SmallWithText }
-    public class RibbonPage : System.ComponentModel.Component
-    {
-        private global::DevExpress.XtraBars.Ribbon.RibbonPageGroupCollection _Groups;
-        public global::DevExpress.XtraBars.Ribbon.RibbonPageGroupCollection Groups { get { return _Groups ?? (_Groups = new global::DevExpress.XtraBars.Ribbon.RibbonPageGroupCollection()); } set { _Groups = value; } }
-        public string Name { get; set; }
-        private global::DevExpress.XtraBars.Ribbon.ReduceOperationCollection _ReduceOperations;
-        public global::DevExpress.XtraBars.Ribbon.ReduceOperationCollection ReduceOperations { get { return _ReduceOperations ?? (_ReduceOperations = new global::DevExpress.XtraBars.Ribbon.ReduceOperationCollection()); } set { _ReduceOperations = value; } }
-        public string Text { get; set; }
-        public bool Visible { get; set; }
-    }
-    public class RibbonPageCategory : System.ComponentModel.Component
-    {
-        private global::DevExpress.Utils.AppearanceObject _Appearance;
-        public global::DevExpress.Utils.AppearanceObject Appearance { get { return _Appearance ?? (_Appearance = new global::DevExpress.Utils.AppearanceObject()); } set { _Appearance = value; } }
-        public string Name { get; set; }
-        private global::DevExpress.XtraBars.Ribbon.RibbonPageCollection _Pages;
-        public global::DevExpress.XtraBars.Ribbon.RibbonPageCollection Pages { get { return _Pages ?? (_Pages = new global::DevExpress.XtraBars.Ribbon.RibbonPageCollection()); } set { _Pages = value; } }
-        public string Text { get; set; }
-        public bool Visible { get; set; }
-    }
-    public class RibbonPageCategoryCollection : System.Collections.Generic.List<global::DevExpress.XtraBars.Ribbon.RibbonPageCategory>
-    {
-        public object AddRange(global::DevExpress.XtraBars.Ribbon.RibbonPageCategory[] p0) { return default(object); }
-    }
-    public class RibbonPageCollection : System.Collections.Generic.List<global::DevExpress.XtraBars.Ribbon.RibbonPage>
-    {
-        public object AddRange(global::DevExpress.XtraBars.Ribbon.RibbonPage[] p0) { return default(object); }
-    }
-    public class RibbonPageGroup : System.ComponentModel.Component
-    {
-        public bool AllowTextClipping { get; set; }
-        public global::DevExpress.Utils.DefaultBoolean CaptionButtonVisible { get; set; }
-        private global::DevExpress.XtraBars.Ribbon.RibbonPageGroupImageOptions _ImageOptions;
-        public global::DevExpress.XtraBars.Ribbon.RibbonPageGroupImageOptions ImageOptions { get { return _ImageOptions ?? (_ImageOptions = new global::DevExpress.XtraBars.Ribbon.RibbonPageGroupImageOptions()); } set { _ImageOptions = value; } }
-        private global::DevExpress.XtraBars.BarItemLinkCollection _ItemLinks;
-        public global::DevExpress.XtraBars.BarItemLinkCollection ItemLinks { get { return _ItemLinks ?? (_ItemLinks = new global::DevExpress.XtraBars.BarItemLinkCollection()); } set { _ItemLinks = value; } }
-        public global::DevExpress.XtraBars.Ribbon.RibbonPageGroupItemsLayout ItemsLayout { get; set; }
-        public string Name { get; set; }
-        public string Text { get; set; }
-    }
-    public class RibbonPageGroupCollection : System.Collections.Generic.List<global::DevExpress.XtraBars.Ribbon.RibbonPageGroup>
-    {
-        public object AddRange(global::DevExpress.XtraBars.Ribbon.RibbonPageGroup[] p0) { return default(object); }
-    }
-    public class RibbonPageGroupImageOptions
-    {
-        public System.Drawing.Image Image { get; set; }
-    }
-    public enum RibbonPageGroupItemsLayout { TwoRows }
-    public class RibbonStatusBar : System.Windows.Forms.Control
-    {
-    }
+
+    public class PopupGalleryEditGallery { }
 }

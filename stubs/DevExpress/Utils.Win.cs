@@ -1,0 +1,6 @@
+// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.Utils.Win.
+// The program only imports this namespace; the placeholder type lets the Imports resolve.
+namespace DevExpress.Utils.Win
+{
+    internal static class NamespacePlaceholder { }
+}
