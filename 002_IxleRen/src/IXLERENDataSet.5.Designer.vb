@@ -268,6 +268,385 @@ Partial Public Class IXLERENDataSet
             xs.Add(dsSchema)
             Return type
         End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "View_Dashboard_Bearbeitungsstand"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AnzeigenameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnzeigename
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ArtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArt
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property DateinameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateiname
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IndexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIndex
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property EndungColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEndung
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property EingespieltColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEingespielt
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property VersionUpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVersionUp
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property VersionLoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVersionLo
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property KommentarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKommentar
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Erstellt_amColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnErstellt_am
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Erstellt_vonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnErstellt_von
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property letzteAenderung_amColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnletzteAenderung_am
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property letzteAenderung_vonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnletzteAenderung_von
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Wiederaufnahme_amColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWiederaufnahme_am
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Wiederaufnahme_vonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWiederaufnahme_von
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Kontrolle_amColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKontrolle_am
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Kontrolle_vonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKontrolle_von
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property aktivColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaktiv
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property gesperrtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columngesperrt
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property gesperrtVonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columngesperrtVon
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property gesperrtAmColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columngesperrtAm
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property inPapierkorbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninPapierkorb
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property istFreigegebenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnistFreigegeben
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ParentIDRefColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParentIDRef
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ID_OrginalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID_Orginal
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property statusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnstatus
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Flag_ErledigtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFlag_Erledigt
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Flag_InBearbeittungColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFlag_InBearbeittung
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Flag_WiederaufnahmeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFlag_Wiederaufnahme
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Flag_ZurKontrolleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFlag_ZurKontrolle
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As View_Dashboard_BearbeitungsstandRow
+            Get
+                Return CType(Me.Rows(index),View_Dashboard_BearbeitungsstandRow)
+            End Get
+        End Property
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event View_Dashboard_BearbeitungsstandRowChanging As View_Dashboard_BearbeitungsstandRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event View_Dashboard_BearbeitungsstandRowChanged As View_Dashboard_BearbeitungsstandRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event View_Dashboard_BearbeitungsstandRowDeleting As View_Dashboard_BearbeitungsstandRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event View_Dashboard_BearbeitungsstandRowDeleted As View_Dashboard_BearbeitungsstandRowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overloads Sub AddView_Dashboard_BearbeitungsstandRow(ByVal row As View_Dashboard_BearbeitungsstandRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overloads Function AddView_Dashboard_BearbeitungsstandRow(ByVal ID As Integer, ByVal Anzeigename As String, ByVal Art As Integer, ByVal Dateiname As String, ByVal Index As String, ByVal Endung As String, ByVal Eingespielt As Date, ByVal VersionUp As Integer, ByVal VersionLo As Integer, ByVal Kommentar As String, ByVal Erstellt_am As Date, ByVal Erstellt_von As String, ByVal letzteAenderung_am As Date, ByVal letzteAenderung_von As String, ByVal Wiederaufnahme_am As Date, ByVal Wiederaufnahme_von As String, ByVal Kontrolle_am As Date, ByVal Kontrolle_von As String, ByVal aktiv As Date, ByVal gesperrt As Boolean, ByVal gesperrtVon As String, ByVal gesperrtAm As Date, ByVal inPapierkorb As Boolean, ByVal istFreigegeben As Boolean, ByVal ParentIDRef As Integer, ByVal ID_Orginal As Integer, ByVal status As String, ByVal Flag_Erledigt As Integer, ByVal Flag_InBearbeittung As Integer, ByVal Flag_Wiederaufnahme As Integer, ByVal Flag_ZurKontrolle As Integer) As View_Dashboard_BearbeitungsstandRow
+            Dim rowView_Dashboard_BearbeitungsstandRow As View_Dashboard_BearbeitungsstandRow = CType(Me.NewRow,View_Dashboard_BearbeitungsstandRow)
+            Dim columnValuesArray() As Object = New Object() {ID, Anzeigename, Art, Dateiname, Index, Endung, Eingespielt, VersionUp, VersionLo, Kommentar, Erstellt_am, Erstellt_von, letzteAenderung_am, letzteAenderung_von, Wiederaufnahme_am, Wiederaufnahme_von, Kontrolle_am, Kontrolle_von, aktiv, gesperrt, gesperrtVon, gesperrtAm, inPapierkorb, istFreigegeben, ParentIDRef, ID_Orginal, status, Flag_Erledigt, Flag_InBearbeittung, Flag_Wiederaufnahme, Flag_ZurKontrolle}
+            rowView_Dashboard_BearbeitungsstandRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowView_Dashboard_BearbeitungsstandRow)
+            Return rowView_Dashboard_BearbeitungsstandRow
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As View_Dashboard_BearbeitungsstandDataTable = CType(MyBase.Clone,View_Dashboard_BearbeitungsstandDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New View_Dashboard_BearbeitungsstandDataTable()
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnAnzeigename = MyBase.Columns("Anzeigename")
+            Me.columnArt = MyBase.Columns("Art")
+            Me.columnDateiname = MyBase.Columns("Dateiname")
+            Me.columnIndex = MyBase.Columns("Index")
+            Me.columnEndung = MyBase.Columns("Endung")
+            Me.columnEingespielt = MyBase.Columns("Eingespielt")
+            Me.columnVersionUp = MyBase.Columns("VersionUp")
+            Me.columnVersionLo = MyBase.Columns("VersionLo")
+            Me.columnKommentar = MyBase.Columns("Kommentar")
+            Me.columnErstellt_am = MyBase.Columns("Erstellt am")
+            Me.columnErstellt_von = MyBase.Columns("Erstellt von")
+            Me.columnletzteAenderung_am = MyBase.Columns("letzteAenderung am")
+            Me.columnletzteAenderung_von = MyBase.Columns("letzteAenderung von")
+            Me.columnWiederaufnahme_am = MyBase.Columns("Wiederaufnahme am")
+            Me.columnWiederaufnahme_von = MyBase.Columns("Wiederaufnahme von")
+            Me.columnKontrolle_am = MyBase.Columns("Kontrolle am")
+            Me.columnKontrolle_von = MyBase.Columns("Kontrolle von")
+            Me.columnaktiv = MyBase.Columns("aktiv")
+            Me.columngesperrt = MyBase.Columns("gesperrt")
+            Me.columngesperrtVon = MyBase.Columns("gesperrtVon")
+            Me.columngesperrtAm = MyBase.Columns("gesperrtAm")
+            Me.columninPapierkorb = MyBase.Columns("inPapierkorb")
+            Me.columnistFreigegeben = MyBase.Columns("istFreigegeben")
+            Me.columnParentIDRef = MyBase.Columns("ParentIDRef")
+            Me.columnID_Orginal = MyBase.Columns("ID_Orginal")
+            Me.columnstatus = MyBase.Columns("status")
+            Me.columnFlag_Erledigt = MyBase.Columns("Flag_Erledigt")
+            Me.columnFlag_InBearbeittung = MyBase.Columns("Flag_InBearbeittung")
+            Me.columnFlag_Wiederaufnahme = MyBase.Columns("Flag_Wiederaufnahme")
+            Me.columnFlag_ZurKontrolle = MyBase.Columns("Flag_ZurKontrolle")
+        End Sub
+
     End Class
     
     '''<summary>
@@ -409,6 +788,1190 @@ Partial Public Class IXLERENDataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event View_Dashboard_Beabeitungsstand_ChartRowDeleting As View_Dashboard_Beabeitungsstand_ChartRowChangeEventHandler
         
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event View_Dashboard_Beabeitungsstand_ChartRowDeleted As View_Dashboard_Beabeitungsstand_ChartRowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overloads Sub AddView_Dashboard_Beabeitungsstand_ChartRow(ByVal row As View_Dashboard_Beabeitungsstand_ChartRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overloads Function AddView_Dashboard_Beabeitungsstand_ChartRow(ByVal kuerzel As String, ByVal AH_ID As Integer, ByVal status As String, ByVal Flag_Freigegeben As Integer, ByVal Flag_kontrolle As Integer, ByVal Flas_InBearbeitung As Integer, ByVal Flag_ZurWiederaufnahme As Integer) As View_Dashboard_Beabeitungsstand_ChartRow
+            Dim rowView_Dashboard_Beabeitungsstand_ChartRow As View_Dashboard_Beabeitungsstand_ChartRow = CType(Me.NewRow,View_Dashboard_Beabeitungsstand_ChartRow)
+            Dim columnValuesArray() As Object = New Object() {kuerzel, AH_ID, status, Flag_Freigegeben, Flag_kontrolle, Flas_InBearbeitung, Flag_ZurWiederaufnahme}
+            rowView_Dashboard_Beabeitungsstand_ChartRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowView_Dashboard_Beabeitungsstand_ChartRow)
+            Return rowView_Dashboard_Beabeitungsstand_ChartRow
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As View_Dashboard_Beabeitungsstand_ChartDataTable = CType(MyBase.Clone,View_Dashboard_Beabeitungsstand_ChartDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New View_Dashboard_Beabeitungsstand_ChartDataTable()
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnkuerzel = MyBase.Columns("kuerzel")
+            Me.columnAH_ID = MyBase.Columns("AH_ID")
+            Me.columnstatus = MyBase.Columns("status")
+            Me.columnFlag_Freigegeben = MyBase.Columns("Flag_Freigegeben")
+            Me.columnFlag_kontrolle = MyBase.Columns("Flag_kontrolle")
+            Me.columnFlas_InBearbeitung = MyBase.Columns("Flas_InBearbeitung")
+            Me.columnFlag_ZurWiederaufnahme = MyBase.Columns("Flag_ZurWiederaufnahme")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnkuerzel = New Global.System.Data.DataColumn("kuerzel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnkuerzel)
+            Me.columnAH_ID = New Global.System.Data.DataColumn("AH_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAH_ID)
+            Me.columnstatus = New Global.System.Data.DataColumn("status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstatus)
+            Me.columnFlag_Freigegeben = New Global.System.Data.DataColumn("Flag_Freigegeben", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFlag_Freigegeben)
+            Me.columnFlag_kontrolle = New Global.System.Data.DataColumn("Flag_kontrolle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFlag_kontrolle)
+            Me.columnFlas_InBearbeitung = New Global.System.Data.DataColumn("Flas_InBearbeitung", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFlas_InBearbeitung)
+            Me.columnFlag_ZurWiederaufnahme = New Global.System.Data.DataColumn("Flag_ZurWiederaufnahme", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFlag_ZurWiederaufnahme)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function NewView_Dashboard_Beabeitungsstand_ChartRow() As View_Dashboard_Beabeitungsstand_ChartRow
+            Return CType(Me.NewRow,View_Dashboard_Beabeitungsstand_ChartRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New View_Dashboard_Beabeitungsstand_ChartRow(builder)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(View_Dashboard_Beabeitungsstand_ChartRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.View_Dashboard_Beabeitungsstand_ChartRowChangedEvent) Is Nothing) Then
+                RaiseEvent View_Dashboard_Beabeitungsstand_ChartRowChanged(Me, New View_Dashboard_Beabeitungsstand_ChartRowChangeEvent(CType(e.Row,View_Dashboard_Beabeitungsstand_ChartRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.View_Dashboard_Beabeitungsstand_ChartRowChangingEvent) Is Nothing) Then
+                RaiseEvent View_Dashboard_Beabeitungsstand_ChartRowChanging(Me, New View_Dashboard_Beabeitungsstand_ChartRowChangeEvent(CType(e.Row,View_Dashboard_Beabeitungsstand_ChartRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.View_Dashboard_Beabeitungsstand_ChartRowDeletedEvent) Is Nothing) Then
+                RaiseEvent View_Dashboard_Beabeitungsstand_ChartRowDeleted(Me, New View_Dashboard_Beabeitungsstand_ChartRowChangeEvent(CType(e.Row,View_Dashboard_Beabeitungsstand_ChartRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.View_Dashboard_Beabeitungsstand_ChartRowDeletingEvent) Is Nothing) Then
+                RaiseEvent View_Dashboard_Beabeitungsstand_ChartRowDeleting(Me, New View_Dashboard_Beabeitungsstand_ChartRowChangeEvent(CType(e.Row,View_Dashboard_Beabeitungsstand_ChartRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub RemoveView_Dashboard_Beabeitungsstand_ChartRow(ByVal row As View_Dashboard_Beabeitungsstand_ChartRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As IXLERENDataSet = New IXLERENDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "View_Dashboard_Beabeitungsstand_ChartDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            'Simplified: the dataset schema is added once per target namespace.
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If (xs.Contains(dsSchema.TargetNamespace) = false) Then
+                xs.Add(dsSchema)
+            End If
+            Return type
+        End Function
+
     End Class
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class View_Dashboard_BearbeitungsstandRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableView_Dashboard_Bearbeitungsstand As View_Dashboard_BearbeitungsstandDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableView_Dashboard_Bearbeitungsstand = CType(Me.Table,View_Dashboard_BearbeitungsstandDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.IDColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Anzeigename() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.AnzeigenameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Anzeigename in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.AnzeigenameColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Art() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.ArtColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Art in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.ArtColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Dateiname() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.DateinameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Dateiname in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.DateinameColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Index() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.IndexColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Index in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.IndexColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Endung() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.EndungColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Endung in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.EndungColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Eingespielt() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.EingespieltColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Eingespielt in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.EingespieltColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property VersionUp() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.VersionUpColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte VersionUp in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.VersionUpColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property VersionLo() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.VersionLoColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte VersionLo in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.VersionLoColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Kommentar() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.KommentarColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Kommentar in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.KommentarColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Erstellt_am() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Erstellt_amColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Erstellt am in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Erstellt_amColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Erstellt_von() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Erstellt_vonColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Erstellt von in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Erstellt_vonColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property letzteAenderung_am() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.letzteAenderung_amColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte letzteAenderung am in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.letzteAenderung_amColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property letzteAenderung_von() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.letzteAenderung_vonColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte letzteAenderung von in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.letzteAenderung_vonColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Wiederaufnahme_am() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Wiederaufnahme_amColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Wiederaufnahme am in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Wiederaufnahme_amColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Wiederaufnahme_von() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Wiederaufnahme_vonColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Wiederaufnahme von in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Wiederaufnahme_vonColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Kontrolle_am() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Kontrolle_amColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Kontrolle am in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Kontrolle_amColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Kontrolle_von() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Kontrolle_vonColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Kontrolle von in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Kontrolle_vonColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property aktiv() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.aktivColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte aktiv in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.aktivColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property gesperrt() As Boolean
+            Get
+                Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property gesperrtVon() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtVonColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte gesperrtVon in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtVonColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property gesperrtAm() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtAmColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte gesperrtAm in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtAmColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property inPapierkorb() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.inPapierkorbColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte inPapierkorb in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.inPapierkorbColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property istFreigegeben() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.istFreigegebenColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte istFreigegeben in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.istFreigegebenColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ParentIDRef() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.ParentIDRefColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte ParentIDRef in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.ParentIDRefColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ID_Orginal() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.ID_OrginalColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte ID_Orginal in Tabelle View_Dashboard_Bearbeitungsstand ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.ID_OrginalColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property status() As String
+            Get
+                Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.statusColumn),String)
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.statusColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Flag_Erledigt() As Integer
+            Get
+                Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Flag_ErledigtColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Flag_ErledigtColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Flag_InBearbeittung() As Integer
+            Get
+                Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Flag_InBearbeittungColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Flag_InBearbeittungColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Flag_Wiederaufnahme() As Integer
+            Get
+                Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Flag_WiederaufnahmeColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Flag_WiederaufnahmeColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Flag_ZurKontrolle() As Integer
+            Get
+                Return CType(Me(Me.tableView_Dashboard_Bearbeitungsstand.Flag_ZurKontrolleColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Bearbeitungsstand.Flag_ZurKontrolleColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsAnzeigenameNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.AnzeigenameColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetAnzeigenameNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.AnzeigenameColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsArtNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.ArtColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetArtNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.ArtColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsDateinameNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.DateinameColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetDateinameNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.DateinameColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsIndexNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.IndexColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetIndexNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.IndexColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsEndungNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.EndungColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetEndungNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.EndungColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsEingespieltNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.EingespieltColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetEingespieltNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.EingespieltColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsVersionUpNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.VersionUpColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetVersionUpNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.VersionUpColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsVersionLoNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.VersionLoColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetVersionLoNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.VersionLoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsKommentarNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.KommentarColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetKommentarNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.KommentarColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsErstellt_amNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.Erstellt_amColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetErstellt_amNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.Erstellt_amColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsErstellt_vonNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.Erstellt_vonColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetErstellt_vonNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.Erstellt_vonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsletzteAenderung_amNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.letzteAenderung_amColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetletzteAenderung_amNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.letzteAenderung_amColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsletzteAenderung_vonNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.letzteAenderung_vonColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetletzteAenderung_vonNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.letzteAenderung_vonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsWiederaufnahme_amNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.Wiederaufnahme_amColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetWiederaufnahme_amNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.Wiederaufnahme_amColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsWiederaufnahme_vonNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.Wiederaufnahme_vonColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetWiederaufnahme_vonNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.Wiederaufnahme_vonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsKontrolle_amNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.Kontrolle_amColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetKontrolle_amNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.Kontrolle_amColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsKontrolle_vonNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.Kontrolle_vonColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetKontrolle_vonNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.Kontrolle_vonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsaktivNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.aktivColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetaktivNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.aktivColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsgesperrtVonNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtVonColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetgesperrtVonNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtVonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsgesperrtAmNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtAmColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetgesperrtAmNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.gesperrtAmColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsinPapierkorbNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.inPapierkorbColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetinPapierkorbNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.inPapierkorbColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsistFreigegebenNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.istFreigegebenColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetistFreigegebenNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.istFreigegebenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsParentIDRefNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.ParentIDRefColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetParentIDRefNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.ParentIDRefColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsID_OrginalNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Bearbeitungsstand.ID_OrginalColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetID_OrginalNull()
+            Me(Me.tableView_Dashboard_Bearbeitungsstand.ID_OrginalColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Delegate Sub View_Dashboard_BearbeitungsstandRowChangeEventHandler(ByVal sender As Object, ByVal e As View_Dashboard_BearbeitungsstandRowChangeEvent)
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Class View_Dashboard_BearbeitungsstandRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As View_Dashboard_BearbeitungsstandRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New(ByVal row As View_Dashboard_BearbeitungsstandRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Row() As View_Dashboard_BearbeitungsstandRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class View_Dashboard_Beabeitungsstand_ChartRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableView_Dashboard_Beabeitungsstand_Chart As View_Dashboard_Beabeitungsstand_ChartDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableView_Dashboard_Beabeitungsstand_Chart = CType(Me.Table,View_Dashboard_Beabeitungsstand_ChartDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property kuerzel() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.kuerzelColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte kuerzel in Tabelle View_Dashboard_Beabeitungsstand_Chart ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.kuerzelColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property AH_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.AH_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte AH_ID in Tabelle View_Dashboard_Beabeitungsstand_Chart ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.AH_IDColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property status() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.statusColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte status in Tabelle View_Dashboard_Beabeitungsstand_Chart ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.statusColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Flag_Freigegeben() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_FreigegebenColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Flag_Freigegeben in Tabelle View_Dashboard_Beabeitungsstand_Chart ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_FreigegebenColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Flag_kontrolle() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_kontrolleColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Flag_kontrolle in Tabelle View_Dashboard_Beabeitungsstand_Chart ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_kontrolleColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Flas_InBearbeitung() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flas_InBearbeitungColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Flas_InBearbeitung in Tabelle View_Dashboard_Beabeitungsstand_Chart ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flas_InBearbeitungColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Flag_ZurWiederaufnahme() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_ZurWiederaufnahmeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Flag_ZurWiederaufnahme in Tabelle View_Dashboard_Beabeitungsstand_Chart ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_ZurWiederaufnahmeColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IskuerzelNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Beabeitungsstand_Chart.kuerzelColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetkuerzelNull()
+            Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.kuerzelColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsAH_IDNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Beabeitungsstand_Chart.AH_IDColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetAH_IDNull()
+            Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.AH_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsstatusNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Beabeitungsstand_Chart.statusColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetstatusNull()
+            Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.statusColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsFlag_FreigegebenNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_FreigegebenColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetFlag_FreigegebenNull()
+            Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_FreigegebenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsFlag_kontrolleNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_kontrolleColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetFlag_kontrolleNull()
+            Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_kontrolleColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsFlas_InBearbeitungNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flas_InBearbeitungColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetFlas_InBearbeitungNull()
+            Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flas_InBearbeitungColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsFlag_ZurWiederaufnahmeNull() As Boolean
+            Return Me.IsNull(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_ZurWiederaufnahmeColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetFlag_ZurWiederaufnahmeNull()
+            Me(Me.tableView_Dashboard_Beabeitungsstand_Chart.Flag_ZurWiederaufnahmeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Delegate Sub View_Dashboard_Beabeitungsstand_ChartRowChangeEventHandler(ByVal sender As Object, ByVal e As View_Dashboard_Beabeitungsstand_ChartRowChangeEvent)
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Class View_Dashboard_Beabeitungsstand_ChartRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As View_Dashboard_Beabeitungsstand_ChartRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New(ByVal row As View_Dashboard_Beabeitungsstand_ChartRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Row() As View_Dashboard_Beabeitungsstand_ChartRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class
