@@ -1,9 +1,12 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraGrid.Repository,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.XtraGrid.Repository.
+using System.Collections.ObjectModel;
+using DevExpress.XtraGrid.Views.Base;
+
 namespace DevExpress.XtraGrid.Repository
 {
-    public class ViewRepositoryCollection : System.Collections.Generic.List<global::DevExpress.XtraGrid.Views.Base.BaseView>
+    // The views a GridControl holds; only its MainView is shown.
+    public class ViewRepositoryCollection : Collection<BaseView>
     {
-        public object AddRange(global::DevExpress.XtraGrid.Views.Base.BaseView[] p0) { return default(object); }
+        public void AddRange(BaseView[] views) { foreach (var v in views) if (!Contains(v)) Add(v); }
     }
 }

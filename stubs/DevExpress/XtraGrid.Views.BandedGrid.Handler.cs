@@ -1,10 +1,8 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraGrid.Views.BandedGrid.Handler,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.XtraGrid.Views.BandedGrid.Handler.
 namespace DevExpress.XtraGrid.Views.BandedGrid.Handler
 {
-    public class BandedGridHandler
+    public class BandedGridHandler : global::DevExpress.XtraGrid.Views.Grid.Handler.GridHandler
     {
-        public BandedGridHandler(global::DevExpress.XtraGrid.Views.BandedGrid.BandedGridView p0) { }
-        public BandedGridHandler() { }
+        public BandedGridHandler(BandedGridView gridView) : base(gridView) { }
     }
 }

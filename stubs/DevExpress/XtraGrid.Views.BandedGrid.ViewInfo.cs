@@ -1,10 +1,10 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraGrid.Views.BandedGrid.ViewInfo,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.XtraGrid.Views.BandedGrid.ViewInfo.
+// The layout information of a BandedGridView; the hosted DataGridView does the layout, so this only holds the view.
 namespace DevExpress.XtraGrid.Views.BandedGrid.ViewInfo
 {
     public class BandedGridViewInfo
     {
-        public BandedGridViewInfo(global::DevExpress.XtraGrid.Views.BandedGrid.BandedGridView p0) { }
-        public BandedGridViewInfo() { }
+        public BandedGridViewInfo(BandedGridView gridView) { View = gridView; }
+        internal BandedGridView View { get; private set; }
     }
 }

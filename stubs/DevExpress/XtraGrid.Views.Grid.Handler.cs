@@ -1,10 +1,10 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraGrid.Views.Grid.Handler,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.XtraGrid.Views.Grid.Handler.
+// The input handler of a GridView; here the GridControl handles input itself, so this only holds the view.
 namespace DevExpress.XtraGrid.Views.Grid.Handler
 {
     public class GridHandler
     {
-        public GridHandler(global::DevExpress.XtraGrid.Views.Grid.GridView p0) { }
-        public GridHandler() { }
+        public GridHandler(GridView gridView) { View = gridView; }
+        internal GridView View { get; private set; }
     }
 }

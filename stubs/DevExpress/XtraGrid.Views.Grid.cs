@@ -1,84 +1,121 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.XtraGrid.Views.Grid,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.XtraGrid.Views.Grid.
+// The GridView's events are raised by its GridControl from the hosted DataGridView's mouse and paint events.
+using System;
+using System.Windows.Forms;
+using DevExpress.Utils;
+using DevExpress.XtraEditors.Repository;
+using DevExpress.XtraGrid.Columns;
+using DevExpress.XtraGrid.Views.Base;
+using DevExpress.XtraGrid.Views.Grid.ViewInfo;
+
 namespace DevExpress.XtraGrid.Views.Grid
 {
-    public delegate void CustomRowCellEditEventHandler(object sender, global::DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs e);
-    public delegate void PopupMenuShowingEventHandler(object sender, global::DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs e);
-    public delegate void RowCellStyleEventHandler(object sender, global::DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs e);
-    public delegate void RowClickEventHandler(object sender, global::DevExpress.XtraGrid.Views.Grid.RowClickEventArgs e);
-    public class CustomRowCellEditEventArgs : System.EventArgs
+    public delegate void CustomRowCellEditEventHandler(object sender, CustomRowCellEditEventArgs e);
+    public delegate void PopupMenuShowingEventHandler(object sender, PopupMenuShowingEventArgs e);
+    public delegate void RowCellStyleEventHandler(object sender, RowCellStyleEventArgs e);
+    public delegate void RowClickEventHandler(object sender, RowClickEventArgs e);
+
+    public enum DrawFocusRectStyle { CellFocus, RowFocus, None }
+    public enum GridMenuType { Column, Row }
+
+    public class GridView : ColumnView
     {
-        private global::DevExpress.XtraGrid.Columns.GridColumn _Column;
-        public global::DevExpress.XtraGrid.Columns.GridColumn Column { get { return _Column ?? (_Column = new global::DevExpress.XtraGrid.Columns.GridColumn()); } set { _Column = value; } }
-        private global::DevExpress.XtraEditors.Repository.RepositoryItem _RepositoryItem;
-        public global::DevExpress.XtraEditors.Repository.RepositoryItem RepositoryItem { get { return _RepositoryItem ?? (_RepositoryItem = new global::DevExpress.XtraEditors.Repository.RepositoryItem()); } set { _RepositoryItem = value; } }
-        public int RowHandle { get; set; }
+        public GridView() { }
+        public GridView(GridControl ownerGrid) { GridControl = ownerGrid; }
+        protected override string ViewName { get { return "GridView"; } }
+
+        private readonly GridViewAppearances _appearance = new GridViewAppearances();
+        public GridViewAppearances Appearance { get { return _appearance; } }
+        private readonly GridOptionsBehavior _optionsBehavior = new GridOptionsBehavior();
+        public GridOptionsBehavior OptionsBehavior { get { return _optionsBehavior; } }
+        private readonly GridOptionsSelection _optionsSelection = new GridOptionsSelection();
+        public GridOptionsSelection OptionsSelection { get { return _optionsSelection; } }
+        private readonly GridOptionsView _optionsView = new GridOptionsView();
+        public GridOptionsView OptionsView { get { return _optionsView; } }
+
+        private int _columnPanelRowHeight = -1, _rowHeight = -1;
+        public int ColumnPanelRowHeight { get { return _columnPanelRowHeight; } set { _columnPanelRowHeight = value; LayoutChanged(); } }
+        public int DetailHeight { get; set; } = 350;
+        public DrawFocusRectStyle FocusRectStyle { get; set; }
+        public int GroupRowHeight { get; set; } = -1;
+        public int RowHeight { get { return _rowHeight; } set { _rowHeight = value; LayoutChanged(); } }
+        internal virtual int HeaderHeight { get { return _columnPanelRowHeight; } }
+
+        public event CustomRowCellEditEventHandler CustomRowCellEdit;
+        public event PopupMenuShowingEventHandler PopupMenuShowing;
+        public event RowCellStyleEventHandler RowCellStyle;
+        public event RowClickEventHandler RowClick;
+
+        internal RepositoryItem RaiseCustomRowCellEdit(int rowHandle, GridColumn column)
+        {
+            var h = CustomRowCellEdit;
+            if (h == null) return null;
+            var e = new CustomRowCellEditEventArgs(rowHandle, column);
+            h(this, e);
+            return e.RepositoryItem;
+        }
+        internal AppearanceObject RaiseRowCellStyle(int rowHandle, GridColumn column)
+        {
+            var h = RowCellStyle;
+            if (h == null) return null;
+            var e = new RowCellStyleEventArgs(rowHandle, column);
+            h(this, e);
+            return e.Appearance;
+        }
+        internal void RaisePopupMenuShowing(PopupMenuShowingEventArgs e) { var h = PopupMenuShowing; if (h != null) h(this, e); }
+        internal void RaiseRowClick(RowClickEventArgs e) { var h = RowClick; if (h != null) h(this, e); }
     }
-    public enum DrawFocusRectStyle { CellFocus, None, RowFocus }
-    public enum GridMenuType { Column }
+
     public class GridOptionsBehavior
     {
         public bool AutoExpandAllGroups { get; set; }
-        public bool Editable { get; set; }
+        public bool Editable { get; set; } = true;
     }
     public class GridOptionsSelection
     {
-        public bool EnableAppearanceFocusedCell { get; set; }
+        public bool EnableAppearanceFocusedCell { get; set; } = true;
     }
     public class GridOptionsView
     {
-        public bool ColumnAutoWidth { get; set; }
-        public global::DevExpress.Utils.DefaultBoolean ColumnHeaderAutoHeight { get; set; }
+        public bool ColumnAutoWidth { get; set; } = true;
+        public DefaultBoolean ColumnHeaderAutoHeight { get; set; }
         public bool ShowAutoFilterRow { get; set; }
-        public bool ShowGroupPanel { get; set; }
-    }
-    public class GridView : global::DevExpress.XtraGrid.Views.Base.ColumnView
-    {
-        public GridView(global::DevExpress.XtraGrid.GridControl p0) { }
-        public GridView() { }
-        private global::DevExpress.XtraGrid.Views.Grid.GridViewAppearances _Appearance;
-        public global::DevExpress.XtraGrid.Views.Grid.GridViewAppearances Appearance { get { return _Appearance ?? (_Appearance = new global::DevExpress.XtraGrid.Views.Grid.GridViewAppearances()); } set { _Appearance = value; } }
-        public int ColumnPanelRowHeight { get; set; }
-        public int DetailHeight { get; set; }
-        public global::DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle FocusRectStyle { get; set; }
-        public int GroupRowHeight { get; set; }
-        private global::DevExpress.XtraGrid.Views.Grid.GridOptionsBehavior _OptionsBehavior;
-        public global::DevExpress.XtraGrid.Views.Grid.GridOptionsBehavior OptionsBehavior { get { return _OptionsBehavior ?? (_OptionsBehavior = new global::DevExpress.XtraGrid.Views.Grid.GridOptionsBehavior()); } set { _OptionsBehavior = value; } }
-        private global::DevExpress.XtraGrid.Views.Grid.GridOptionsSelection _OptionsSelection;
-        public global::DevExpress.XtraGrid.Views.Grid.GridOptionsSelection OptionsSelection { get { return _OptionsSelection ?? (_OptionsSelection = new global::DevExpress.XtraGrid.Views.Grid.GridOptionsSelection()); } set { _OptionsSelection = value; } }
-        private global::DevExpress.XtraGrid.Views.Grid.GridOptionsView _OptionsView;
-        public global::DevExpress.XtraGrid.Views.Grid.GridOptionsView OptionsView { get { return _OptionsView ?? (_OptionsView = new global::DevExpress.XtraGrid.Views.Grid.GridOptionsView()); } set { _OptionsView = value; } }
-        public int RowHeight { get; set; }
-        public event global::DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventHandler CustomRowCellEdit;
-        public event global::DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventHandler PopupMenuShowing;
-        public event global::DevExpress.XtraGrid.Views.Grid.RowCellStyleEventHandler RowCellStyle;
-        public event global::DevExpress.XtraGrid.Views.Grid.RowClickEventHandler RowClick;
+        public bool ShowGroupPanel { get; set; } = true;
     }
     public class GridViewAppearances
     {
-        private global::DevExpress.Utils.AppearanceObject _GroupRow;
-        public global::DevExpress.Utils.AppearanceObject GroupRow { get { return _GroupRow ?? (_GroupRow = new global::DevExpress.Utils.AppearanceObject()); } set { _GroupRow = value; } }
-        private global::DevExpress.Utils.AppearanceObject _HeaderPanel;
-        public global::DevExpress.Utils.AppearanceObject HeaderPanel { get { return _HeaderPanel ?? (_HeaderPanel = new global::DevExpress.Utils.AppearanceObject()); } set { _HeaderPanel = value; } }
-        private global::DevExpress.Utils.AppearanceObject _Row;
-        public global::DevExpress.Utils.AppearanceObject Row { get { return _Row ?? (_Row = new global::DevExpress.Utils.AppearanceObject()); } set { _Row = value; } }
+        private AppearanceObject _groupRow, _headerPanel, _row;
+        public AppearanceObject GroupRow { get { return _groupRow ?? (_groupRow = new AppearanceObject()); } }
+        public AppearanceObject HeaderPanel { get { return _headerPanel ?? (_headerPanel = new AppearanceObject()); } }
+        public AppearanceObject Row { get { return _row ?? (_row = new AppearanceObject()); } }
     }
-    public class PopupMenuShowingEventArgs : System.EventArgs
+
+    public class CustomRowCellEditEventArgs : EventArgs
     {
-        private global::DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo _HitInfo;
-        public global::DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo HitInfo { get { return _HitInfo ?? (_HitInfo = new global::DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo()); } set { _HitInfo = value; } }
-        public global::DevExpress.XtraGrid.Views.Grid.GridMenuType MenuType { get; set; }
+        internal CustomRowCellEditEventArgs(int rowHandle, GridColumn column) { RowHandle = rowHandle; Column = column; }
+        public GridColumn Column { get; private set; }
+        public int RowHandle { get; private set; }
+        public RepositoryItem RepositoryItem { get; set; }
     }
-    public class RowCellStyleEventArgs : System.EventArgs
+
+    public class RowCellStyleEventArgs : EventArgs
     {
-        private global::DevExpress.Utils.AppearanceObject _Appearance;
-        public global::DevExpress.Utils.AppearanceObject Appearance { get { return _Appearance ?? (_Appearance = new global::DevExpress.Utils.AppearanceObject()); } set { _Appearance = value; } }
-        private global::DevExpress.XtraGrid.Columns.GridColumn _Column;
-        public global::DevExpress.XtraGrid.Columns.GridColumn Column { get { return _Column ?? (_Column = new global::DevExpress.XtraGrid.Columns.GridColumn()); } set { _Column = value; } }
-        public int RowHandle { get; set; }
+        internal RowCellStyleEventArgs(int rowHandle, GridColumn column) { RowHandle = rowHandle; Column = column; Appearance = new AppearanceObject(); }
+        public AppearanceObject Appearance { get; private set; }
+        public GridColumn Column { get; private set; }
+        public int RowHandle { get; private set; }
     }
-    public class RowClickEventArgs : System.EventArgs
+
+    public class PopupMenuShowingEventArgs : EventArgs
     {
-        public int RowHandle { get; set; }
+        internal PopupMenuShowingEventArgs(GridMenuType menuType, GridHitInfo hitInfo) { MenuType = menuType; HitInfo = hitInfo; }
+        public GridHitInfo HitInfo { get; private set; }
+        public GridMenuType MenuType { get; private set; }
+    }
+
+    public class RowClickEventArgs : MouseEventArgs
+    {
+        internal RowClickEventArgs(MouseButtons button, int clicks, int x, int y, int rowHandle) : base(button, clicks, x, y, 0) { RowHandle = rowHandle; }
+        public int RowHandle { get; private set; }
     }
 }
