@@ -10,4 +10,5 @@ if ! (exec 3<>/dev/tcp/127.0.0.1/14333) 2>/dev/null; then
     --schema 002_IxleRen/src/IXLEREN.sql > ~/.ixleren/sqlserver.log 2>&1 &
   for _ in $(seq 1 150); do grep -q ready ~/.ixleren/sqlserver.log && break; sleep 0.2; done
 fi
+mkdir -p "$HOME/.config"
 MONO_IOMAP=all exec mono bin/IxleRen.exe "$@"

@@ -11,9 +11,11 @@ server=$!
 trap 'kill $server 2>/dev/null || true' EXIT
 for _ in $(seq 1 150); do grep -q ready "$work/sqlserver.log" && break; sleep 0.2; done
 export MONO_IOMAP=all
+# The program keeps its working copies of documents in the application data folder.
+mkdir -p "$HOME/.config"
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 status=0
-xvfb-run -a -s "-screen 0 1600x1000x24" mono "$runner" tests/*/bin/Debug/net48/*.Tests.dll \
+timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$runner" tests/*/bin/Debug/net48/*.Tests.dll \
   -noshadow -xml "$work/results.xml" || status=$?
 python3 - "$work/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET

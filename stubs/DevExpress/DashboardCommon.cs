@@ -1,314 +1,461 @@
-// Stand-in for the DevExpress WinForms suite, which no registry serves: namespace DevExpress.DashboardCommon,
-// only the types and members that the program uses.
+// Stand-in for the DevExpress WinForms suite (which no registry serves): namespace DevExpress.DashboardCommon,
+// only the types and members that the program uses. The dashboard object model is kept as plain data (the
+// designer code of Win_Dashboards/Dashboard1 fills it); cards, charts, pies, colours and number formats are
+// not evaluated. What runs: a DashboardSqlDataSource reads its queries' rows through System.Data.SqlClient,
+// on the connection string that the dashboard's ConfigureDataConnection handler supplies.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Data;
+using System.Data.SqlClient;
+using System.Drawing;
+using DevExpress.DataAccess.ConnectionParameters;
+using DevExpress.DataAccess.Sql;
+
 namespace DevExpress.DashboardCommon
 {
-    public delegate void DashboardConfigureDataConnectionEventHandler(object sender, global::DevExpress.DashboardCommon.DashboardConfigureDataConnectionEventArgs e);
-    public class Card
+    // ---------------------------------------------------------------- dashboard
+
+    public delegate void DashboardConfigureDataConnectionEventHandler(object sender, DashboardConfigureDataConnectionEventArgs e);
+
+    public class DashboardConfigureDataConnectionEventArgs : EventArgs
     {
-        private global::DevExpress.DashboardCommon.CardLightweightLayoutTemplate _LayoutTemplate;
-        public global::DevExpress.DashboardCommon.CardLightweightLayoutTemplate LayoutTemplate { get { return _LayoutTemplate ?? (_LayoutTemplate = new global::DevExpress.DashboardCommon.CardLightweightLayoutTemplate()); } set { _LayoutTemplate = value; } }
-        public string Name { get; set; }
-        public object AddDataItem(string p0, global::DevExpress.DashboardCommon.Measure p1) { return default(object); }
+        public DashboardConfigureDataConnectionEventArgs(string dataSourceName, DataConnectionParametersBase connectionParameters)
+        {
+            DataSourceName = dataSourceName;
+            ConnectionParameters = connectionParameters;
+        }
+
+        /// <summary>The Name of the data source whose connection is being configured.</summary>
+        public string DataSourceName { get; }
+        /// <summary>The parameters the data source connects with; a handler changes them.</summary>
+        public DataConnectionParametersBase ConnectionParameters { get; set; }
     }
-    public class CardCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.Card>
+
+    /// <summary>A dashboard: its data sources, items, layout and title.</summary>
+    public class Dashboard : Component, ISupportInitialize
     {
-        public object AddRange(global::DevExpress.DashboardCommon.Card[] p0) { return default(object); }
+        public DataSourceCollection DataSources { get; } = new DataSourceCollection();
+        public DashboardItemCollection Items { get; } = new DashboardItemCollection();
+        public DashboardLayoutGroup LayoutRoot { get; set; }
+        public DashboardTitle Title { get; } = new DashboardTitle();
+
+        /// <summary>Raised for each SQL data source before it connects (see DashboardSqlDataSource.Fill).</summary>
+        public event DashboardConfigureDataConnectionEventHandler ConfigureDataConnection;
+
+        protected internal virtual void OnConfigureDataConnection(DashboardConfigureDataConnectionEventArgs e)
+        {
+            ConfigureDataConnection?.Invoke(this, e);
+        }
+
+        /// <summary>Runs the queries of every SQL data source of this dashboard again.</summary>
+        internal void FillDataSources()
+        {
+            foreach (IDashboardDataSource dataSource in DataSources)
+                (dataSource as DashboardSqlDataSource)?.Fill(this);
+        }
+
+        public void BeginInit() { }
+        public void EndInit() { }
     }
-    public class CardDashboardItem : global::DevExpress.DashboardCommon.DashboardItem
+
+    public class DashboardTitle
     {
-        private global::DevExpress.DashboardCommon.CardCollection _Cards;
-        public global::DevExpress.DashboardCommon.CardCollection Cards { get { return _Cards ?? (_Cards = new global::DevExpress.DashboardCommon.CardCollection()); } set { _Cards = value; } }
-        private global::DevExpress.DashboardCommon.CardItemFormatRuleCollection _FormatRules;
-        public global::DevExpress.DashboardCommon.CardItemFormatRuleCollection FormatRules { get { return _FormatRules ?? (_FormatRules = new global::DevExpress.DashboardCommon.CardItemFormatRuleCollection()); } set { _FormatRules = value; } }
+        public string Text { get; set; }
+        public bool Visible { get; set; } = true;
     }
-    public class CardItemDeltaFormatRule
+
+    // ---------------------------------------------------------------- data sources
+
+    /// <summary>A data source of a dashboard.</summary>
+    public interface IDashboardDataSource
     {
-        private global::DevExpress.DashboardCommon.Card _Card;
-        public global::DevExpress.DashboardCommon.Card Card { get { return _Card ?? (_Card = new global::DevExpress.DashboardCommon.Card()); } set { _Card = value; } }
-        private global::DevExpress.DashboardCommon.FormatConditionValue _Condition;
-        public global::DevExpress.DashboardCommon.FormatConditionValue Condition { get { return _Condition ?? (_Condition = new global::DevExpress.DashboardCommon.FormatConditionValue()); } set { _Condition = value; } }
-        public global::DevExpress.DashboardCommon.DeltaValueType DeltaValueType { get; set; }
-        public object SetLayoutElementApplyTo(string p0, object p1) { return default(object); }
+        string ComponentName { get; set; }
+        string Name { get; set; }
     }
-    public class CardItemFormatRuleBase
-    {
-        public string Name { get; set; }
-    }
-    public class CardItemFormatRuleCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.CardItemFormatRuleBase>
-    {
-        public object AddRange(global::DevExpress.DashboardCommon.CardItemFormatRuleBase[] p0) { return default(object); }
-    }
-    public class CardLightweightLayoutTemplate
-    {
-        private global::DevExpress.DashboardCommon.CardRowDataElement _BottomValue;
-        public global::DevExpress.DashboardCommon.CardRowDataElement BottomValue { get { return _BottomValue ?? (_BottomValue = new global::DevExpress.DashboardCommon.CardRowDataElement()); } set { _BottomValue = value; } }
-        private global::DevExpress.DashboardCommon.CardRowDataElement _DeltaIndicator;
-        public global::DevExpress.DashboardCommon.CardRowDataElement DeltaIndicator { get { return _DeltaIndicator ?? (_DeltaIndicator = new global::DevExpress.DashboardCommon.CardRowDataElement()); } set { _DeltaIndicator = value; } }
-        private global::DevExpress.DashboardCommon.CardRowDataElement _MainValue;
-        public global::DevExpress.DashboardCommon.CardRowDataElement MainValue { get { return _MainValue ?? (_MainValue = new global::DevExpress.DashboardCommon.CardRowDataElement()); } set { _MainValue = value; } }
-        public object MaxWidth { get; set; }
-        public int MinWidth { get; set; }
-        private global::DevExpress.DashboardCommon.CardRowDataElement _Sparkline;
-        public global::DevExpress.DashboardCommon.CardRowDataElement Sparkline { get { return _Sparkline ?? (_Sparkline = new global::DevExpress.DashboardCommon.CardRowDataElement()); } set { _Sparkline = value; } }
-        private global::DevExpress.DashboardCommon.CardRowDataElement _SubValue;
-        public global::DevExpress.DashboardCommon.CardRowDataElement SubValue { get { return _SubValue ?? (_SubValue = new global::DevExpress.DashboardCommon.CardRowDataElement()); } set { _SubValue = value; } }
-    }
-    public class CardRowDataElement
-    {
-        public int DimensionIndex { get; set; }
-        public global::DevExpress.DashboardCommon.CardRowDataElementType ValueType { get; set; }
-        public bool Visible { get; set; }
-    }
-    public enum CardRowDataElementType { ActualValue, CardName, DimensionValue }
-    public class ChartAxis
-    {
-        private global::DevExpress.DashboardCommon.DataItemNumericFormat _NumericFormat;
-        public global::DevExpress.DashboardCommon.DataItemNumericFormat NumericFormat { get { return _NumericFormat ?? (_NumericFormat = new global::DevExpress.DashboardCommon.DataItemNumericFormat()); } set { _NumericFormat = value; } }
-        public string Title { get; set; }
-        public bool TitleVisible { get; set; }
-        public bool Visible { get; set; }
-    }
-    public class ChartAxisX
-    {
-        public int VisiblePointsCount { get; set; }
-    }
-    public class ChartAxisY
-    {
-        public bool AlwaysShowZeroLevel { get; set; }
-        private global::DevExpress.DashboardCommon.LogarithmicBase _LogarithmicBase;
-        public global::DevExpress.DashboardCommon.LogarithmicBase LogarithmicBase { get { return _LogarithmicBase ?? (_LogarithmicBase = new global::DevExpress.DashboardCommon.LogarithmicBase()); } set { _LogarithmicBase = value; } }
-        public bool ShowGridLines { get; set; }
-    }
-    public class ChartDashboardItem : global::DevExpress.DashboardCommon.DashboardItem
-    {
-        private global::DevExpress.DashboardCommon.DimensionCollection _Arguments;
-        public global::DevExpress.DashboardCommon.DimensionCollection Arguments { get { return _Arguments ?? (_Arguments = new global::DevExpress.DashboardCommon.DimensionCollection()); } set { _Arguments = value; } }
-        private global::DevExpress.DashboardCommon.ChartAxisX _AxisX;
-        public global::DevExpress.DashboardCommon.ChartAxisX AxisX { get { return _AxisX ?? (_AxisX = new global::DevExpress.DashboardCommon.ChartAxisX()); } set { _AxisX = value; } }
-        private global::DevExpress.DashboardCommon.ColorScheme _ColorScheme;
-        public global::DevExpress.DashboardCommon.ColorScheme ColorScheme { get { return _ColorScheme ?? (_ColorScheme = new global::DevExpress.DashboardCommon.ColorScheme()); } set { _ColorScheme = value; } }
-        private global::DevExpress.DashboardCommon.DashboardItemColoringOptions _ColoringOptions;
-        public global::DevExpress.DashboardCommon.DashboardItemColoringOptions ColoringOptions { get { return _ColoringOptions ?? (_ColoringOptions = new global::DevExpress.DashboardCommon.DashboardItemColoringOptions()); } set { _ColoringOptions = value; } }
-        private global::DevExpress.DashboardCommon.ChartPaneCollection _Panes;
-        public global::DevExpress.DashboardCommon.ChartPaneCollection Panes { get { return _Panes ?? (_Panes = new global::DevExpress.DashboardCommon.ChartPaneCollection()); } set { _Panes = value; } }
-        private global::DevExpress.DashboardCommon.DimensionCollection _SeriesDimensions;
-        public global::DevExpress.DashboardCommon.DimensionCollection SeriesDimensions { get { return _SeriesDimensions ?? (_SeriesDimensions = new global::DevExpress.DashboardCommon.DimensionCollection()); } set { _SeriesDimensions = value; } }
-    }
-    public class ChartPane
-    {
-        public string Name { get; set; }
-        private global::DevExpress.DashboardCommon.ChartAxisY _PrimaryAxisY;
-        public global::DevExpress.DashboardCommon.ChartAxisY PrimaryAxisY { get { return _PrimaryAxisY ?? (_PrimaryAxisY = new global::DevExpress.DashboardCommon.ChartAxisY()); } set { _PrimaryAxisY = value; } }
-        private global::DevExpress.DashboardCommon.ChartAxisY _SecondaryAxisY;
-        public global::DevExpress.DashboardCommon.ChartAxisY SecondaryAxisY { get { return _SecondaryAxisY ?? (_SecondaryAxisY = new global::DevExpress.DashboardCommon.ChartAxisY()); } set { _SecondaryAxisY = value; } }
-        private global::DevExpress.DashboardCommon.ChartSeriesCollection _Series;
-        public global::DevExpress.DashboardCommon.ChartSeriesCollection Series { get { return _Series ?? (_Series = new global::DevExpress.DashboardCommon.ChartSeriesCollection()); } set { _Series = value; } }
-    }
-    public class ChartPaneCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.ChartPane>
-    {
-        public object AddRange(global::DevExpress.DashboardCommon.ChartPane[] p0) { return default(object); }
-    }
-    public class ChartSeries
+
+    public class DataSourceCollection : List<IDashboardDataSource>
     {
     }
-    public class ChartSeriesCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.ChartSeries>
-    {
-        public object AddRange(global::DevExpress.DashboardCommon.ChartSeries[] p0) { return default(object); }
-    }
-    public class ColorDefinition
-    {
-        public ColorDefinition(System.Drawing.Color p0) { }
-        public ColorDefinition(int p0) { }
-        public ColorDefinition() { }
-    }
-    public class ColorScheme
-    {
-        public object AddRange(global::DevExpress.DashboardCommon.ColorSchemeEntry[] p0) { return default(object); }
-    }
-    public class ColorSchemeDimensionKey
-    {
-        public ColorSchemeDimensionKey(global::DevExpress.DashboardCommon.DimensionDefinition p0, string p1) { }
-        public ColorSchemeDimensionKey() { }
-    }
-    public class ColorSchemeDimensionKeyCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.ColorSchemeDimensionKey>
-    {
-        public object AddRange(global::DevExpress.DashboardCommon.ColorSchemeDimensionKey[] p0) { return default(object); }
-    }
-    public class ColorSchemeEntry
-    {
-        private global::DevExpress.DashboardCommon.ColorDefinition _ColorDefinition;
-        public global::DevExpress.DashboardCommon.ColorDefinition ColorDefinition { get { return _ColorDefinition ?? (_ColorDefinition = new global::DevExpress.DashboardCommon.ColorDefinition()); } set { _ColorDefinition = value; } }
-        public global::DevExpress.DashboardCommon.IDashboardDataSource DataSource { get; set; }
-        private global::DevExpress.DashboardCommon.ColorSchemeDimensionKeyCollection _DimensionKeys;
-        public global::DevExpress.DashboardCommon.ColorSchemeDimensionKeyCollection DimensionKeys { get { return _DimensionKeys ?? (_DimensionKeys = new global::DevExpress.DashboardCommon.ColorSchemeDimensionKeyCollection()); } set { _DimensionKeys = value; } }
-    }
-    public enum ColoringMode { None }
-    public class Dashboard : System.ComponentModel.Component
-    {
-        private global::DevExpress.DashboardCommon.DataSourceCollection _DataSources;
-        public global::DevExpress.DashboardCommon.DataSourceCollection DataSources { get { return _DataSources ?? (_DataSources = new global::DevExpress.DashboardCommon.DataSourceCollection()); } set { _DataSources = value; } }
-        private global::DevExpress.DashboardCommon.DashboardItemCollection _Items;
-        public global::DevExpress.DashboardCommon.DashboardItemCollection Items { get { return _Items ?? (_Items = new global::DevExpress.DashboardCommon.DashboardItemCollection()); } set { _Items = value; } }
-        private global::DevExpress.DashboardCommon.DashboardLayoutGroup _LayoutRoot;
-        public global::DevExpress.DashboardCommon.DashboardLayoutGroup LayoutRoot { get { return _LayoutRoot ?? (_LayoutRoot = new global::DevExpress.DashboardCommon.DashboardLayoutGroup()); } set { _LayoutRoot = value; } }
-        private global::DevExpress.DashboardCommon.DashboardTitle _Title;
-        public global::DevExpress.DashboardCommon.DashboardTitle Title { get { return _Title ?? (_Title = new global::DevExpress.DashboardCommon.DashboardTitle()); } set { _Title = value; } }
-        public event global::DevExpress.DashboardCommon.DashboardConfigureDataConnectionEventHandler ConfigureDataConnection;
-    }
-    public class DashboardConfigureDataConnectionEventArgs : System.EventArgs
-    {
-        private global::DevExpress.DataAccess.ConnectionParameters.DataConnectionParametersBase _ConnectionParameters;
-        public global::DevExpress.DataAccess.ConnectionParameters.DataConnectionParametersBase ConnectionParameters { get { return _ConnectionParameters ?? (_ConnectionParameters = new global::DevExpress.DataAccess.ConnectionParameters.DataConnectionParametersBase()); } set { _ConnectionParameters = value; } }
-        public string DataSourceName { get; set; }
-    }
-    public enum DashboardFormatCondition { Equal }
-    public class DashboardItem
+
+    /// <summary>A data source over .NET objects. The program assigns it no data (it only names it in colour schemes).</summary>
+    public class DashboardObjectDataSource : Component, IDashboardDataSource, ISupportInitialize
     {
         public string ComponentName { get; set; }
-        private global::DevExpress.DashboardCommon.DashboardItemInteractivityOptions _InteractivityOptions;
-        public global::DevExpress.DashboardCommon.DashboardItemInteractivityOptions InteractivityOptions { get { return _InteractivityOptions ?? (_InteractivityOptions = new global::DevExpress.DashboardCommon.DashboardItemInteractivityOptions()); } set { _InteractivityOptions = value; } }
         public string Name { get; set; }
-        public bool ShowCaption { get; set; }
+        public object DataSource { get; set; }
+
+        public void BeginInit() { }
+        public void EndInit() { }
     }
-    public class DashboardItemCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.DashboardItem>
+
+    /// <summary>
+    /// A data source over SQL queries. Fill raises the dashboard's ConfigureDataConnection with a
+    /// CustomStringConnectionParameters and runs each query's SELECT on the connection string the handler
+    /// leaves there. When no handler sets one, ConnectionName is used if it is itself a connection string
+    /// (the program's designer code puts the connection string there).
+    /// </summary>
+    public class DashboardSqlDataSource : Component, IDashboardDataSource, ISupportInitialize
     {
-        public object AddRange(global::DevExpress.DashboardCommon.DashboardItem[] p0) { return default(object); }
+        readonly DataSet result = new DataSet("Result");
+
+        public string ComponentName { get; set; }
+        public string Name { get; set; }
+        public string ConnectionName { get; set; }
+        public DataConnectionParametersBase ConnectionParameters { get; set; }
+        public SqlQueryCollection Queries { get; } = new SqlQueryCollection();
+        /// <summary>The designer's cached result schema; not used (the schema comes from the query).</summary>
+        public string ResultSchemaSerializable { get; set; }
+
+        /// <summary>The rows of the last Fill: one table per query, named as the query.</summary>
+        public DataSet Result => result;
+
+        public void Fill() => Fill(null);
+
+        internal void Fill(Dashboard owner)
+        {
+            string connectionString = ResolveConnectionString(owner);
+            result.Tables.Clear();
+            using (var connection = new SqlConnection(connectionString))
+            {
+                connection.Open();
+                foreach (SqlQuery query in Queries)
+                {
+                    var table = new DataTable(query.Name);
+                    using (var command = new SqlCommand(query.ToSql(), connection))
+                    using (var adapter = new SqlDataAdapter(command))
+                        adapter.Fill(table);
+                    result.Tables.Add(table);
+                }
+            }
+        }
+
+        string ResolveConnectionString(Dashboard owner)
+        {
+            var parameters = ConnectionParameters as CustomStringConnectionParameters ?? new CustomStringConnectionParameters();
+            var e = new DashboardConfigureDataConnectionEventArgs(Name, parameters);
+            owner?.OnConfigureDataConnection(e);
+            if (e.ConnectionParameters is CustomStringConnectionParameters custom && !string.IsNullOrEmpty(custom.ConnectionString))
+                return custom.ConnectionString;
+            string name = ConnectionName ?? "";
+            if (name.Contains("=")) return name;
+            throw new InvalidOperationException("The data source '" + Name + "' has no connection string.");
+        }
+
+        public void BeginInit() { }
+        public void EndInit() { }
     }
-    public class DashboardItemColoringOptions
+
+    // ---------------------------------------------------------------- items
+
+    /// <summary>A dashboard item (card, pie, chart).</summary>
+    public class DashboardItem : Component, ISupportInitialize
     {
-        public global::DevExpress.DashboardCommon.ColoringMode MeasuresColoringMode { get; set; }
-        public bool UseGlobalColors { get; set; }
+        public string ComponentName { get; set; }
+        public string Name { get; set; }
+        public bool ShowCaption { get; set; } = true;
+        public DashboardItemInteractivityOptions InteractivityOptions { get; } = new DashboardItemInteractivityOptions();
+
+        public void BeginInit() { }
+        public void EndInit() { }
     }
+
+    public class DashboardItemCollection : List<DashboardItem>
+    {
+    }
+
+    /// <summary>A dashboard item bound to a data source and one of its queries (DataMember).</summary>
+    public class DataDashboardItem : DashboardItem
+    {
+        public IDashboardDataSource DataSource { get; set; }
+        public string DataMember { get; set; }
+        public DataItemRepository DataItemRepository { get; } = new DataItemRepository();
+    }
+
     public class DashboardItemInteractivityOptions
     {
         public bool IgnoreMasterFilters { get; set; }
     }
-    public class DashboardLayoutGroup
+
+    public enum ColoringMode { Default, None, Hue }
+
+    public class DashboardItemColoringOptions
     {
-        private global::DevExpress.DashboardCommon.DashboardLayoutNodeCollection _ChildNodes;
-        public global::DevExpress.DashboardCommon.DashboardLayoutNodeCollection ChildNodes { get { return _ChildNodes ?? (_ChildNodes = new global::DevExpress.DashboardCommon.DashboardLayoutNodeCollection()); } set { _ChildNodes = value; } }
-        public global::DevExpress.DashboardCommon.DashboardLayoutGroupOrientation Orientation { get; set; }
+        public ColoringMode MeasuresColoringMode { get; set; }
+        public bool UseGlobalColors { get; set; } = true;
     }
-    public enum DashboardLayoutGroupOrientation { Horizontal }
-    public class DashboardLayoutItem
+
+    // cards
+
+    public class CardDashboardItem : DataDashboardItem
+    {
+        public CardCollection Cards { get; } = new CardCollection();
+        public CardItemFormatRuleCollection FormatRules { get; } = new CardItemFormatRuleCollection();
+    }
+
+    public class Card
+    {
+        readonly Dictionary<string, Measure> dataItems = new Dictionary<string, Measure>();
+
+        public string Name { get; set; }
+        public CardLightweightLayoutTemplate LayoutTemplate { get; set; } = new CardLightweightLayoutTemplate();
+        /// <summary>Binds a measure to a card slot ("ActualValue", "TargetValue").</summary>
+        public void AddDataItem(string id, Measure measure) { dataItems[id] = measure; }
+    }
+
+    public class CardCollection : List<Card>
     {
     }
-    public class DashboardLayoutNode
+
+    public class CardLightweightLayoutTemplate
     {
-        private global::DevExpress.DashboardCommon.DashboardItem _DashboardItem;
-        public global::DevExpress.DashboardCommon.DashboardItem DashboardItem { get { return _DashboardItem ?? (_DashboardItem = new global::DevExpress.DashboardCommon.DashboardItem()); } set { _DashboardItem = value; } }
-        public double Weight { get; set; }
+        public CardRowDataElement MainValue { get; } = new CardRowDataElement();
+        public CardRowDataElement SubValue { get; } = new CardRowDataElement();
+        public CardRowDataElement BottomValue { get; } = new CardRowDataElement();
+        public CardRowDataElement DeltaIndicator { get; } = new CardRowDataElement();
+        public CardRowDataElement Sparkline { get; } = new CardRowDataElement();
+        public int? MaxWidth { get; set; }
+        public int MinWidth { get; set; }
     }
-    public class DashboardLayoutNodeCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.DashboardLayoutNode>
+
+    public enum CardRowDataElementType { ActualValue, TargetValue, AbsoluteVariation, PercentVariation, PercentOfTarget, CardName, DimensionValue, Title, Subtitle }
+
+    public class CardRowDataElement
     {
-        public object AddRange(global::DevExpress.DashboardCommon.DashboardLayoutNode[] p0) { return default(object); }
+        public CardRowDataElementType ValueType { get; set; }
+        public int DimensionIndex { get; set; }
+        public bool Visible { get; set; } = true;
     }
-    public class DashboardObjectDataSource : global::DevExpress.DashboardCommon.IDashboardDataSource
+
+    public abstract class CardItemFormatRuleBase
     {
-        public string ComponentName { get; set; }
         public string Name { get; set; }
     }
-    public class DashboardSqlDataSource : global::DevExpress.DashboardCommon.IDashboardDataSource
-    {
-        public string ComponentName { get; set; }
-        public string ConnectionName { get; set; }
-        public string Name { get; set; }
-        private global::DevExpress.DataAccess.Sql.SqlQueryCollection _Queries;
-        public global::DevExpress.DataAccess.Sql.SqlQueryCollection Queries { get { return _Queries ?? (_Queries = new global::DevExpress.DataAccess.Sql.SqlQueryCollection()); } set { _Queries = value; } }
-        public string ResultSchemaSerializable { get; set; }
-    }
-    public class DashboardTitle
-    {
-        public string Text { get; set; }
-    }
-    public class DataDashboardItem
-    {
-        private global::DevExpress.DashboardCommon.DataItemRepository _DataItemRepository;
-        public global::DevExpress.DashboardCommon.DataItemRepository DataItemRepository { get { return _DataItemRepository ?? (_DataItemRepository = new global::DevExpress.DashboardCommon.DataItemRepository()); } set { _DataItemRepository = value; } }
-        public string DataMember { get; set; }
-        public global::DevExpress.DashboardCommon.IDashboardDataSource DataSource { get; set; }
-    }
-    public class DataItem
-    {
-        public string DataMember { get; set; }
-        private global::DevExpress.DashboardCommon.DataItemNumericFormat _NumericFormat;
-        public global::DevExpress.DashboardCommon.DataItemNumericFormat NumericFormat { get { return _NumericFormat ?? (_NumericFormat = new global::DevExpress.DashboardCommon.DataItemNumericFormat()); } set { _NumericFormat = value; } }
-    }
-    public class DataItemNumericFormat
-    {
-        public string CustomFormatString { get; set; }
-        public global::DevExpress.DashboardCommon.DataItemNumericFormatType FormatType { get; set; }
-        public bool IncludeGroupSeparator { get; set; }
-        public int Precision { get; set; }
-        public global::DevExpress.DashboardCommon.DataItemNumericUnit Unit { get; set; }
-    }
-    public enum DataItemNumericFormatType { Custom, Number }
-    public enum DataItemNumericUnit { Ones }
-    public class DataItemRepository
-    {
-        public object Add(global::DevExpress.DashboardCommon.Dimension p0, string p1) { return default(object); }
-        public object Add(global::DevExpress.DashboardCommon.Measure p0, string p1) { return default(object); }
-        public object Clear() { return default(object); }
-    }
-    public class DataSourceCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.IDashboardDataSource>
-    {
-        public object AddRange(global::DevExpress.DashboardCommon.IDashboardDataSource[] p0) { return default(object); }
-    }
-    public enum DeltaValueType { ActualValue }
-    public class Dimension
+
+    public class CardItemFormatRuleCollection : List<CardItemFormatRuleBase>
     {
     }
-    public class DimensionCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.Dimension>
+
+    public enum DeltaValueType { ActualValue, AbsoluteVariation, PercentVariation, PercentOfTarget, TargetValue }
+
+    public class CardItemDeltaFormatRule : CardItemFormatRuleBase
     {
-        public object AddRange(global::DevExpress.DashboardCommon.Dimension[] p0) { return default(object); }
+        public Card Card { get; set; }
+        public FormatConditionValue Condition { get; set; }
+        public DeltaValueType DeltaValueType { get; set; }
+        /// <summary>Names the card element the rule applies to; not rendered.</summary>
+        public void SetLayoutElementApplyTo(string element, object dimension) { }
     }
-    public class DimensionDefinition
-    {
-        public DimensionDefinition(string p0) { }
-        public DimensionDefinition() { }
-    }
-    public class FormatConditionIconType
-    {
-    }
+
+    public enum DashboardFormatCondition { Equal, NotEqual, Greater, GreaterOrEqual, Less, LessOrEqual, Between, NotBetween, BetweenOrEqual, NotBetweenOrEqual, ContainsText }
+
     public class FormatConditionValue
     {
-        public global::DevExpress.DashboardCommon.DashboardFormatCondition Condition { get; set; }
-        private global::DevExpress.DashboardCommon.IconSettings _StyleSettings;
-        public global::DevExpress.DashboardCommon.IconSettings StyleSettings { get { return _StyleSettings ?? (_StyleSettings = new global::DevExpress.DashboardCommon.IconSettings()); } set { _StyleSettings = value; } }
+        public DashboardFormatCondition Condition { get; set; }
         public object Value1 { get; set; }
+        public object Value2 { get; set; }
+        public IconSettings StyleSettings { get; set; }
     }
-    public interface IDashboardDataSource { }
+
+    /// <summary>The predefined icons of format rules, by number.</summary>
+    public enum FormatConditionIconType { None = 0 }
+
     public class IconSettings
     {
-        private global::DevExpress.DashboardCommon.FormatConditionIconType _IconType;
-        public global::DevExpress.DashboardCommon.FormatConditionIconType IconType { get { return _IconType ?? (_IconType = new global::DevExpress.DashboardCommon.FormatConditionIconType()); } set { _IconType = value; } }
+        public FormatConditionIconType IconType { get; set; }
     }
-    public class LogarithmicBase
+
+    // pies and charts
+
+    public class PieDashboardItem : DataDashboardItem
+    {
+        public DimensionCollection Arguments { get; } = new DimensionCollection();
+        public MeasureCollection Values { get; } = new MeasureCollection();
+        public ColorScheme ColorScheme { get; } = new ColorScheme();
+        public DashboardItemColoringOptions ColoringOptions { get; } = new DashboardItemColoringOptions();
+        public bool ShowPieCaptions { get; set; } = true;
+    }
+
+    public class ChartDashboardItem : DataDashboardItem
+    {
+        public DimensionCollection Arguments { get; } = new DimensionCollection();
+        public DimensionCollection SeriesDimensions { get; } = new DimensionCollection();
+        public ChartPaneCollection Panes { get; } = new ChartPaneCollection();
+        public ChartAxisX AxisX { get; } = new ChartAxisX();
+        public ColorScheme ColorScheme { get; } = new ColorScheme();
+        public DashboardItemColoringOptions ColoringOptions { get; } = new DashboardItemColoringOptions();
+    }
+
+    public class ChartAxis
+    {
+        public DataItemNumericFormat NumericFormat { get; } = new DataItemNumericFormat();
+        public string Title { get; set; }
+        public bool TitleVisible { get; set; }
+        public bool Visible { get; set; } = true;
+    }
+
+    public class ChartAxisX : ChartAxis
+    {
+        public int VisiblePointsCount { get; set; }
+    }
+
+    public enum LogarithmicBase { Binary = 2, Decimal = 10 }
+
+    public class ChartAxisY : ChartAxis
+    {
+        public bool AlwaysShowZeroLevel { get; set; }
+        public LogarithmicBase LogarithmicBase { get; set; }
+        public bool ShowGridLines { get; set; } = true;
+    }
+
+    public class ChartPane
+    {
+        public string Name { get; set; }
+        public ChartAxisY PrimaryAxisY { get; } = new ChartAxisY();
+        public ChartAxisY SecondaryAxisY { get; } = new ChartAxisY();
+        public ChartSeriesCollection Series { get; } = new ChartSeriesCollection();
+    }
+
+    public class ChartPaneCollection : List<ChartPane>
     {
     }
-    public class Measure
+
+    public abstract class ChartSeries
     {
-        public global::DevExpress.DashboardCommon.SummaryType SummaryType { get; set; }
     }
-    public class MeasureCollection : System.Collections.Generic.List<global::DevExpress.DashboardCommon.Measure>
+
+    public class ChartSeriesCollection : List<ChartSeries>
     {
-        public object AddRange(global::DevExpress.DashboardCommon.Measure[] p0) { return default(object); }
     }
-    public class PieDashboardItem : global::DevExpress.DashboardCommon.DashboardItem
+
+    public class SimpleSeries : ChartSeries
     {
-        private global::DevExpress.DashboardCommon.DimensionCollection _Arguments;
-        public global::DevExpress.DashboardCommon.DimensionCollection Arguments { get { return _Arguments ?? (_Arguments = new global::DevExpress.DashboardCommon.DimensionCollection()); } set { _Arguments = value; } }
-        private global::DevExpress.DashboardCommon.ColorScheme _ColorScheme;
-        public global::DevExpress.DashboardCommon.ColorScheme ColorScheme { get { return _ColorScheme ?? (_ColorScheme = new global::DevExpress.DashboardCommon.ColorScheme()); } set { _ColorScheme = value; } }
-        private global::DevExpress.DashboardCommon.DashboardItemColoringOptions _ColoringOptions;
-        public global::DevExpress.DashboardCommon.DashboardItemColoringOptions ColoringOptions { get { return _ColoringOptions ?? (_ColoringOptions = new global::DevExpress.DashboardCommon.DashboardItemColoringOptions()); } set { _ColoringOptions = value; } }
-        public bool ShowPieCaptions { get; set; }
-        private global::DevExpress.DashboardCommon.MeasureCollection _Values;
-        public global::DevExpress.DashboardCommon.MeasureCollection Values { get { return _Values ?? (_Values = new global::DevExpress.DashboardCommon.MeasureCollection()); } set { _Values = value; } }
+        readonly Dictionary<string, Measure> dataItems = new Dictionary<string, Measure>();
+
+        /// <summary>Binds a measure to a series slot ("Value").</summary>
+        public void AddDataItem(string id, Measure measure) { dataItems[id] = measure; }
     }
-    public class SimpleSeries
+
+    // colours
+
+    public class ColorDefinition
     {
-        public object AddDataItem(string p0, global::DevExpress.DashboardCommon.Measure p1) { return default(object); }
+        public ColorDefinition(Color color) { Color = color; }
+        public ColorDefinition(int paletteIndex) { PaletteIndex = paletteIndex; }
+
+        public Color? Color { get; }
+        public int? PaletteIndex { get; }
     }
-    public enum SummaryType { Count }
+
+    public class ColorScheme : List<ColorSchemeEntry>
+    {
+    }
+
+    public class ColorSchemeEntry
+    {
+        public ColorDefinition ColorDefinition { get; set; }
+        public IDashboardDataSource DataSource { get; set; }
+        public ColorSchemeDimensionKeyCollection DimensionKeys { get; } = new ColorSchemeDimensionKeyCollection();
+    }
+
+    public class DimensionDefinition
+    {
+        public DimensionDefinition(string dataMember) { DataMember = dataMember; }
+
+        public string DataMember { get; }
+    }
+
+    public class ColorSchemeDimensionKey
+    {
+        public ColorSchemeDimensionKey(DimensionDefinition definition, object value)
+        {
+            DimensionDefinition = definition;
+            Value = value;
+        }
+
+        public DimensionDefinition DimensionDefinition { get; }
+        public object Value { get; }
+    }
+
+    public class ColorSchemeDimensionKeyCollection : List<ColorSchemeDimensionKey>
+    {
+    }
+
+    // ---------------------------------------------------------------- data items
+
+    /// <summary>A column of the item's query used as a dimension or measure.</summary>
+    public abstract class DataItem : ISupportInitialize
+    {
+        public string DataMember { get; set; }
+        public DataItemNumericFormat NumericFormat { get; } = new DataItemNumericFormat();
+
+        public void BeginInit() { }
+        public void EndInit() { }
+    }
+
+    public class Dimension : DataItem
+    {
+    }
+
+    public enum SummaryType { Sum, Min, Max, Average, Count, CountDistinct }
+
+    public class Measure : DataItem
+    {
+        public SummaryType SummaryType { get; set; }
+    }
+
+    public class DimensionCollection : List<Dimension>
+    {
+    }
+
+    public class MeasureCollection : List<Measure>
+    {
+    }
+
+    /// <summary>The data items of a dashboard item under their ids ("DataItem0", ...).</summary>
+    public class DataItemRepository
+    {
+        readonly Dictionary<string, DataItem> items = new Dictionary<string, DataItem>();
+
+        public void Add(DataItem dataItem, string id) { items[id] = dataItem; }
+        public void Clear() { items.Clear(); }
+        public int Count => items.Count;
+    }
+
+    public enum DataItemNumericFormatType { Auto, General, Number, Currency, Scientific, Percent, Custom }
+
+    public enum DataItemNumericUnit { Auto, Ones, Thousands, Millions, Billions }
+
+    public class DataItemNumericFormat
+    {
+        public DataItemNumericFormatType FormatType { get; set; }
+        public string CustomFormatString { get; set; }
+        public bool IncludeGroupSeparator { get; set; }
+        public int Precision { get; set; }
+        public DataItemNumericUnit Unit { get; set; }
+    }
+
+    // ---------------------------------------------------------------- layout
+
+    public abstract class DashboardLayoutNode
+    {
+        public DashboardItem DashboardItem { get; set; }
+        public double Weight { get; set; }
+    }
+
+    public class DashboardLayoutNodeCollection : List<DashboardLayoutNode>
+    {
+    }
+
+    public class DashboardLayoutItem : DashboardLayoutNode
+    {
+    }
+
+    public enum DashboardLayoutGroupOrientation { Horizontal, Vertical }
+
+    public class DashboardLayoutGroup : DashboardLayoutNode
+    {
+        public DashboardLayoutNodeCollection ChildNodes { get; } = new DashboardLayoutNodeCollection();
+        public DashboardLayoutGroupOrientation Orientation { get; set; }
+    }
 }

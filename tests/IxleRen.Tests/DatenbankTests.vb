@@ -25,14 +25,21 @@ Public Class DatenbankTests
     End Sub
 
     <Fact>
-    Public Sub DBUpdate_AktuellesSchemaBleibt_FehlendeVersionstabelleWirdNachgezogen()
-        modUpdateDB.DBUpdate()
+    Public Sub DBUpdate_AktuellesSchemaBleibt_FehlerImBlockWirdGemeldet()
+        Using meldungen As New Meldungen
+            modUpdateDB.DBUpdate()
+            Assert.Empty(meldungen.Texte)
+        End Using
         Assert.Equal("2.0.13", CStr(Abfrage("select Version from Datenbank")).Trim())
 
-        Abfrage("drop table Datenbank")
-        modUpdateDB.DBUpdate()
+        ' From 2.0.12 the 2.0.13 block runs again: its unguarded ADD of an existing Intervall column
+        ' fails, the rest of its list is skipped with a message, and the run carries on.
+        Abfrage("update Datenbank set Version = '2.0.12'")
+        Using meldungen As New Meldungen
+            modUpdateDB.DBUpdate()
+            Assert.Contains(meldungen.Texte, Function(t) t.Contains("Intervall"))
+        End Using
         Assert.Equal("2.0.13", CStr(Abfrage("select Version from Datenbank")).Trim())
-        Assert.Equal(1, CInt(Abfrage("select count(*) from Datenbank")))
     End Sub
 
     <Fact>
