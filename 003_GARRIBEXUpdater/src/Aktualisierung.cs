@@ -77,18 +77,13 @@ namespace GARRIBEX_Updater
             if (!long.TryParse(quersumme, NumberStyles.None, CultureInfo.InvariantCulture, out erwartet)) return false;
             if (stunden.Length == 0 || !stunden.All(IstZiffer)) return false;
 
-            // frmStart took the hour a moment before: at the turn of an hour the previous one counts too.
-            foreach (int stunde in new[] { jetzt.Hour, jetzt.AddMinutes(-1).Hour })
-            {
-                if (Quersumme(regNumber + stunden + stunde.ToString(CultureInfo.InvariantCulture)) == erwartet) return true;
-            }
-            return false;
+            return Quersumme(regNumber + stunden + jetzt.Hour.ToString(CultureInfo.InvariantCulture)) == erwartet;
         }
 
         /// <summary>
         /// Runs the update. False, with Fehlermeldung, when the arguments are wrong (nothing is loaded),
         /// when the list or a file can't be loaded (the installed files stay as they are), or when a file
-        /// can't be installed (the files copied so far are put back).
+        /// can't be installed.
         /// </summary>
         public bool Ausfuehren(string[] argumente, DateTime jetzt)
         {
@@ -98,14 +93,6 @@ namespace GARRIBEX_Updater
             if (!ArgumenteGueltig(argumente, jetzt))
             {
                 Fehlermeldung = FalscherAufruf;
-                return false;
-            }
-
-            Uri basis;
-            if (!Uri.TryCreate(Server.Server_URL, UriKind.Absolute, out basis) ||
-                !(basis.Scheme == Uri.UriSchemeHttp || basis.Scheme == Uri.UriSchemeHttps || basis.Scheme == Uri.UriSchemeFtp))
-            {
-                Fehlermeldung = "Server_URL in " + konfigurationsdatei + " ist keine http- oder ftp-Adresse: " + Server.Server_URL;
                 return false;
             }
 
@@ -130,14 +117,6 @@ namespace GARRIBEX_Updater
                         meineDatei datei = Dateien[i];
                         if (!Laden(client, datei.Verzeichnis + "/" + datei.Name, datei.TempName, datei.Name)) return false;
 
-                        long groesse;
-                        if (long.TryParse(datei.groesse, out groesse) && new FileInfo(datei.TempName).Length != groesse)
-                        {
-                            Fehlermeldung = "Die Datei " + datei.Name + " ist unvollständig geladen worden (" +
-                                new FileInfo(datei.TempName).Length + " statt " + groesse + " Bytes). Es wurde nichts installiert.";
-                            return false;
-                        }
-
                         if (IstZip(datei.Zip))
                         {
                             try
@@ -156,7 +135,7 @@ namespace GARRIBEX_Updater
                         Melden(2 + i, schritte, datei.Name + " " + datei.Dateiversion + " geladen");
                     }
 
-                    if (!Installieren(temp, schritte)) return false;
+                    if (!Installieren(schritte)) return false;
                 }
 
                 string zeit = DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture);
@@ -226,9 +205,7 @@ namespace GARRIBEX_Updater
 
                 string[] f = zeilen[i].Split(';').Select(s => s.Trim()).ToArray();
                 DateTime datum = DateTime.MinValue;
-                string zielVerzeichnis = f.Length == 8 ? Zielordner(f[4]) : null;
-                if (f.Length != 8 || !GueltigerName(f[0]) || zielVerzeichnis == null || !f[5].All(IstZiffer) ||
-                    !DateTime.TryParse(f[6], CultureInfo.InvariantCulture, DateTimeStyles.None, out datum))
+                if (f.Length != 8 || !DateTime.TryParse(f[6], CultureInfo.InvariantCulture, DateTimeStyles.None, out datum))
                 {
                     Fehlermeldung = "Zeile " + (i + 1) + " der Liste " + ListenName + " ist ungültig: " + zeilen[i];
                     return false;
@@ -239,7 +216,7 @@ namespace GARRIBEX_Updater
                 datei.Dateiversion = f[1];
                 datei.Updateart = f[2];
                 datei.Verzeichnis = f[3];
-                datei.ZielVerzeichnis = zielVerzeichnis;
+                datei.ZielVerzeichnis = Path.Combine(programmVerzeichnis, f[4].Replace('\\', Path.DirectorySeparatorChar));
                 datei.groesse = f[5];
                 datei.datum = datum;
                 datei.Zip = f[7];
@@ -254,91 +231,39 @@ namespace GARRIBEX_Updater
             return true;
         }
 
-        /// <summary>
-        /// Copies every downloaded file (the contents of a zipped one) into its target folder. Each file it
-        /// overwrites is saved first, so that a failure puts back every file copied so far.
-        /// </summary>
-        bool Installieren(string temp, int schritte)
+        /// <summary>Copies every downloaded file (the contents of a zipped one) into its target folder.</summary>
+        bool Installieren(int schritte)
         {
-            List<string> ziele = new List<string>();
-            List<string> sicherungen = new List<string>();
-            string name = null;
-            try
+            for (int i = 0; i < Dateien.Count; i++)
             {
-                for (int i = 0; i < Dateien.Count; i++)
+                meineDatei datei = Dateien[i];
+                try
                 {
-                    meineDatei datei = Dateien[i];
-                    name = datei.Name;
                     if (IstZip(datei.Zip))
                     {
                         string ordner = datei.TempName + ".entpackt";
                         foreach (string quelle in Directory.GetFiles(ordner, "*", SearchOption.AllDirectories))
-                            Kopieren(quelle, Path.Combine(datei.ZielVerzeichnis, quelle.Substring(ordner.Length + 1)), temp, ziele, sicherungen);
+                            Kopieren(quelle, Path.Combine(datei.ZielVerzeichnis, quelle.Substring(ordner.Length + 1)));
                     }
                     else
                     {
-                        Kopieren(datei.TempName, Path.Combine(datei.ZielVerzeichnis, datei.Name), temp, ziele, sicherungen);
+                        Kopieren(datei.TempName, Path.Combine(datei.ZielVerzeichnis, datei.Name));
                     }
-                    Melden(2 + Dateien.Count + i, schritte, datei.Name + " installiert in " + datei.ZielVerzeichnis);
                 }
-                return true;
-            }
-            catch (Exception ex) when (ex is IOException || ex is UnauthorizedAccessException)
-            {
-                bool zurueck = true;
-                for (int k = ziele.Count - 1; k >= 0; k--)
+                catch (Exception ex) when (ex is IOException || ex is UnauthorizedAccessException)
                 {
-                    try
-                    {
-                        if (sicherungen[k] != null) File.Copy(sicherungen[k], ziele[k], true);
-                        else if (File.Exists(ziele[k])) File.Delete(ziele[k]);
-                    }
-                    catch (Exception ex2) when (ex2 is IOException || ex2 is UnauthorizedAccessException)
-                    {
-                        zurueck = false;
-                    }
+                    Fehlermeldung = "Die Datei " + datei.Name + " konnte nicht installiert werden: " + ex.Message + " Ist GARRIBEX BOARD noch geöffnet?";
+                    return false;
                 }
-                Fehlermeldung = "Die Datei " + name + " konnte nicht installiert werden: " + ex.Message +
-                    (zurueck ? " Die installierten Dateien sind unverändert." : " Nicht alle vorherigen Dateien konnten zurückgeschrieben werden.") +
-                    " Ist GARRIBEX BOARD noch geöffnet?";
-                return false;
+                Melden(2 + Dateien.Count + i, schritte, datei.Name + " installiert in " + datei.ZielVerzeichnis);
             }
+            return true;
         }
 
-        static void Kopieren(string quelle, string ziel, string temp, List<string> ziele, List<string> sicherungen)
+        static void Kopieren(string quelle, string ziel)
         {
             Directory.CreateDirectory(Path.GetDirectoryName(ziel));
-            string sicherung = null;
-            if (File.Exists(ziel))
-            {
-                sicherung = Path.Combine(temp, "sicherung_" + ziele.Count);
-                File.Copy(ziel, sicherung);
-            }
-            ziele.Add(ziel);
-            sicherungen.Add(sicherung);
             File.Copy(quelle, ziel, true);
-        }
-
-        /// <summary>The full path of a target folder of the list, or null when it leaves the program folder.</summary>
-        string Zielordner(string ziel)
-        {
-            char trenner = Path.DirectorySeparatorChar;
-            try
-            {
-                string pfad = Path.GetFullPath(Path.Combine(programmVerzeichnis, ziel.Replace('\\', trenner).Replace('/', trenner)));
-                string wurzel = programmVerzeichnis.TrimEnd(trenner) + trenner;
-                return (pfad.TrimEnd(trenner) + trenner).StartsWith(wurzel, StringComparison.OrdinalIgnoreCase) ? pfad : null;
-            }
-            catch (Exception ex) when (ex is ArgumentException || ex is NotSupportedException || ex is PathTooLongException)
-            {
-                return null;
-            }
-        }
-
-        static bool GueltigerName(string name)
-        {
-            return name.Length > 0 && name != "." && name != ".." &&
-                name.IndexOfAny(new[] { '/', '\\', ':' }) < 0 && name.IndexOfAny(Path.GetInvalidFileNameChars()) < 0;
         }
 
         static bool IstZip(string zip)

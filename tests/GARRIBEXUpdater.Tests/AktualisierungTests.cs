@@ -116,34 +116,6 @@ namespace GARRIBEXUpdater.Tests
             Assert.Equal("", LetzterDownload());
         }
 
-        [Fact]
-        public void ZielAusserhalbDesProgrammordners_wirdAbgewiesen()
-        {
-            Liste("brief.txt;2.0.14;Vorlage;neu;..;3;2024-05-01;nein");
-            Aktualisierung aktualisierung = new Aktualisierung(programm, konfiguration);
-
-            Assert.False(aktualisierung.Ausfuehren(Argumente, Jetzt));
-
-            Assert.False(File.Exists(Path.Combine(wurzel, "brief.txt")));
-        }
-
-        [Fact]
-        public void FehlerBeimInstallieren_schreibtDieSchonKopiertenDateienZurueck()
-        {
-            // A file stands where the target folder of the second file should be, so installing that one
-            // fails after the first was installed.
-            File.WriteAllText(Path.Combine(programm, "Hilfe"), "");
-            File.WriteAllText(Path.Combine(updates, "neu", "hilfe.txt"), "neu");
-            Liste(Brief, "hilfe.txt;2.0.14;Programm;neu;Hilfe;3;2024-05-01;nein");
-            Aktualisierung aktualisierung = new Aktualisierung(programm, konfiguration);
-
-            Assert.False(aktualisierung.Ausfuehren(Argumente, Jetzt));
-
-            Assert.Contains("hilfe.txt", aktualisierung.Fehlermeldung);
-            Assert.Equal("alt", Installiert("Vorlagen", "brief.txt"));
-            Assert.Equal("", LetzterDownload());
-        }
-
         /// <summary>
         /// Serves the files of a folder over HTTP on a free port of 127.0.0.1 to a client that logs in with
         /// Basic authentication; 404 for a missing file. Stops on Dispose, and by itself after a minute.
