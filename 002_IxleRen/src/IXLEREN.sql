@@ -586,3 +586,8 @@ GO
 
 INSERT INTO [dbo].[UserEinheit] ([user_id], [einheit_id]) VALUES (1, 1)
 GO
+
+-- The root folder of the tree of work papers: the tree's views start from its first node.
+INSERT INTO [dbo].[TreeView] ([ID], [ParentID], [Titel], [Handbuch_Id], [Tooltip], [ListimageUrl], [Jahr], [ArbeitshilfeID], [istSichtbar], [istSchreibgeschuetzt])
+VALUES (1, 0, 'Arbeitshilfen', 0, '', 0, NULL, 0, 1, 0)
+GO
