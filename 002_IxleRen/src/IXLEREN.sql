@@ -445,7 +445,7 @@ CREATE TABLE [dbo].[TreeViewIxleRenAnlageA](
     [Kontrolle durch] [nvarchar](max) NULL,
     [RefParentID] [int] NULL,
     [RefTCMSAHID] [int] NULL,
-    [hatCBExtern] [bit] NULL,
+    [hatCBExtern] [bit] NOT NULL DEFAULT ((0)),
     CONSTRAINT [PK_TreeViewIxleRenAnlageA] PRIMARY KEY CLUSTERED ([ID] ASC)
 ) ON [PRIMARY] TEXTIMAGE_ON [PRIMARY]
 GO
@@ -589,5 +589,5 @@ GO
 
 -- The root folder of the tree of work papers: the tree's views start from its first node.
 INSERT INTO [dbo].[TreeView] ([ID], [ParentID], [Titel], [Handbuch_Id], [Tooltip], [ListimageUrl], [Jahr], [ArbeitshilfeID], [istSichtbar], [istSchreibgeschuetzt])
-VALUES (1, 0, 'Arbeitshilfen', 0, '', 0, NULL, 0, 1, 0)
+VALUES (1, 0, 'Arbeitshilfen', 0, '', 0, 0, 0, 1, 0)
 GO

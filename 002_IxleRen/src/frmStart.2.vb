@@ -319,6 +319,7 @@ Partial Public Class frmStart
     ''' are cleared before the title is reset to the version.
     ''' </summary>
     Private Sub abmelden()
+        setButtonDown(Nothing)
         Me.BarButtonItemLogout.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         Me.BarButtonItemLogin.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         Me.RibbonPageAnmeldung.Text = "Anmelden"

@@ -120,8 +120,9 @@ Partial Public Class frmStart
     Private Sub BarButtonItemGARRIBEXInhaltVerwalten_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemGARRIBEXInhaltVerwalten.ItemClick
         setButtonDown(BarButtonItemGARRIBEXInhaltVerwalten)
         RibbonPageCategoryGARRIBEXDatenBearbeiten.Visible = True
-        AnzeigeListeGARRIBEXBearbeiten.RefreshTreeList()
+        ' Shown first: the view's Load creates the tree state that RefreshTreeList restores.
         AnzeigeListeGARRIBEXBearbeiten.Show()
+        AnzeigeListeGARRIBEXBearbeiten.RefreshTreeList()
         ribbonControl1.SelectedPage = RibbonPageGARRIBEXVorlageBearbeiten
     End Sub
 
