@@ -2,7 +2,7 @@
 // RichEditControl keeps a Word document (Open XML, read and written with the DocumentFormat.OpenXml package, see
 // XtraRichEdit.API.Native*.cs) and shows its text in a read-only text box: layout and rendering are not rebuilt,
 // and typed text is not taken over. Legacy check box form fields show as ☐/☒ and toggle on a click unless
-// ReadOnly is set.
+// ReadOnly is set. As in the real control, loading data that is not in the named format imports nothing (no exception).
 using System;
 using System.ComponentModel;
 using System.Drawing;
@@ -113,22 +113,24 @@ namespace DevExpress.XtraRichEdit
         public event HeaderFooterEditingEventHandler FinishHeaderFooterEditing;
         public event EventHandler SelectionChanged;
 
-        public void LoadDocument(string fileName, DocumentFormat documentFormat)
-        {
-            Document.LoadBytes(File.ReadAllBytes(fileName), documentFormat, fileName);
-            AfterLoad();
-        }
+        public void LoadDocument(string fileName, DocumentFormat documentFormat) { Load(File.ReadAllBytes(fileName), documentFormat, fileName); }
 
         public void LoadDocument(Stream stream, DocumentFormat documentFormat)
         {
             var ms = new MemoryStream();
             stream.CopyTo(ms);
-            Document.LoadBytes(ms.ToArray(), documentFormat, "stream");
-            AfterLoad();
+            Load(ms.ToArray(), documentFormat, "stream");
         }
 
-        void AfterLoad()
+        // As in the real control, data that is not in the named format is not imported and no exception comes out:
+        // the document is left empty. Only a binary .doc loaded as Doc, which the real control reads, is refused.
+        void Load(byte[] bytes, DocumentFormat format, string source)
         {
+            try { Document.LoadBytes(bytes, format, source); }
+            catch (Exception e) when (e is InvalidDataException || (e is NotSupportedException && format != DocumentFormat.Doc))
+            {
+                Document.LoadBytes(new byte[0], DocumentFormat.PlainText, source);
+            }
             selStart = selLength = 0;
             RefreshText();
             Modified = false;
