@@ -76,8 +76,8 @@ Public Class DatensatzTests
         Dim ref As Integer = CInt(Abfrage("select isnull(max(ParentIDRef), 0) + 1000 from Arbeitshilfen"))
         Dim sichtbar As Integer = Einfuegen("insert into TreeViewIxleRen (ParentID, Referenz, Titel, Sichtbar, RefParentID, NAVorhanden, Reihenfolge) values (0, 'DS-E1', 'DS sichtbar', 1, @p0, 1, 'DS1')", ref)
         Dim versteckt As Integer = Einfuegen("insert into TreeViewIxleRen (ParentID, Referenz, Titel, Sichtbar, RefParentID, Reihenfolge) values (0, 'DS-E2', 'DS versteckt', 0, @p0, 'DS2')", ref + 1)
-        Dim datei As Integer = Einfuegen("insert into Arbeitshilfen (Anzeigename, Dateiname, Art, ParentIDRef, ID_Edit) values ('DS Datei', 'ds_board.docx', 0, @p0, 0)", ref)
-        Dim kopie As Integer = Einfuegen("insert into Arbeitshilfen (Anzeigename, Dateiname, Art, ParentIDRef, ID_Edit) values ('DS Kopie', 'ds_kopie.docx', 1, @p0, 9)", ref + 1)
+        Dim datei As Integer = Einfuegen("insert into Arbeitshilfen (Anzeigename, Dateiname, [Index], ID_Orginal, Prozess, Art, ParentIDRef, ID_Edit) values ('DS Datei', 'ds_board.docx', '1', 0, 'DS', 0, @p0, 0)", ref)
+        Dim kopie As Integer = Einfuegen("insert into Arbeitshilfen (Anzeigename, Dateiname, [Index], ID_Orginal, Prozess, Art, ParentIDRef, ID_Edit) values ('DS Kopie', 'ds_kopie.docx', '1', 0, 'DS', 1, @p0, 9)", ref + 1)
 
         ' The editor lists the hidden rows too, so they can be shown again.
         Using editor As New UCIxleRenEdit
@@ -320,7 +320,7 @@ Public Class DatensatzTests
 
     <Fact>
     Public Sub Historie_VersionenNeuesteZuerstMitIhrenBytes()
-        Dim papier As Integer = Einfuegen("insert into Arbeitshilfen (Anzeigename, Dateiname, ID_Edit) values ('DS Historie', 'ds_hist.docx', 0)")
+        Dim papier As Integer = Einfuegen("insert into Arbeitshilfen (Anzeigename, Dateiname, [Index], ID_Orginal, Prozess, ID_Edit) values ('DS Historie', 'ds_hist.docx', '1', 0, 'DS', 0)")
         Dim version = Sub(hoch As Integer, tief As Integer, daten As Byte())
                           Abfrage("insert into Arbeitshilfen_historie (ID_ARBEITSHILFE, Daten, Anzeigename, VersionUp, VersionLo, [Erstellt am], gesperrt) values (@p0, @p1, 'DS Historie', @p2, @p3, '2024-02-03', 0)", papier, daten, hoch, tief)
                       End Sub
@@ -342,7 +342,7 @@ Public Class DatensatzTests
 
     <Fact>
     Public Sub Ablage_AnhangWirdAlsLokaleDateiMitSeinenBytesGeladen()
-        Dim papier As Integer = Einfuegen("insert into Arbeitshilfen (Anzeigename, Dateiname, ID_Edit) values ('DS Ablage', 'ds_ablage.docx', 0)")
+        Dim papier As Integer = Einfuegen("insert into Arbeitshilfen (Anzeigename, Dateiname, [Index], ID_Orginal, Prozess, ID_Edit) values ('DS Ablage', 'ds_ablage.docx', '1', 0, 'DS', 0)")
         Dim daten(1049) As Byte
         Call New Random(11).NextBytes(daten)
         Dim anhang As Integer = Einfuegen("insert into Arbeitshilfen_Ablage (Daten, ID_Arbeitshilfen, Anzeigename, Dateiname) values (@p0, @p1, 'DS Anhang', 'ds_anhang.docx')", daten, papier)
