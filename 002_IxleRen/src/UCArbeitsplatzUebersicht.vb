@@ -43,15 +43,6 @@ Public Class UCArbeitsplatzUebersicht
     End Sub
 
     ''' <summary>
-    ''' Number of papers in the overview.
-    ''' </summary>
-    Public ReadOnly Property anzahlArbeitspapiere As Integer
-        Get
-            Return IxleRenDataSet1.View_TreeviewArbeitsplatz.Count
-        End Get
-    End Property
-
-    ''' <summary>
     ''' Reloads all papers of the logged-in user's Einheit. Without a user, or without the right
     ''' brkArbeitsplatzUebersicht, the list stays empty.
     ''' </summary>

@@ -77,15 +77,6 @@ Public Class UCTCMSArbeitsplatz
     End Property
 
     ''' <summary>
-    ''' The list that the last Filter_ call (or refresh) loaded.
-    ''' </summary>
-    Public ReadOnly Property aktuellerFilter As enumFilter
-        Get
-            Return _aktuellerFilter
-        End Get
-    End Property
-
-    ''' <summary>
     ''' Nothing when no Einheit is chosen; the queries then match no row.
     ''' </summary>
     Private Function EinheitID() As Integer?
@@ -571,15 +562,6 @@ Public Class UCTCMSArbeitsplatz
         End Try
         GridControlAnlagen.RefreshDataSource()
     End Sub
-
-    ''' <summary>
-    ''' Number of attachments shown for the focused paper.
-    ''' </summary>
-    Public ReadOnly Property anzahlAnlagen As Integer
-        Get
-            Return IxleRenDataSet1.Arbeitshilfen_Ablage.Count
-        End Get
-    End Property
 
     Private Function fokussierteAnlageID() As Integer
         If GridViewAnlagen.RowCount = 0 Then Return 0

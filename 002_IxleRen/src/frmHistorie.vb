@@ -27,15 +27,6 @@ Public Class frmHistorie
     End Function
 
     ''' <summary>
-    ''' Number of versions found for the paper.
-    ''' </summary>
-    Public ReadOnly Property anzahlVersionen As Integer
-        Get
-            Return IxleRenDataSet1.Arbeitshilfen_historie.Count
-        End Get
-    End Property
-
-    ''' <summary>
     ''' Loads the versions of the paper. A failed query shows a message and leaves the list empty.
     ''' The caption names the paper as the newest version calls it.
     ''' </summary>

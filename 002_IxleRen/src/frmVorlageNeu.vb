@@ -126,7 +126,7 @@ Public Class frmVorlageNeu
     ''' <summary>
     ''' Übernimmt den Pfad der gewählten Datei in das Formular.
     ''' </summary>
-    Friend Sub dateiUebernehmen(ByVal dateiPfad As String)
+    Private Sub dateiUebernehmen(ByVal dateiPfad As String)
         TextEditPath.Text = dateiPfad
         If _NeuAnlegen Then
             Dim nameOhneEndung As String = Path.GetFileNameWithoutExtension(dateiPfad)
@@ -203,7 +203,7 @@ Public Class frmVorlageNeu
         End Try
 
         FireOk = True
-        vorlagenListeAktualisieren()
+        frmStart.UCVorlagen_refresh()
         Me.Close()
     End Sub
 
@@ -267,15 +267,6 @@ Public Class frmVorlageNeu
         _Vorlage.Anzeigename = anzeigename
         _Vorlage.Dateiname = dateiname
         _Vorlage.Kommentar = MemoEditKommentar.Text
-    End Sub
-
-    ''' <summary>
-    ''' Lädt die Vorlagenliste des Hauptfensters neu, wenn es geöffnet ist.
-    ''' </summary>
-    Private Sub vorlagenListeAktualisieren()
-        For Each hauptfenster As frmStart In Application.OpenForms.OfType(Of frmStart)().ToList()
-            hauptfenster.UCVorlagen_refresh()
-        Next
     End Sub
 
 End Class

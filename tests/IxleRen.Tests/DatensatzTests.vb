@@ -224,7 +224,7 @@ Public Class DatensatzTests
                 Assert.Equal(Path.GetFileName(anhang), anlage.Dateiname)
                 Assert.Equal(New Byte() {1, 2, 3, 250}, anlage.Daten)
                 platz.AnlageLoeschen()
-                Assert.Equal(0, platz.anzahlAnlagen)
+                Assert.Equal(0, platz.GridViewAnlagen.RowCount)
                 Assert.Equal(0, CInt(Abfrage("select count(*) from Arbeitshilfen_Ablage where ID_Arbeitshilfen = @p0", faellig)))
 
                 ' The overview lists every paper of the Einheit, whoever edits it.
@@ -332,7 +332,7 @@ Public Class DatensatzTests
 
         Using historie As New frmHistorie(papier)
             Dim zeilen = historie.IxleRenDataSet1.Arbeitshilfen_historie
-            Assert.Equal(4, historie.anzahlVersionen)
+            Assert.Equal(4, historie.GridViewHistorie.RowCount)
             Assert.Equal({"2.0", "1.10", "1.2", "1.0"}, zeilen.Select(Function(z) CStr(z("Version"))))
             Assert.Equal(New Byte() {20, 0, 255}, zeilen(0).Daten)
             Assert.Equal(New Date(2024, 2, 3), zeilen(0).Erstellt_am)
