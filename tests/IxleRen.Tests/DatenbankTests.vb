@@ -40,6 +40,17 @@ Public Class DatenbankTests
             Assert.Contains(meldungen.Texte, Function(t) t.Contains("Intervall"))
         End Using
         Assert.Equal("2.0.13", CStr(Abfrage("select Version from Datenbank")).Trim())
+
+        ' Without the Datenbank table every block runs from the start: 2.0.0 creates the table, the
+        ' later ones bring it to the current version.
+        Abfrage("drop table Datenbank")
+        Using meldungen As New Meldungen
+            modUpdateDB.DBUpdate()
+        End Using
+        Assert.Equal("2.0.13", CStr(Abfrage("select Version from Datenbank")).Trim())
+        Assert.Equal(1, CInt(Abfrage("select count(*) from Datenbank")))
+        ' Blocks 2.0.9 and 2.0.12 take their new rights from every profile; the administrator's are given back.
+        Abfrage("update UserProfile set ArbeitshilfebearbeitenUebersicht = 1, WiederaufnahmeAendern = 1 where profil_id = 1")
     End Sub
 
     <Fact>
