@@ -8,81 +8,52 @@ Public Class Ablage
 #Region "Fields"
 
     Private _Datei_ID As Integer = 0
-    Private _geöffnetVon As String = String.Empty
     Private _hatSchreibschutz As Boolean = True
     Private _Dateiname As String = String.Empty
     Private _Dateipfad As String = String.Empty
     Private _Anzeigename As String = String.Empty
     Private _ID_Arbeitshilfen As Integer = 0
-    Private _Endung As String = String.Empty
 #End Region
 
 #Region "Properties"
 
-    Public Property Anzeigename As String
+    Public ReadOnly Property Anzeigename As String
         Get
             Return _Anzeigename
         End Get
-        Set(value As String)
-            _Anzeigename = value
-        End Set
     End Property
 
-    Public Property Dateiname As String
+    Public ReadOnly Property Dateiname As String
         Get
             Return _Dateiname
         End Get
-        Set(value As String)
-            _Dateiname = value
-        End Set
     End Property
 
     ''' <summary>
     ''' Path of the local copy written by the constructor.
     ''' </summary>
-    Public Property Dateipfad As String
+    Public ReadOnly Property Dateipfad As String
         Get
             Return _Dateipfad
         End Get
-        Set(value As String)
-            _Dateipfad = value
-        End Set
-    End Property
-
-    ''' <summary>
-    ''' ID des Anhangs in [Arbeitshilfen_Ablage].
-    ''' </summary>
-    Public Property DateiID As Integer
-        Get
-            Return _Datei_ID
-        End Get
-        Set(value As Integer)
-            _Datei_ID = value
-        End Set
     End Property
 
     ''' <summary>
     ''' ID der Arbeitshilfe, zu der der Anhang gehört ([ID_Arbeitshilfen]).
     ''' </summary>
-    Public Property ID_Arbeitshilfen As Integer
+    Public ReadOnly Property ID_Arbeitshilfen As Integer
         Get
             Return _ID_Arbeitshilfen
         End Get
-        Set(value As Integer)
-            _ID_Arbeitshilfen = value
-        End Set
     End Property
 
     ''' <summary>
     ''' Gibt an, ob die Datei schreibgeschützt ist.
     ''' </summary>
-    Public Property hatSchreibschutz As Boolean
+    Public ReadOnly Property hatSchreibschutz As Boolean
         Get
             Return _hatSchreibschutz
         End Get
-        Set(value As Boolean)
-            _hatSchreibschutz = value
-        End Set
     End Property
 #End Region
 
@@ -94,7 +65,6 @@ Public Class Ablage
     ''' </summary>
     Public Sub New(Datei_ID As Integer, geöffnetVon As String, hatSchreibschutz As Boolean)
         _Datei_ID = Datei_ID
-        _geöffnetVon = geöffnetVon
         _hatSchreibschutz = hatSchreibschutz
         ladeDateiinfos()
 
@@ -120,7 +90,6 @@ Public Class Ablage
             Using connection As New SqlConnection(connectionString)
                 Using command As New SqlCommand(sql, connection)
                     connection.Open()
-                    command.Parameters.Clear()
                     command.Parameters.Add("@ID", SqlDbType.Int).Value = _Datei_ID
                     ' SequentialAccess requires columns to be read in ascending order, so the
                     ' names and the work aid ID must be read before the [Daten] bytes.
@@ -132,7 +101,6 @@ Public Class Ablage
                         _Dateiname = geleseneDatei
                         _Anzeigename = reader.GetString(1)
                         _ID_Arbeitshilfen = reader.GetInt32(2)
-                        _Endung = IO.Path.GetExtension(geleseneDatei)
 
                         ' The random prefix gives each load its own file name.
                         Dim DateiMitZufallsString As New FileStream(AppdataFolder & "\" & ZufallsString _

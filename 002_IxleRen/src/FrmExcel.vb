@@ -52,7 +52,7 @@ Public Class FrmExcel
     ''' Arbeitshilfe.SaveDocinDB in die Datenbank.
     ''' </summary>
     Private Sub BtnSpeichern_Click(sender As Object, e As EventArgs) Handles BtnSpeichern.Click
-        If _myArbeitspapier Is Nothing Or _schreibschutz Then Exit Sub
+        If _schreibschutz Then Exit Sub
         Try
             ' Nur Excel-Dateien werden hier gespeichert.
             If _myArbeitspapier.DateiEndung.ToLower <> "xls" And _myArbeitspapier.DateiEndung.ToLower <> "xlsx" Then Exit Sub
@@ -97,7 +97,6 @@ Public Class FrmExcel
     ''' Tabelle, ob ohne Speichern geschlossen werden soll.
     ''' </summary>
     Private Sub FrmExcel_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        If _myArbeitspapier Is Nothing Then Exit Sub
         _myArbeitspapier.entsperreAP()
         If SpreadsheetControl1.ReadOnly = True Then
             e.Cancel = False

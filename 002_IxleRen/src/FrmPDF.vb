@@ -12,7 +12,7 @@ Public Class FrmPDF
     ''' True, wenn der PDF-Betrachter hier nicht zur Verfügung steht; das Fenster schließt sich
     ''' dann nach der Meldung, sobald es angezeigt wird.
     ''' </summary>
-    Friend BetrachterNichtVerfuegbar As Boolean = False
+    Dim BetrachterNichtVerfuegbar As Boolean = False
 
     Public Sub New(myArbeitspapier As Arbeitshilfe, schreibschutz As Boolean)
         Me._myArbeitspapier = myArbeitspapier
@@ -77,9 +77,7 @@ Public Class FrmPDF
     End Sub
 
     Private Sub FrmPDF_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        If _myArbeitspapier IsNot Nothing Then
-            _myArbeitspapier.entsperreAP()
-        End If
+        _myArbeitspapier.entsperreAP()
     End Sub
 
     Private Sub FrmPDF_Closed(sender As Object, e As EventArgs) Handles Me.Closed

@@ -9,15 +9,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' </summary>
 Public Class UCArbeitsplatzUebersicht
 
-    ''' <summary>
-    ''' The export formats in the order frmExportGrid offers them.
-    ''' </summary>
-    Public Enum enumExportFormat
-        Excel = 0
-        PDF = 1
-        CSV = 2
-    End Enum
-
     Public Sub New()
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
@@ -43,37 +34,24 @@ Public Class UCArbeitsplatzUebersicht
     End Sub
 
     ''' <summary>
-    ''' Reloads all papers of the logged-in user's Einheit. Without a user, or without the right
-    ''' brkArbeitsplatzUebersicht, the list stays empty.
+    ''' Reloads all papers of the logged-in user's Einheit.
     ''' </summary>
     Public Sub reloadTreelist()
         Dim tabelle As IXLERENDataSet.View_TreeviewArbeitsplatzDataTable = IxleRenDataSet1.View_TreeviewArbeitsplatz
-        Dim meinBenutzer As Benutzer = frmStart.angemeldeterBenutzer
-        If meinBenutzer Is Nothing OrElse Not meinBenutzer.hatBerechtigung(Benutzer.enumBerechtigungsOptionen.brkArbeitsplatzUebersicht) Then
+        Try
+            View_TreeviewArbeitsplatzTableAdapter1.FillByAlleEinheit(tabelle, frmStart.angemeldeteEinheit.ID)
+        Catch ex As Exception
             tabelle.Clear()
-        Else
-            Dim einheit As Integer? = Nothing
-            If frmStart.angemeldeteEinheit IsNot Nothing Then einheit = frmStart.angemeldeteEinheit.ID
-            Try
-                View_TreeviewArbeitsplatzTableAdapter1.FillByAlleEinheit(tabelle, einheit)
-            Catch ex As Exception
-                tabelle.Clear()
-                MsgBox("Fehler beim Einlesen der Übersicht (Code UE62). Fehler Beschreibung: " & ex.Message)
-            End Try
-        End If
+            MsgBox("Fehler beim Einlesen der Übersicht (Code UE62). Fehler Beschreibung: " & ex.Message)
+        End Try
         GridControlUebersicht.RefreshDataSource()
-
-        Dim titel As String = "Übersicht aller Arbeitspapiere"
-        If frmStart.angemeldeteEinheit IsNot Nothing AndAlso Not String.IsNullOrEmpty(frmStart.angemeldeteEinheit.Name) Then
-            titel &= " - " & frmStart.angemeldeteEinheit.Name
-        End If
-        LabelControlTitel.Text = titel & " (" & tabelle.Count & ")"
+        LabelControlTitel.Text = "Übersicht aller Arbeitspapiere - " & frmStart.angemeldeteEinheit.Name & " (" & tabelle.Count & ")"
     End Sub
 
     ''' <summary>
     ''' ID (in [Arbeitshilfen]) of the focused paper, 0 when the list is empty.
     ''' </summary>
-    Public Function fokussierteArbeitshilfeID() As Integer
+    Private Function fokussierteArbeitshilfeID() As Integer
         If GridViewUebersicht.RowCount = 0 Then Return 0
         Dim wert As Object = GridViewUebersicht.GetRowCellValue(GridViewUebersicht.FocusedRowHandle, "ID")
         If wert Is Nothing OrElse IsDBNull(wert) Then Return 0
@@ -83,7 +61,7 @@ Public Class UCArbeitsplatzUebersicht
     ''' <summary>
     ''' Opens the focused paper read-only; the overview never locks or changes a paper.
     ''' </summary>
-    Public Sub APOeffnen()
+    Private Sub APOeffnen()
         Dim id As Integer = fokussierteArbeitshilfeID()
         If id <= 0 OrElse frmStart.angemeldeterBenutzer Is Nothing Then Exit Sub
         Dim ah As New Arbeitshilfe(id, frmStart.angemeldeterBenutzer)
@@ -91,7 +69,7 @@ Public Class UCArbeitsplatzUebersicht
         myfrmWord.Show()
     End Sub
 
-    Public Sub APHistorie()
+    Private Sub APHistorie()
         Dim id As Integer = fokussierteArbeitshilfeID()
         If id <= 0 Then Exit Sub
         zeigeDialog(New frmHistorie(id))
@@ -109,9 +87,10 @@ Public Class UCArbeitsplatzUebersicht
 
 #Region "Export"
     ''' <summary>
-    ''' Asks for format and path in frmExportGrid and writes the list there.
+    ''' Asks for format (Excel, PDF or CSV, in the order frmExportGrid offers them) and path in
+    ''' frmExportGrid and writes the shown list there through the grid's export.
     ''' </summary>
-    Public Sub ListeExportieren()
+    Private Sub ListeExportieren()
         Using saveFileDialog1 As New SaveFileDialog
             Dim speichern As Boolean = False
             Dim myfrmExport As New frmExportGrid(saveFileDialog1, speichern)
@@ -119,40 +98,20 @@ Public Class UCArbeitsplatzUebersicht
             If Not myfrmExport._speichern Then Exit Sub
 
             Dim pfad As String = myfrmExport.TextEdit1.Text
-            Dim format As enumExportFormat
-            Select Case myfrmExport.ComboBoxEdit1.SelectedIndex
-                Case 1
-                    format = enumExportFormat.PDF
-                Case 2
-                    format = enumExportFormat.CSV
-                Case Else
-                    format = enumExportFormat.Excel
-            End Select
-            ListeExportieren(pfad, format)
+            Try
+                Select Case myfrmExport.ComboBoxEdit1.SelectedIndex
+                    Case 1
+                        GridControlUebersicht.ExportToPdf(pfad)
+                    Case 2
+                        GridControlUebersicht.ExportToCsv(pfad)
+                    Case Else
+                        GridControlUebersicht.ExportToXlsx(pfad)
+                End Select
+            Catch ex As Exception
+                MsgBox("Fehler beim Exportieren der Liste (Code UE152). Fehler Beschreibung: " & ex.Message)
+            End Try
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Writes the shown list to pfad as xlsx, pdf or csv file through the grid's export. Returns
-    ''' False (after a message) when the file cannot be written.
-    ''' </summary>
-    Public Function ListeExportieren(pfad As String, format As enumExportFormat) As Boolean
-        If String.IsNullOrEmpty(pfad) Then Return False
-        Try
-            Select Case format
-                Case enumExportFormat.PDF
-                    GridControlUebersicht.ExportToPdf(pfad)
-                Case enumExportFormat.CSV
-                    GridControlUebersicht.ExportToCsv(pfad)
-                Case Else
-                    GridControlUebersicht.ExportToXlsx(pfad)
-            End Select
-            Return True
-        Catch ex As Exception
-            MsgBox("Fehler beim Exportieren der Liste (Code UE152). Fehler Beschreibung: " & ex.Message)
-            Return False
-        End Try
-    End Function
 #End Region
 
 #Region "Bedienung"

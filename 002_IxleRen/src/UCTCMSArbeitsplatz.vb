@@ -14,7 +14,7 @@ Public Class UCTCMSArbeitsplatz
     ''' The three lists of the ribbon group "Übersicht": all papers the user edits, the released
     ''' papers the user has to control, and the papers due for re-examination.
     ''' </summary>
-    Public Enum enumFilter
+    Private Enum enumFilter
         kein = 0
         Kontrolle = 1
         Wiederaufnahme = 2
@@ -223,7 +223,7 @@ Public Class UCTCMSArbeitsplatz
     ''' <summary>
     ''' ID (in [Arbeitshilfen]) of the focused paper, 0 when the list is empty.
     ''' </summary>
-    Public Function fokussierteArbeitshilfeID() As Integer
+    Private Function fokussierteArbeitshilfeID() As Integer
         If GridViewArbeitsplatz.RowCount = 0 Then Return 0
         Dim wert As Object = GridViewArbeitsplatz.GetRowCellValue(GridViewArbeitsplatz.FocusedRowHandle, "ID")
         If wert Is Nothing OrElse IsDBNull(wert) Then Return 0
@@ -379,7 +379,7 @@ Public Class UCTCMSArbeitsplatz
     ''' read from its file and written with the release to the paper and the board rows, then the
     ''' file is saved as a new version with its history, as FrmWord does after FERTIG.
     ''' </summary>
-    Public Sub Freigeben(ah As Arbeitshilfe)
+    Private Sub Freigeben(ah As Arbeitshilfe)
         ah.istFreigegeben = True
         ah.AHStatus = Arbeitshilfe.DateiStatus.gespeichert
         ah.LetzteAenderungAM = Date.Now
@@ -392,7 +392,7 @@ Public Class UCTCMSArbeitsplatz
     ''' <summary>
     ''' Stamps the control with now and the user on the paper and on its board rows.
     ''' </summary>
-    Public Sub KontrolleBestaetigen(ah As Arbeitshilfe)
+    Private Sub KontrolleBestaetigen(ah As Arbeitshilfe)
         ah.kontrolleAm = Now
         ah.Kontrollevon = ah.GeöffnetVon
         ah.UpdateKontrolle()
@@ -447,7 +447,7 @@ Public Class UCTCMSArbeitsplatz
     ''' file. That save clears the control in [Arbeitshilfen], so a control the paper had is
     ''' written back afterwards.
     ''' </summary>
-    Public Sub ZeileSpeichern(ah As Arbeitshilfe)
+    Private Sub ZeileSpeichern(ah As Arbeitshilfe)
         ah.LetzteAenderungAM = Date.Now
         ah.LetzteAenderungVON = ah.GeöffnetVon
         ah.UpdateDocinArbeitshilfen_ohne_Arbeitshilfe()
@@ -574,7 +574,7 @@ Public Class UCTCMSArbeitsplatz
     ''' Opens the focused attachment read-only: Word files in FrmWord(Ablage), other files with the
     ''' program the system associates with them.
     ''' </summary>
-    Public Sub AnlageOeffnen()
+    Private Sub AnlageOeffnen()
         Dim id As Integer = fokussierteAnlageID()
         If id <= 0 OrElse frmStart.angemeldeterBenutzer Is Nothing Then Exit Sub
         Dim myAblage As New Ablage(id, frmStart.angemeldeterBenutzer.Kuerzel, True)

@@ -53,7 +53,7 @@ Public Class frmHistorie
     ''' <summary>
     ''' ID of the focused history row, 0 when the list is empty.
     ''' </summary>
-    Public Function gewaehlteVersionID() As Integer
+    Private Function gewaehlteVersionID() As Integer
         If GridViewHistorie.RowCount = 0 Then Return 0
         Dim wert As Object = GridViewHistorie.GetRowCellValue(GridViewHistorie.FocusedRowHandle, "ID")
         If wert Is Nothing OrElse IsDBNull(wert) Then Return 0
@@ -65,9 +65,9 @@ Public Class frmHistorie
     ''' from [Arbeitshilfen_historie] and writes its file to a temp copy; FrmWord(ah, True) neither
     ''' locks it nor offers saving. The window belongs to this form and closes with it.
     ''' </summary>
-    Public Sub VersionOeffnen()
+    Private Sub VersionOeffnen()
         Dim id As Integer = gewaehlteVersionID()
-        If id <= 0 OrElse frmStart.angemeldeterBenutzer Is Nothing Then Exit Sub
+        If id <= 0 Then Exit Sub
         Dim ah As New Arbeitshilfe(id, frmStart.angemeldeterBenutzer, True, False)
         Dim myfrmWord As New FrmWord(ah, True)
         myfrmWord.Show(Me)
