@@ -268,6 +268,8 @@ Partial Public Class IXLERENDataSet3
 
         Private columnSortierung As Global.System.Data.DataColumn
 
+        Private columnDaten As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -424,6 +426,14 @@ Partial Public Class IXLERENDataSet3
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property DatenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDaten
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -506,6 +516,7 @@ Partial Public Class IXLERENDataSet3
             Me.columnletzteAenderung_von = MyBase.Columns("letzteAenderung von")
             Me.columnistFreigegeben = MyBase.Columns("istFreigegeben")
             Me.columnSortierung = MyBase.Columns("Sortierung")
+            Me.columnDaten = MyBase.Columns("Daten")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -541,6 +552,8 @@ Partial Public Class IXLERENDataSet3
             MyBase.Columns.Add(Me.columnistFreigegeben)
             Me.columnSortierung = New Global.System.Data.DataColumn("Sortierung", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSortierung)
+            Me.columnDaten = New Global.System.Data.DataColumn("Daten", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDaten)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = -1
@@ -879,6 +892,21 @@ Partial Public Class IXLERENDataSet3
             End Get
             Set
                 Me(Me.tableVorlagen.SortierungColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Daten() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableVorlagen.DatenColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Daten in Tabelle Vorlagen ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVorlagen.DatenColumn) = value
             End Set
         End Property
 

@@ -109,13 +109,9 @@ Public Class frmEditGesellschaft
         _myClickedHandle = myClickedHandle
         _org_strName = _myGrid.GetRowCellValue(_myClickedHandle, "Name")
         _org_strStrasse = _myGrid.GetRowCellValue(_myClickedHandle, "Adresse")
-        ' The grid shows postal code and city joined by a space in one cell, so the city is the
-        ' second word: "12345 Musterstadt" gives "Musterstadt". Only that one word is kept, and a
-        ' value without a space makes index 1 throw.
-        _org_strOrt = CStr(_myGrid.GetRowCellValue(_myClickedHandle, "Ort")).Split(CChar(" "))(1)
-        ' The postal code is the first word of the same joined form, so "12345 Musterstadt" gives
-        ' "12345".
-        _org_strPLZ = CStr(_myGrid.GetRowCellValue(_myClickedHandle, "PLZ")).Split(CChar(" "))(0)
+        ' The grid holds postal code and city in cells of their own, as the list and the save keep them.
+        _org_strOrt = CStr(_myGrid.GetRowCellValue(_myClickedHandle, "Ort"))
+        _org_strPLZ = CStr(_myGrid.GetRowCellValue(_myClickedHandle, "PLZ"))
         _org_strEMail = _myGrid.GetRowCellValue(_myClickedHandle, "Email")
         _org_strNotiz = _myGrid.GetRowCellValue(_myClickedHandle, "Notizen")
         _org_strBranche = _myGrid.GetRowCellValue(_myClickedHandle, "Branche")

@@ -207,6 +207,11 @@ Partial Public Class frmStart
         Else
 
         End If
+        'Wer noch angemeldet ist, wird abgemeldet
+        If BarButtonItemLogout.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then
+            angemeldeterBenutzer.abmelden()
+            abmelden()
+        End If
     End Sub
 
 #End Region
@@ -307,6 +312,9 @@ Partial Public Class frmStart
             ribbonControl1.SelectedPage = RibbonPage2
             'Benutzerberechtigungen für die Ribbonbuttons festlegen
             setberechtigungen(angemeldeterBenutzer)
+            'Sitzung erneuern, solange der Benutzer angemeldet ist
+            neuerthread = New System.Threading.Thread(AddressOf SitzungErneuern) With {.IsBackground = True}
+            neuerthread.Start()
         End If
 
     End Sub
@@ -319,6 +327,7 @@ Partial Public Class frmStart
     ''' are cleared before the title is reset to the version.
     ''' </summary>
     Private Sub abmelden()
+        If neuerthread IsNot Nothing AndAlso neuerthread.IsAlive Then neuerthread.Abort()
         setButtonDown(Nothing)
         Me.BarButtonItemLogout.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         Me.BarButtonItemLogin.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -341,8 +350,24 @@ Partial Public Class frmStart
 
     Private Sub BarButtonItemLogout_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLogout.ItemClick
 
+        angemeldeterBenutzer.abmelden()
         abmelden()
 
+    End Sub
+
+    ''' <summary>
+    ''' Erneuert die Sitzung des angemeldeten Benutzers, bevor andere Anmeldungen sie nach 15 Minuten
+    ''' löschen. Wacht alle 30 Sekunden auf, wie FrmWord.WordStart für die Sperre eines Dokuments.
+    ''' </summary>
+    Private Sub SitzungErneuern()
+        While (True)
+            System.Threading.Thread.Sleep(30000)
+            If angemeldeterBenutzer IsNot Nothing Then
+                If (Now - angemeldeterBenutzer.LastCheck).Minutes > 8 Then
+                    angemeldeterBenutzer.UpdateLastCheck()
+                End If
+            End If
+        End While
     End Sub
 
 #End Region

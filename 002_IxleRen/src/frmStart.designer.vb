@@ -962,6 +962,7 @@ Partial Class frmStart
         '
         'RibbonPageGroup3
         '
+        Me.RibbonPageGroup3.ItemLinks.Add(Me.BarButtonItem5)
         Me.RibbonPageGroup3.ItemLinks.Add(Me.BarButtonItemServerEmail)
         Me.RibbonPageGroup3.ItemLinks.Add(Me.BarButtonItemServer)
         Me.RibbonPageGroup3.Name = "RibbonPageGroup3"

@@ -115,6 +115,29 @@ Public Class GitterAnsichtenTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub Einheiten_BearbeitenZeigtPlzUndOrtWieGespeichert()
+        Dim kennung As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim orte = {"Musterstadt", "Bad Bramstedt"}
+        For Each ort In orte
+            Abfrage("insert into Einheit (Nr, Name, PLZ, Ort) values (98, @p0, '12345', @p1)", ort & " " & kennung, ort)
+        Next
+        Using m As New Meldungen, ansicht As New UCGesellschaftenListe, host As Form = Zeige(ansicht)
+            For Each ort In orte
+                Zeilenklick(ansicht.GridControl1, ZeileMit(ansicht.GridView1, "Name", ort & " " & kennung))
+                Dim gezeigt As String = Nothing
+                StartTests.MitDialog(Of frmEditGesellschaft)(Sub() ansicht.BtnEdit.PerformClick(),
+                                                             Sub(f)
+                                                                 gezeigt = f.TextEditPLZ.Text & "|" & f.TextEditOrt.Text
+                                                                 f.DialogResult = DialogResult.Cancel
+                                                             End Sub)
+                Assert.Equal("12345|" & ort, gezeigt)
+            Next
+            Assert.Empty(m.Texte)
+        End Using
+        Abfrage("delete from Einheit where Nr = 98")
+    End Sub
+
     ' ---- what the tests of both classes share: a host window, rows and clicks as a user makes them ----
 
     Friend Shared Function Zeige(ansicht As Control) As Form

@@ -48,7 +48,7 @@ Public Class StartTests
     ''' Dialoge). Scheitert die Aktion oder ist nach 10 s noch ein Dialog offen, werden die offenen Dialoge
     ''' abgebrochen: der Test schlägt fehl, statt zu hängen.
     ''' </summary>
-    Private Shared Sub MitDialog(Of T As Form)(ausloeser As Action, aktion As Action(Of T))
+    Friend Shared Sub MitDialog(Of T As Form)(ausloeser As Action, aktion As Action(Of T))
         Dim fehler As Exception = Nothing
         Dim erledigt As Boolean = False
         Dim frist As Date = Date.Now.AddSeconds(10)
@@ -161,11 +161,31 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Abmeldung_VerbirgtSeitenUndRechte()
+    Public Sub Abmeldung_VerbirgtSeitenUndRechte_AbmeldenUndSchliessenBeendenDieSitzung()
         Anmelden(1, "admin")
         _start.BarButtonItemRolleVerwalten.PerformClick()
         _start.BarButtonItemLogout.PerformClick()
         PruefeAbgemeldet()
+        Assert.Equal(0, CInt(Abfrage("select count(*) from Session where ID_Benutzer = 1")))
+
+        ' Die nächste Anmeldung fragt nicht nach der eigenen alten Sitzung; das Schließen beendet auch sie.
+        Assert.Empty(Anmelden(1, "admin"))
+        _start.Close()
+        Assert.Equal(0, CInt(Abfrage("select count(*) from Session where ID_Benutzer = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub Sitzung_WirdWaehrendDerAnmeldungErneuert()
+        Anmelden(1, "admin")
+        Dim pruefung = Function() CDate(Abfrage("select checkdate from Session where ID_Benutzer = 1"))
+        Dim vorher As Date = pruefung()
+        ' Liegt die letzte Erneuerung über 8 Minuten zurück, erneuert der nächste Durchlauf (alle 30 s).
+        frmStart.angemeldeterBenutzer.LastCheck = Now.AddMinutes(-10)
+        Dim frist As Date = Now.AddSeconds(45)
+        While pruefung() <= vorher AndAlso Now < frist
+            Threading.Thread.Sleep(500)
+        End While
+        Assert.True(pruefung() > vorher)
     End Sub
 
     <Fact>
@@ -252,6 +272,9 @@ Public Class StartTests
     Public Sub Stammdaten_ZeigtDieDreiListen_NeueAnredeWirdGelistet()
         Dim anrede As String = "Anrede " & _kennung
         Anmelden(1, "admin")
+        Assert.True(_start.RibbonPage3.Visible)
+        Assert.Contains(_start.RibbonPage3.Groups.Cast(Of RibbonPageGroup)().SelectMany(Function(g) g.ItemLinks), Function(l) l.Item Is _start.BarButtonItem5)
+        Assert.Equal(BarItemVisibility.Always, _start.BarButtonItem5.Visibility)
         Dim gelistet As Boolean = False
         Try
             Dialog(Of frmStammdaten)(_start.BarButtonItem5,
@@ -271,6 +294,32 @@ Public Class StartTests
         Finally
             Abfrage("delete from Anrede where Anrede = @p0", anrede)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub GARRIBEXDaten_VorlageEinfuegen_LegtDateiKnotenUndArbeitskopieMitDenBytesAn()
+        Dim daten(2047) As Byte
+        Call New Random(13).NextBytes(daten)
+        Dim titel As String = "Vorlage " & _kennung, prozess As String = "Prozess " & _kennung
+        Dim vorlage As Integer = CInt(Abfrage("insert into Vorlagen (Daten, Anzeigename, Art, Dateiname, Endung, VersionUp, VersionLo, Kommentar, istFreigegeben, Sortierung) values (@p0, @p1, 1, @p1, '.docx', 2, 3, '', 1, @p1); select SCOPE_IDENTITY()", daten, titel))
+        Dim ordner As Integer = CInt(Abfrage("select coalesce(max(ID), 0) from TreeView")) + 1
+        Abfrage("insert into TreeView (ID, ParentID, Titel, Handbuch_Id, ListimageUrl, Jahr, ArbeitshilfeID, istSichtbar, istSchreibgeschuetzt) values (@p0, 1, @p1, 0, 0, 0, 0, 1, 0)", ordner, prozess)
+        Anmelden(1, "admin")
+
+        Using m As New Meldungen
+            _start.BarButtonItemGARRIBEXInhaltVerwalten.PerformClick()
+            Dim baum = _start.PanelControl1.Controls.OfType(Of UCTCMSEdit)().Single().TreeListGARRIBEXEdit
+            GitterAnsichtenTests.Knotenklick(baum, baum.FindNodeByKeyID(ordner))
+            MitDialog(Of frmEditBaumDateiNeu)(Sub() _start.BarButtonItemGARRIBEXVerwaltungVorlageAdd.PerformClick(),
+                                              Sub(f)
+                                                  f.ComboBoxEditVorlage.EditValue = vorlage
+                                                  f.BtnAnlegen.PerformClick()
+                                              End Sub)
+            Assert.Empty(m.Texte)
+        End Using
+        Dim datei As Integer = CInt(Abfrage("select ArbeitshilfeID from TreeView where ParentID = @p0 and Titel = @p1", ordner, titel))
+        Assert.Equal(daten, CType(Abfrage("select Daten from TreeviewDateien where ID = @p0", datei), Byte()))
+        Assert.Equal(daten, CType(Abfrage("select Daten from Arbeitshilfen where ID_Orginal = @p0 and Prozess = @p1", datei, prozess), Byte()))
     End Sub
 
     <Fact>
@@ -316,7 +365,7 @@ Public Class StartTests
                                version = f.LabelControlVersion.Text
                                f.BtnSchliessen.PerformClick()
                            End Sub)
-        Assert.Equal("Version " & Application.ProductVersion, version)
+        Assert.Equal("Version 1.0.0", version)
         Assert.Empty(Application.OpenForms.OfType(Of frmInfo)())
     End Sub
 

@@ -145,6 +145,7 @@ Namespace IXLERENDataSet3TableAdapters
             tableMapping.ColumnMappings.Add("letzteAenderung von", "letzteAenderung von")
             tableMapping.ColumnMappings.Add("istFreigegeben", "istFreigegeben")
             tableMapping.ColumnMappings.Add("Sortierung", "Sortierung")
+            tableMapping.ColumnMappings.Add("Daten", "Daten")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
 
@@ -163,14 +164,14 @@ Namespace IXLERENDataSet3TableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT ID, Anzeigename, Art, Dateiname, Endung, Eingespielt, VersionUp, VersionL"& _ 
                 "o, Kommentar, [Erstellt am], [Erstellt von], [letzteAenderung am], [letzteAender"& _ 
-                "ung von], istFreigegeben, Sortierung FROM Vorlagen ORDER BY Sortierung, Anzeigen"& _ 
+                "ung von], istFreigegeben, Sortierung, Daten FROM Vorlagen ORDER BY Sortierung, Anzeigen"& _ 
                 "ame"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT ID, Anzeigename, Art, Dateiname, Endung, Eingespielt, VersionUp, VersionL"& _ 
                 "o, Kommentar, [Erstellt am], [Erstellt von], [letzteAenderung am], [letzteAender"& _ 
-                "ung von], istFreigegeben, Sortierung FROM Vorlagen WHERE (istFreigegeben = 1) OR"& _ 
+                "ung von], istFreigegeben, Sortierung, Daten FROM Vorlagen WHERE (istFreigegeben = 1) OR"& _ 
                 "DER BY Sortierung, Anzeigename"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
         End Sub
