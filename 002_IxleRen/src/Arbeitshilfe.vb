@@ -174,6 +174,8 @@ Public Class Arbeitshilfe
                 _Risiko_gering = True
             Case Risikohoehe.mittel
                 _Risiko_mittel = True
+            Case Risikohoehe.Hoch
+                _Risiko_hoch = True
         End Select
 
     End Sub
@@ -408,8 +410,8 @@ Public Class Arbeitshilfe
         _geöffnetVon = geöffnetVonBenutzer.Kuerzel
         _geöffnetVonBenutzer = geöffnetVonBenutzer
         _Treeview_ParentID = 0
-        _InBenutzung = APinBenutzung()
         loescheInaktiveArbeitshilfen()
+        _InBenutzung = APinBenutzung()
         LadeDateiInformationen()
         ladeAusBearbeiteteArbeitshilfen()
     End Sub
@@ -447,8 +449,8 @@ Public Class Arbeitshilfe
 
         _Treeview_ParentID = 0
         _geöffnetVonBenutzer = geöffnetVonBenutzer
-        _InBenutzung = APinBenutzung()
         loescheInaktiveArbeitshilfen()
+        _InBenutzung = APinBenutzung()
         LadeDateiInformationen()
         ladeAusBearbeiteteArbeitshilfen()
         lade_Informationen_ausBoard()
@@ -469,8 +471,8 @@ Public Class Arbeitshilfe
 
         _Treeview_ParentID = 0
         _geöffnetVonBenutzer = Nothing
-        _InBenutzung = APinBenutzung()
         loescheInaktiveArbeitshilfen()
+        _InBenutzung = APinBenutzung()
         LadeDateiInformationen()
         ladeAusBearbeiteteArbeitshilfen()
 
@@ -488,8 +490,8 @@ Public Class Arbeitshilfe
 
         _Treeview_ParentID = 0
         _geöffnetVonBenutzer = geöffnetVonBenutzer
-        _InBenutzung = APinBenutzung()
         loescheInaktiveArbeitshilfen()
+        _InBenutzung = APinBenutzung()
         LadeDateiInformationen()
         ladeAusBearbeiteteArbeitshilfen()
 
@@ -859,8 +861,8 @@ Public Class Arbeitshilfe
     ''' document is scanned and nothing changes.
     ''' </summary>
     Private Sub LadeDateiVariablen()
-        Dim myRTF = New RichEditControl
-        If System.IO.File.Exists(DateiPfad) Then myRTF.LoadDocument(DateiPfad, DocumentFormat.Doc)
+        Using myRTF As New RichEditControl
+        If System.IO.File.Exists(DateiPfad) Then myRTF.LoadDocument(DateiPfad, If(Path.GetExtension(DateiPfad).ToLower() = ".docx", DocumentFormat.OpenXml, DocumentFormat.Doc))
         myRTF.Document.Selection.BeginUpdateDocument()
 
         With myRTF.Document
@@ -909,7 +911,7 @@ Public Class Arbeitshilfe
         ' the external name and cell (1,1) as the contact. With several such tables, the last one
         ' wins.
         For Each table In tables
-            If table.FirstRow.Cells.Count = 2 Then
+            If table.FirstRow.Cells.Count = 2 AndAlso table.Rows.Count >= 2 Then
                 Dim cell As DevExpress.XtraRichEdit.API.Native.TableCell = table(0, 0)
                 Dim str As String = myRTF.Document.GetText(cell.ContentRange)
                 If str = "Name:" Then
@@ -924,6 +926,7 @@ Public Class Arbeitshilfe
 
             End If
         Next
+        End Using
 
     End Sub
 
@@ -1123,6 +1126,7 @@ Public Class Arbeitshilfe
                         stream = New FileStream(ApplicationPath & "\" & Random & "_" & myFilename & _Endung, FileMode.OpenOrCreate, FileAccess.Write)
 
                         writer = New BinaryWriter(stream)
+                        Using writer
                         lStartPos = 0
 
                         ' Read bytes (chunk) into the buffer (array):
@@ -1145,6 +1149,7 @@ Public Class Arbeitshilfe
                         writer.Flush()
                         writer.Close()
                         stream.Close()
+                        End Using
 
                         _Anzeigename = SqlReader.GetString(3).ToString
 
@@ -1246,9 +1251,10 @@ Public Class Arbeitshilfe
                         myFilename = SqlReader.GetString(0).ToString()
                         _Dateiname = myFilename
 
-                        stream = New FileStream(ApplicationPath & "\" & myFilename, FileMode.OpenOrCreate, FileAccess.Write)
+                        stream = New FileStream(ApplicationPath & "\" & myFilename, FileMode.Create, FileAccess.Write)
 
                         writer = New BinaryWriter(stream)
+                        Using writer
                         lStartPos = 0
 
                         ' Read bytes (chunk) into the buffer (array):
@@ -1266,6 +1272,7 @@ Public Class Arbeitshilfe
                         writer.Flush()
                         writer.Close()
                         stream.Close()
+                        End Using
                     End While
 
                     DateiPfad = ApplicationPath & "\" & myFilename
@@ -1751,7 +1758,7 @@ Public Class Arbeitshilfe
                 Cmd.Parameters.AddWithValue("@VersionLo", _VersionLo)
                 Cmd.Parameters.AddWithValue("@Kommentar", _Kommentar)
                 Cmd.Parameters.AddWithValue("@Erstelltam", _ErstelltAM)
-                Cmd.Parameters.AddWithValue("@Erstelltvon", _geöffnetVon)
+                Cmd.Parameters.AddWithValue("@Erstelltvon", If(_ErstelltVon, _geöffnetVon))
                 If mitDataSave Then
                     _LetzteAenderungAM = Date.Now()
                     _LetzteAenderungVON = _geöffnetVon
@@ -2202,6 +2209,7 @@ SELECT
                     _IstNeu = False
                 Catch ex As Exception
                     MsgBox("Fehler beim Speichern (Code AH2281).")
+                    Exit Sub
                 End Try
 
             End Using
@@ -2844,14 +2852,14 @@ SELECT [ID]
 
 
     ''' <summary>
-    ''' Exports a copy to myPath. The copy is loaded as .doc and stamped with the exporter, export
+    ''' Exports a copy to myPath. The copy is loaded in the format of its source file and stamped with the exporter, export
     ''' time, module and version as custom properties, plus the title. It is then saved to the same
     ''' path as OpenXml, whatever extension myPath has.
     ''' </summary>
     Public Sub speichereArbeitshilfe(ByVal myPath As String)
         FileSystem.FileCopy(_DateiPfad, myPath)
-        Dim myRTF = New DevExpress.XtraRichEdit.RichEditControl
-        If System.IO.File.Exists(DateiPfad) Then myRTF.LoadDocument(myPath, DocumentFormat.Doc)
+        Using myRTF As New DevExpress.XtraRichEdit.RichEditControl
+        If System.IO.File.Exists(DateiPfad) Then myRTF.LoadDocument(myPath, If(Path.GetExtension(_DateiPfad).ToLower() = ".docx", DocumentFormat.OpenXml, DocumentFormat.Doc))
 
         With myRTF.Document
             .BeginUpdate()
@@ -2869,6 +2877,7 @@ SELECT [ID]
             .SaveDocument(myPath, DocumentFormat.OpenXml)
 
         End With
+        End Using
 
     End Sub
 
@@ -3006,6 +3015,7 @@ SELECT [ID]
                     _IstNeu = False
                 Catch ex As Exception
                     MsgBox("Fehler beim Speichern (Code AH3205).")
+                    Exit Sub
                 End Try
             End Using
 
@@ -3243,6 +3253,7 @@ SELECT [ID]
                     ' here.
                     HauptParentID = OrginalCMD.ExecuteScalar
                 Catch ex As Exception
+                    HauptParentID = 0
                     Console.WriteLine(ex.Message)
                 End Try
 
