@@ -198,6 +198,8 @@ Public Class Arbeitshilfe_Handbuch
                 _Risiko_gering = True
             Case Risikohoehe.mittel
                 _Risiko_mittel = True
+            Case Risikohoehe.Hoch
+                _Risiko_hoch = True
 
         End Select
 
@@ -641,7 +643,7 @@ Public Class Arbeitshilfe_Handbuch
     Public Sub speichereArbeitshilfe(myPath As String)
         Dim fs As FileStream
         Dim lngReceivedSize As Long = 0
-        fs = New FileStream(myPath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+        fs = New FileStream(myPath, IO.FileMode.Create, IO.FileAccess.Write)
         _Daten.CopyTo(fs)
         fs.Close()
 
@@ -757,8 +759,9 @@ Public Class Arbeitshilfe_Handbuch
                     While SqlDataReader1.Read()
                         strDateiname = SqlDataReader1.GetString(0).ToString
                         _Dateiname = strDateiname
-                        fs = New FileStream(strTempFolder & "\" & strDateiname, FileMode.OpenOrCreate, FileAccess.Write)
+                        fs = New FileStream(strTempFolder & "\" & strDateiname, FileMode.Create, FileAccess.Write)
                         outFile = New BinaryWriter(fs)
+                        Using outFile
 
                         dataOffset = 0
                         ' Reads in 100-byte chunks until one comes back short. For 250 bytes the
@@ -776,6 +779,7 @@ Public Class Arbeitshilfe_Handbuch
                         outFile.Flush()
                         outFile.Close()
                         fs.Close()
+                        End Using
 
                     End While
                     ' Set even when no row was read. It then is the folder plus a backslash, and
@@ -1649,13 +1653,13 @@ SELECT
                     _IstNeu = False
                 Catch ex As Exception
                     MsgBox("Fehler beim Speichern (Code SDEA1638).")
+                    Exit Sub
                 End Try
 
 
             End Using
 
-            ' The statements from here on run even when the insert above failed. In that case they
-            ' use whatever _intArbeitshilfeTCMSID already held.
+            ' The statements from here on run only when the insert above succeeded.
             mySqlString = "Update Arbeitshilfen set ID_Edit = @1 where ID=@2"
             Using mySQLCommand As New SqlCommand
 
@@ -2486,12 +2490,12 @@ SELECT [ID]
                     _IstNeu = False
                 Catch ex As Exception
                     MsgBox("Fehler beim Speichern (Code SDIA2562).")
+                    Exit Sub
                 End Try
             End Using
 
 
-            ' The board update runs after the insert even if the insert failed. In that case it
-            ' uses whatever _intArbeitshilfeID held before.
+            ' The board update runs only after a successful insert.
             If _istFreigegeben Then
                 If _ArbeitshilfenArt = Arbeitshilfe_Handbuch.Art.Arbeitshilfe Then
 
