@@ -141,12 +141,10 @@ Public Class Benutzer
     Public Shared Sub ladeBenutzerNamen(ByRef mydr As SqlClient.SqlDataReader)
         Dim CRMCONNSTRING As String = My.Settings.IXLEREN_ConnectionString
         Dim dt As New DataTable
-        Using myConnection As New SqlConnection(CRMCONNSTRING)
-            Using mycommand As New SqlCommand("Select name, profil_id from UserProfile order by name", myConnection)
-                myConnection.Open()
-                mydr = mycommand.ExecuteReader
-                myConnection.Close()
-            End Using
+        Dim myConnection As New SqlConnection(CRMCONNSTRING)
+        Using mycommand As New SqlCommand("Select name, profil_id from UserProfile order by name", myConnection)
+            myConnection.Open()
+            mydr = mycommand.ExecuteReader(CommandBehavior.CloseConnection)
         End Using
     End Sub
     Public Property LastCheck() As Date
