@@ -45,8 +45,8 @@ Public Class FrmSave
                 DateEditWiederaufnahme.DateTime = _Arbeitspapier.WiederauflageAM.ToShortDateString
                 TextEditWiederaufnahmeDurch.EditValue = _Arbeitspapier.WiederaufnahmeDurch
             Else
-                ' With Intervall 6, the proposed date is today plus 6 days plus 3 months.
-                Dim aDate = Now.AddDays(_Arbeitspapier.Intervall)
+                ' With Intervall 6, the proposed date lies 6 + 3 = 9 months from now.
+                Dim aDate = Now.AddMonths(_Arbeitspapier.Intervall)
                 DateEditWiederaufnahme.EditValue = aDate.AddMonths(3)
                 DateEditWiederaufnahme.DateTime = aDate.AddMonths(3)
 

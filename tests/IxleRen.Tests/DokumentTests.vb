@@ -142,7 +142,7 @@ Public Class DokumentTests
         Assert.Equal("geändert " & _kennung, CStr(Abfrage("select Kommentar from Arbeitshilfen where ID = @p0", id)))
         Assert.Equal("admin", CStr(Abfrage("select [letzteAenderung von] from Arbeitshilfen where ID = @p0", id)))
         Assert.InRange(CDate(Abfrage("select [letzteAenderung am] from Arbeitshilfen where ID = @p0", id)), Now.AddMinutes(-2), Now.AddMinutes(1))
-        Assert.InRange(CDate(Abfrage("select [Wiederaufnahme am] from Arbeitshilfen where ID = @p0", id)), Now.AddMonths(3), Now.AddMonths(3).AddDays(4))
+        Assert.InRange(CDate(Abfrage("select [Wiederaufnahme am] from Arbeitshilfen where ID = @p0", id)), Now.AddMonths(6).AddMinutes(-2), Now.AddMonths(6))
         Assert.Contains("Prüfschritt " & _kennung, CStr(Abfrage("select InhaltSuche from Arbeitshilfen where ID = @p0", id)))
         ' The saved version is also the new history entry.
         Assert.Equal(gespeichert, CType(Abfrage("select Daten from Arbeitshilfen_historie where ID_ARBEITSHILFE = @p0", id), Byte()))
