@@ -102,9 +102,8 @@ Partial Public Class FrmWord
                 _myUCTCMSArbeitsplatz.RefreshListbyAH(_myArbeitspapier)
             End If
 
-            ' The paper is unlocked before the user is asked, whatever the answer. The prompt
+            ' The paper is unlocked after the user is asked, unless the close is cancelled. The prompt
             ' appears only for an editable, modified document whose status is "geöffnet".
-            _myArbeitspapier.entsperreAP()
             If RichEditControl1.ReadOnly = True Then
                 e.Cancel = False
             Else
@@ -117,6 +116,7 @@ Partial Public Class FrmWord
                     End If
                 End If
             End If
+            If Not e.Cancel Then _myArbeitspapier.entsperreAP()
 
         End If
     End Sub
@@ -250,7 +250,8 @@ Partial Public Class FrmWord
                     Exit Sub
                 End If
 
-                RichEditControl1.Document.Selection.BeginUpdateDocument()
+                Dim selRange As DocumentRange = RichEditControl1.Document.Selection
+                Dim selSubDocument As SubDocument = selRange.BeginUpdateDocument()
 
 
                 ' A "Geändert" comment is added to a checkbox only while change tracking is on and
@@ -322,7 +323,7 @@ Partial Public Class FrmWord
                     ' exactly "Name:". The name comes from row 0 and the contact from row 1, so
                     ' the table needs at least two rows. A later matching table overwrites an
                     ' earlier one.
-                    If table.FirstRow.Cells.Count = 2 Then
+                    If table.FirstRow.Cells.Count = 2 AndAlso table.Rows.Count >= 2 Then
                         Dim tableCell As TableCell = table(0, 0)
                         Dim mystr As String = doc.GetText(tableCell.ContentRange)
                         If mystr = "Name:" Then
@@ -337,6 +338,7 @@ Partial Public Class FrmWord
 
                 Next
 
+                selRange.EndUpdateDocument(selSubDocument)
                 doc.SaveDocument(_myArbeitspapier.DateiPfad, DocumentFormat.OpenXml)
                 _myArbeitspapier.AHStatus = Arbeitshilfe.DateiStatus.geöffnet
 
@@ -447,7 +449,7 @@ Partial Public Class FrmWord
     End Sub
     Private Sub FrmWord_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' neuerthread must be assigned before the form closes.
-        If neuerthread.IsAlive = True Then
+        If Not e.Cancel AndAlso neuerthread.IsAlive = True Then
             neuerthread.Abort()
         End If
     End Sub

@@ -485,14 +485,15 @@ namespace DevExpress.XtraRichEdit.API.Native
         internal readonly SubDocument Owner;
         internal readonly W.Table Element;
         internal Table(SubDocument owner, W.Table element) { Owner = owner; Element = element; }
-        List<W.TableRow> Rows => TextMap.Rows(Element).ToList();
-        public TableRow FirstRow => new TableRow(this, Rows.FirstOrDefault());
+        List<W.TableRow> RowElements => TextMap.Rows(Element).ToList();
+        public TableRowCollection Rows => new TableRowCollection(RowElements.Count);
+        public TableRow FirstRow => new TableRow(this, RowElements.FirstOrDefault());
 
         public TableCell this[int row, int column]
         {
             get
             {
-                var rows = Rows;
+                var rows = RowElements;
                 if (row < 0 || row >= rows.Count) throw new ArgumentOutOfRangeException(nameof(row));
                 var cells = TextMap.CellsOf(rows[row]).ToList();
                 if (column < 0 || column >= cells.Count) throw new ArgumentOutOfRangeException(nameof(column));
@@ -505,6 +506,12 @@ namespace DevExpress.XtraRichEdit.API.Native
     {
         internal TableRow(Table table, W.TableRow element) { Cells = new TableCellCollection(element == null ? 0 : TextMap.CellsOf(element).Count()); }
         public TableCellCollection Cells { get; }
+    }
+
+    public class TableRowCollection
+    {
+        internal TableRowCollection(int count) { Count = count; }
+        public int Count { get; }
     }
 
     public class TableCellCollection
