@@ -267,9 +267,9 @@ Partial Public Class FrmWord
             System.Threading.Thread.Sleep(30000)
             If Me._myArbeitspapier IsNot Nothing Then
                 If _myArbeitspapier.InBenutzung Then
-                    ' Minutes is the 0–59 minutes part of the span. With 8 min 59 s it is 8 and
-                    ' nothing happens; at 9 min it is 9 and the check is renewed on this pass.
-                    If (Now - _myArbeitspapier.Lastcheck).Minutes > 8 Then
+                    ' TotalMinutes is the whole span in minutes. With 8 min 59 s it is below 9 and
+                    ' nothing happens; past 9 min the check is renewed on this pass.
+                    If (Now - _myArbeitspapier.Lastcheck).TotalMinutes >= 9 Then
                         _myArbeitspapier.UpdateLastCheck()
                     End If
                 End If
