@@ -8,6 +8,8 @@ Imports DevExpress.Utils.Drawing
 Public Class MyFormPainter
     Inherits FormPainter
 
+    Private Shared ReadOnly captionFont As New Font("Arial", 11, FontStyle.Bold)
+
     Public Sub New(ByVal owner As Control, ByVal provider As ISkinProvider)
         MyBase.New(owner, provider)
     End Sub
@@ -23,7 +25,7 @@ Public Class MyFormPainter
             Exit Sub
         End If
         Dim app As New DevExpress.Utils.AppearanceObject(GetDefaultAppearance())
-        app.Font = New Font("Arial", 11, FontStyle.Bold)
+        app.Font = captionFont
         app.ForeColor = Color.White
         app.TextOptions.Trimming = DevExpress.Utils.Trimming.EllipsisCharacter
         ' Keeps the full width of the text area and centres one line of text vertically inside it.
