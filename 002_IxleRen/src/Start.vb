@@ -57,6 +57,7 @@ Public Class Start
         Dim frmLoginFormular As New frmLogin()
 
         frmLoginFormular.ShowDialog()
+        frmLoginFormular.Dispose()
         Exit Sub
     End Sub
 
