@@ -4,7 +4,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 
 Public Class UCAnlageA
 
-    Private emptyEditor As DevExpress.XtraEditors.Repository.RepositoryItem
+    Private emptyEditor As New DevExpress.XtraEditors.Repository.RepositoryItem
 
     Public Sub New()
 
