@@ -334,19 +334,22 @@ Public Class UCArbeitshilfeZuordnen
         Dim sCon As String = My.Settings.IXLEREN_ConnectionString
 
         Dim dt As DataTable = New DataTable()
-        Dim connection As New SqlClient.SqlConnection(sCon)
+        Using connection As New SqlClient.SqlConnection(sCon)
 
         Dim adapter As SqlClient.SqlDataAdapter
         connection.Open()
         adapter = New SqlClient.SqlDataAdapter("Select Benutzer.* from Benutzer order by Nachname", connection)
 
-        adapter.Fill(dt)
+        Using adapter
+            adapter.Fill(dt)
+        End Using
 
         ' With no users the DataSource is not set, so the grid keeps whatever it showed before.
         If dt.Rows.Count > 0 Then
             GridControl1.DataSource = dt
         End If
         connection.Close()
+        End Using
     End Sub
 
     Private Sub GridView1_Click(sender As Object, e As EventArgs) Handles GridView1.Click
@@ -491,7 +494,7 @@ Public Class UCArbeitshilfeZuordnen
 
         Catch ex As Exception
 
-            MsgBox("Halt")
+            e.Result = String.Compare(e.NodeValue1.ToString, e.NodeValue2.ToString)
             Exit Sub
 
         End Try
