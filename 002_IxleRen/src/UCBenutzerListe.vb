@@ -56,7 +56,7 @@ Public Class UCBenutzerListe
         Dim strConnect As String = My.Settings.IXLEREN_ConnectionString
         Dim DTB_Benu As New DataTable
 
-        Dim conn As New SqlClient.SqlConnection(strConnect)
+        Using conn As New SqlClient.SqlConnection(strConnect)
         conn.Open()
 
         Dim adapterBenu As New SqlClient.SqlDataAdapter("Select Benutzer.* from Benutzer order by Nachname", conn)
@@ -70,6 +70,8 @@ Public Class UCBenutzerListe
 
         End If
         conn.Close()
+        End Using
+        _klickedHandle = -1
 
     End Sub
 
@@ -82,6 +84,7 @@ Public Class UCBenutzerListe
         Dim frm = New frmEditBenutzerNeu(_klickedHandle, GridView1)
 
         frm.ShowDialog()
+        frm.Dispose()
 
         GridView1.RefreshRow(_klickedHandle)
 
@@ -118,6 +121,8 @@ Public Class UCBenutzerListe
         ' changed nothing.
         If rep.DoRefreshList Then ShowData()
         If rep.DoRefreshRollList Then refreshRollenListe()
+        f.Dispose()
+        rep.Dispose()
 
     End Sub
 
@@ -127,6 +132,8 @@ Public Class UCBenutzerListe
         f.ShowDialog()
         If rep.DoRefreshRollList Then refreshRollenListe()
         If rep.DoRefreshList Then ShowData()
+        f.Dispose()
+        rep.Dispose()
     End Sub
     Private Sub BarButtonItemNeu_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemNeu.ItemClick
         OpenNewUser()
@@ -175,6 +182,7 @@ Public Class UCBenutzerListe
                 Catch ex As Exception
 
                     MsgBox("Fehler beim Löschen (Code UCBL150). Fehlerbeschreibung: " & ex.Message & ").", vbCritical, "Fehler")
+                    Exit Sub
 
                 Finally
                     ' Connection schließen, da nicht mehr benötigt
