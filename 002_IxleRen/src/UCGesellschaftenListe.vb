@@ -54,15 +54,20 @@ Public Class UCGesellschaftenListe
         Dim myDataTable As New DataTable
         Dim myConnection As New SqlConnection(myConnectionStr)
         Dim myAdapter As SqlDataAdapter
-        myConnection.Open()
-        myAdapter = New SqlDataAdapter("Select Einheit.* from Einheit order by Name", myConnection)
-        myAdapter.Fill(myDataTable)
-        ' With zero rows the grid keeps its previous source, either the designer-bound Einheit
-        ' table or the last result.
-        If myDataTable.Rows.Count > 0 Then
-            GridControl1.DataSource = myDataTable
-        End If
-        myConnection.Close()
+        Try
+            myConnection.Open()
+            myAdapter = New SqlDataAdapter("Select Einheit.* from Einheit order by Name", myConnection)
+            myAdapter.Fill(myDataTable)
+            ' With zero rows the grid keeps its previous source, either the designer-bound Einheit
+            ' table or the last result.
+            If myDataTable.Rows.Count > 0 Then
+                GridControl1.DataSource = myDataTable
+            End If
+        Finally
+            myConnection.Close()
+        End Try
+        ' Row positions may have changed, so a row must be clicked again before editing.
+        _klickedHandle = -1
 
     End Sub
 
@@ -93,6 +98,8 @@ Public Class UCGesellschaftenListe
 
         s.ShowDialog()
         If f.DoRefreshList Then ShowData()
+        s.Dispose()
+        f.Dispose()
     End Sub
 
 #End Region
@@ -114,6 +121,8 @@ Public Class UCGesellschaftenListe
 
         s.ShowDialog()
         If f.DoRefreshList Then ShowData()
+        s.Dispose()
+        f.Dispose()
 
     End Sub
 
