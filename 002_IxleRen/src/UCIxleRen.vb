@@ -14,6 +14,7 @@ Public Class UCIxleRen
     ''' </summary>
     Private _klicked_NodeID As Int32 = 0
     Private emptyEditor As RepositoryItem
+    Private boldFont As Font
     Private _klicked_NodeIndex As Int32 = 0
     Friend aktualisieren As Boolean = False
 
@@ -31,12 +32,21 @@ Public Class UCIxleRen
     ''' CType of DBNull to Boolean would throw, so rows without isBold keep the default font.
     ''' </summary>
     Private Sub TreeList1_NodeCellStyle(ByVal sender As Object, ByVal e As GetCustomNodeCellStyleEventArgs) Handles TreeList1.NodeCellStyle
+        If (e.Column.FieldName = "NA" Or e.Column.FieldName = "Ja" Or e.Column.FieldName = "Nein" Or e.Column.FieldName = "ZF_J" Or e.Column.FieldName = "ZF_N") Then
+            If CType(e.Node.GetValue("NAVorhanden"), Boolean) = False Then
+                e.Appearance.BackColor = (System.Drawing.Color.FromArgb(240, 240, 240, 240))
+            Else
+                e.Appearance.BackColor = (System.Drawing.Color.White)
+            End If
+        End If
+
         If IsDBNull(e.Node.GetValue("isBold")) Then
             Exit Sub
         End If
 
         If CType(e.Node.GetValue("isBold"), Boolean) Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            If boldFont Is Nothing Then boldFont = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = boldFont
         End If
         If CType(e.Node.GetValue("isBold"), Boolean) Then
 
@@ -147,9 +157,6 @@ Public Class UCIxleRen
         If (e.Column.FieldName = "NA" Or e.Column.FieldName = "Ja" Or e.Column.FieldName = "Nein" Or e.Column.FieldName = "ZF_J" Or e.Column.FieldName = "ZF_N") Then
             If CType(e.Node.GetValue("NAVorhanden"), Boolean) = False Then
                 e.RepositoryItem = emptyEditor
-                e.Column.AppearanceCell.BackColor = (System.Drawing.Color.FromArgb(240, 240, 240, 240))
-            Else
-                e.Column.AppearanceCell.BackColor = (System.Drawing.Color.White)
             End If
         End If
         ' When KontrolleVorhanden is false, all date and person cells of the row are hidden.
@@ -331,7 +338,7 @@ Public Class UCIxleRen
         Dim X_Arbeitshilfe As Arbeitshilfe
 
         If X_TCMSAHID <> 0 Then
-            X_Arbeitshilfe = New Arbeitshilfe(X_TCMSAHID, CType(frmStart.angemeldeterBenutzer.BenutzerName, Integer), CStr(False), CStr(True))
+            X_Arbeitshilfe = New Arbeitshilfe(X_TCMSAHID, frmStart.angemeldeterBenutzer, False, True)
             X_Arbeitshilfe.IstNeu = False
 
         Else
@@ -396,6 +403,13 @@ Public Class UCIxleRen
 
     End Sub
 
+
+    Private Sub UCIxleRen_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
+        If boldFont IsNot Nothing Then
+            boldFont.Dispose()
+            boldFont = Nothing
+        End If
+    End Sub
 
     Private Sub UCIxleRen_GotFocus(sender As System.Object, e As System.EventArgs) Handles Me.GotFocus
         ' This repaints the board whenever the control regains focus.

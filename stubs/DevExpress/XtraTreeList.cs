@@ -63,8 +63,9 @@ namespace DevExpress.XtraTreeList
 
     public class GetCustomNodeCellStyleEventArgs : EventArgs
     {
-        internal GetCustomNodeCellStyleEventArgs(TreeListNode node, global::DevExpress.Utils.AppearanceObject appearance) { Node = node; Appearance = appearance; }
+        internal GetCustomNodeCellStyleEventArgs(TreeListNode node, TreeListColumn column, global::DevExpress.Utils.AppearanceObject appearance) { Node = node; Column = column; Appearance = appearance; }
         public global::DevExpress.Utils.AppearanceObject Appearance { get; private set; }
+        public TreeListColumn Column { get; private set; }
         public TreeListNode Node { get; private set; }
     }
 
@@ -777,7 +778,7 @@ namespace DevExpress.XtraTreeList
                 c.layoutWidth = c.ClampedWidth(OptionsView.AutoWidth && total > 0 && avail > 0 ? Math.Max(1, c.Width) * avail / total : c.Width);
         }
 
-        // Draws the whole row: selection background, then each shown column's cell. NodeCellStyle,
+        // Draws the whole row: selection background, then each shown column's cell. NodeCellStyle (per cell),
         // CustomNodeCellEdit and CustomDrawNodeCell are raised here as DevExpress raises them when painting.
         protected override void OnDrawNode(DrawTreeNodeEventArgs e)
         {
@@ -786,18 +787,11 @@ namespace DevExpress.XtraTreeList
             var cols = ShownColumns();
             LayoutColumns(cols);
             var rowFont = Appearance.Row.Font ?? Font;
-            var appearance = new global::DevExpress.Utils.AppearanceObject { Font = rowFont, ForeColor = ForeColor, BackColor = BackColor };
-            if (NodeCellStyle != null) Safe(() => NodeCellStyle(this, new GetCustomNodeCellStyleEventArgs(node, appearance)));
-            if (appearance.Font == null) appearance.Font = rowFont;
-
             bool selected = Selection.list.Contains(node) || node == focusedNode;
             var g = e.Graphics;
             var rowRect = new Rectangle(e.Bounds.X, e.Bounds.Y, Math.Max(e.Bounds.Width, ClientSize.Width - e.Bounds.X), e.Bounds.Height);
             Color back = selected ? (Focused || node == focusedNode ? SystemColors.Highlight : SystemColors.ControlLight) : BackColor;
-            Color fore = selected ? SystemColors.HighlightText : (appearance.ForeColor.IsEmpty ? ForeColor : appearance.ForeColor);
             using (var b = new SolidBrush(back)) g.FillRectangle(b, rowRect);
-            if (!selected) appearance.BackColor = back;
-            appearance.ForeColor = fore;
 
             var cache = new global::DevExpress.Utils.Drawing.GraphicsCache { Graphics = g };
             // Node images: GetSelectImage (no select image list here) and GetStateImage, whose index picks
@@ -828,6 +822,13 @@ namespace DevExpress.XtraTreeList
                 if (right <= left) continue;
                 var cell = new Rectangle(left, e.Bounds.Y, right - left, e.Bounds.Height);
                 string text = node.GetDisplayText(col.FieldName);
+                var appearance = new global::DevExpress.Utils.AppearanceObject { Font = rowFont, ForeColor = ForeColor, BackColor = back };
+                if (NodeCellStyle != null) Safe(() => NodeCellStyle(this, new GetCustomNodeCellStyleEventArgs(node, col, appearance)));
+                if (appearance.Font == null) appearance.Font = rowFont;
+                if (selected) appearance.BackColor = back;
+                else if (appearance.BackColor != back) using (var b = new SolidBrush(appearance.BackColor)) g.FillRectangle(b, cell);
+                Color fore = selected ? SystemColors.HighlightText : (appearance.ForeColor.IsEmpty ? ForeColor : appearance.ForeColor);
+                appearance.ForeColor = fore;
 
                 var edit = new GetCustomNodeCellEditEventArgs(node, col);
                 if (CustomNodeCellEdit != null) Safe(() => CustomNodeCellEdit(this, edit));
@@ -845,7 +846,7 @@ namespace DevExpress.XtraTreeList
                 TextRenderer.DrawText(g, draw.CellText ?? "", appearance.Font ?? rowFont, cell, fore,
                     TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis | TextFormatFlags.NoPrefix | TextFormatFlags.Left);
             }
-            if (cols.Count == 0) TextRenderer.DrawText(g, e.Node.Text, rowFont, rowRect, fore, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
+            if (cols.Count == 0) TextRenderer.DrawText(g, e.Node.Text, rowFont, rowRect, selected ? SystemColors.HighlightText : ForeColor, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
             e.DrawDefault = false;
             base.OnDrawNode(e);
         }
