@@ -7,6 +7,7 @@ Imports DevExpress.XtraBars
 
 Public Class UCIxleRenEdit
     Private nodeIDsToDelete As New List(Of Integer)
+    Private _boldFont As Font
     Const ID As String = "ID"
     Const PARENT_ID As String = "ParentID"
 
@@ -216,7 +217,8 @@ Public Class UCIxleRenEdit
         End If
 
         If CBool(e.Node.GetValue("isBold")) = True Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            If _boldFont Is Nothing Then _boldFont = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = _boldFont
         End If
     End Sub
 End Class
