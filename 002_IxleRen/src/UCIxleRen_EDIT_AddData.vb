@@ -92,6 +92,8 @@ Public Class UCIxleRen_EDIT_AddData
 
         ' Without an index nothing is written and the dialog stays open.
         If (TextEditReferenz.Text = "") Then Exit Sub
+        Dim strReihenfolge As String = getSortierString(TextEditReferenz.Text)
+        If (strReihenfolge = "") Then Exit Sub
 
 
         Dim strConn As String
@@ -202,7 +204,7 @@ Public Class UCIxleRen_EDIT_AddData
                 cmd.Parameters.AddWithValue("@Titel", strTitel)
                 cmd.Parameters.AddWithValue("@RefParentID", tmp_RefID)
                 ' The sort key is derived from the same index text that is stored in Referenz.
-                cmd.Parameters.AddWithValue("@Reihenfolge", getSortierString(TextEditReferenz.Text))
+                cmd.Parameters.AddWithValue("@Reihenfolge", strReihenfolge)
                 Try
                     cn.Open()
                     cmd.ExecuteNonQuery()
