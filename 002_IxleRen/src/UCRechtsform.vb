@@ -96,6 +96,7 @@ Public Class UCRechtsform
         If neu.DoRefreshList = 1 Then
             Call refresh_List()
         End If
+        neu.Dispose()
 
         ParentForm.Opacity = 1
     End Sub
@@ -112,6 +113,7 @@ Public Class UCRechtsform
             Call refresh_List()
         End If
 
+        neu.Dispose()
         ParentForm.Opacity = 1
     End Sub
 
