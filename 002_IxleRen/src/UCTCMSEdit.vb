@@ -27,6 +27,7 @@ Public Class UCTCMSEdit
     ''' </summary>
     Private _klicked_NodeID As Integer = 0
     Private _klicked_NodeIndex As Integer = 0
+    Private boldFont As Font
     Private _deleteAllNodes As Boolean = True
     Private treeListViewState As TreeListViewState
 
@@ -286,12 +287,12 @@ Public Class UCTCMSEdit
         Dim ParentNode_beforedelete As TreeListNode
 
         node = TreeListGARRIBEXEdit.FindNodeByID(_klicked_NodeID)
-        ' The parent is captured before Remove takes the node out of the tree; focus moves to this
-        ' parent afterwards.
-        ParentNode_beforedelete = node.ParentNode
         If node Is Nothing Then
             Exit Sub
         Else
+            ' The parent is captured before Remove takes the node out of the tree; focus moves to this
+            ' parent afterwards.
+            ParentNode_beforedelete = node.ParentNode
             Dim myNodesOperation = New MyNodesOperation(node, ID, nodeIDsToDelete)
             TreeListGARRIBEXEdit.NodesIterator.DoOperation(myNodesOperation)
             Dim sql As String = String.Empty
@@ -325,12 +326,14 @@ Public Class UCTCMSEdit
             ' Clears TreeViewDateien rows orphaned by the delete above.
             BereinigeTreeViewDateien()
 
-            TreeListGARRIBEXEdit.BeginUpdate()
-            TreeListGARRIBEXEdit.SetFocusedNode(ParentNode_beforedelete)
-            TreeListGARRIBEXEdit.SelectNode(ParentNode_beforedelete)
-            TreeListGARRIBEXEdit.EndUpdate()
-            _klicked_NodeID = ParentNode_beforedelete.Id
-            setMenue()
+            If ParentNode_beforedelete IsNot Nothing Then
+                TreeListGARRIBEXEdit.BeginUpdate()
+                TreeListGARRIBEXEdit.SetFocusedNode(ParentNode_beforedelete)
+                TreeListGARRIBEXEdit.SelectNode(ParentNode_beforedelete)
+                TreeListGARRIBEXEdit.EndUpdate()
+                _klicked_NodeID = ParentNode_beforedelete.Id
+                setMenue()
+            End If
         End If
 
     End Sub
@@ -530,9 +533,8 @@ Public Class UCTCMSEdit
     End Sub
 
     ''' <summary>
-    ''' BenutzerID has the same meaning as in UpdateDB_Bearbeiter. With a multi-selection, though,
-    ''' the insert branch runs even when the pair already exists, so an already assigned user is
-    ''' inserted again. And evaluates both operands, so the count query always runs.
+    ''' BenutzerID has the same meaning as in UpdateDB_Bearbeiter. With a multi-selection, pairs are
+    ''' likewise only added, never removed.
     ''' </summary>
     Private Sub UpdateDB_Kontrolle(AH_ID As String, BenutzerID As String, istMehrfachauswahl As Boolean)
         ' konstring
@@ -575,8 +577,10 @@ Public Class UCTCMSEdit
                             comm2.Connection = conn
                             Try
                                 conn.Open()
-                                If Convert.ToInt32(comm.ExecuteScalar()) > 0 And Not istMehrfachauswahl Then
-                                    comm3.ExecuteNonQuery()
+                                If Convert.ToInt32(comm.ExecuteScalar()) > 0 Then
+                                    If Not istMehrfachauswahl Then
+                                        comm3.ExecuteNonQuery()
+                                    End If
                                 Else
                                     comm2.ExecuteNonQuery()
                                 End If
@@ -891,8 +895,8 @@ Public Class UCTCMSEdit
 
     ''' <summary>
     ''' Removes the current working copy (ID_EDIT = 0) of the files behind the given Treeview IDs,
-    ''' then their editor and reviewer assignments. ExecuteScalar reads only the first matching ID.
-    ''' With no match, Convert.ToInt32(Nothing) gives 0, and that 0 is what gets passed on. If
+    ''' then their editor and reviewer assignments. Every matching ID is read and passed on; with
+    ''' no match, nothing is passed on. If
     ''' löscheArbeitshilfe throws, the two deletes after it are skipped.
     ''' </summary>
     Private Sub loescheAktuelleDateien(IDS As String)
@@ -912,8 +916,15 @@ Public Class UCTCMSEdit
                         comm.Connection = conn
                         Try
                             conn.Open()
-                            Dim IDT As Integer = Convert.ToInt32(comm.ExecuteScalar())
-                            Arbeitshilfe.löscheArbeitshilfe(IDT)
+                            Dim IDTs As New List(Of Integer)
+                            Using reader As SqlClient.SqlDataReader = comm.ExecuteReader()
+                                While reader.Read()
+                                    IDTs.Add(Convert.ToInt32(reader(0)))
+                                End While
+                            End Using
+                            For Each IDT As Integer In IDTs
+                                Arbeitshilfe.löscheArbeitshilfe(IDT)
+                            Next
 
                             comm1.ExecuteNonQuery()
                             comm2.ExecuteNonQuery()
@@ -1043,7 +1054,9 @@ Public Class UCTCMSEdit
         ' Selected Node
         If TreeListHitInfo.Node IsNot Nothing Then
             myIDArbeitshilfe = Convert.ToInt32(TreeListHitInfo.Node.GetValue("ArbeitshilfeID"))
-            myIDQA = Convert.ToInt32(TreeListHitInfo.Node.ParentNode.GetValue(ID))
+            If TreeListHitInfo.Node.ParentNode IsNot Nothing Then
+                myIDQA = Convert.ToInt32(TreeListHitInfo.Node.ParentNode.GetValue(ID))
+            End If
             myDateiname = Convert.ToString(TreeListHitInfo.Node.GetValue("Dateiname"))
         End If
 
@@ -1137,6 +1150,13 @@ Public Class UCTCMSEdit
         ' Bearbeitung zuweisen an
         ' Holt alle Namen von der Datenbank
         BarManager1.ForceInitialize()
+        For Each subItem As BarSubItem In {BarSubItem1, BarSubItem2, BarSubItem3}
+            For Each link As BarItemLink In subItem.ItemLinks.Cast(Of BarItemLink)().ToList()
+                Dim altesItem As BarItem = link.Item
+                BarManager1.Items.Remove(altesItem)
+                altesItem.Dispose()
+            Next
+        Next
         BarSubItem1.ClearLinks()
         BarSubItem2.ClearLinks()
         BarSubItem3.ClearLinks()
@@ -1177,10 +1197,10 @@ Public Class UCTCMSEdit
         End If
 
         ' leere BarChekbox
-        Dim myBarCheckBearbeitung As New BarCheckItem(New BarManager, False)
+        Dim myBarCheckBearbeitung As BarCheckItem = Nothing
 
-        Dim myBarCheckKontrolle As New BarCheckItem(New BarManager, False)
-        Dim myIntervall As New BarCheckItem(New BarManager, False)
+        Dim myBarCheckKontrolle As BarCheckItem = Nothing
+        Dim myIntervall As BarCheckItem = Nothing
         ' The "Zuordnung löschen" entry is offered only for a multi-selection or a node with
         ' children. Its Tag of 0 sends the Update methods into their remove-all branch.
         If istMehrfachauswahl Or node.HasChildren Then
@@ -1423,8 +1443,8 @@ Public Class UCTCMSEdit
         Dim _ID As Integer = CType(e.Node.GetValue(ID), Integer)
         ' Bold applies only to rows that have children and whose ID value is 0.
         If e.Node.HasChildren And _ID = 0 Then
-            Dim myFont As Font = e.Appearance.Font
-            e.Appearance.Font = New Font(myFont, FontStyle.Bold)
+            If boldFont Is Nothing Then boldFont = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = boldFont
         End If
 
     End Sub
