@@ -46,8 +46,9 @@ Public Class UCTCMSRolleListe
             Using Command As New SqlCommand("Select name, profil_id from UserProfile order by name", Connection)
                 Connection.Open()
                 Dim drZeilen As SqlDataReader = Command.ExecuteReader
+                DTZeilen.Load(drZeilen)
 
-                LookUpEditRolle.Properties.DataSource = drZeilen
+                LookUpEditRolle.Properties.DataSource = DTZeilen
                 LookUpEditRolle.Properties.DisplayMember = "name"
                 LookUpEditRolle.Properties.ValueMember = "profil_id"
 
@@ -92,7 +93,7 @@ Public Class UCTCMSRolleListe
         Dim DTZeilen As New DataTable
 
         Using Connection As New SqlConnection(myConnection)
-            Using Command As New SqlCommand("select Nachname + ', ' + Vorname from Benutzer where Nachname Not In (Select a.Nachname from Benutzer a, UserProfilMembers b, UserProfile c where a.id = b.user_id And b.profil_id = c.profil_id And c.profil_id = @newID )order by Nachname asc", Connection)
+            Using Command As New SqlCommand("select Nachname + ', ' + Vorname from Benutzer where id Not In (Select a.id from Benutzer a, UserProfilMembers b, UserProfile c where a.id = b.user_id And b.profil_id = c.profil_id And c.profil_id = @newID )order by Nachname asc", Connection)
                 Command.Parameters.AddWithValue("@newID", newID)
                 Connection.Open()
                 Dim DRZeilen As SqlDataReader = Command.ExecuteReader
@@ -185,6 +186,7 @@ Public Class UCTCMSRolleListe
                             .ExecuteNonQuery()
                         Catch ex As Exception
                             MsgBox("Fehler beim Speichern des Benutzers in seiner Rolle.")
+                            Continue For
                         End Try
 
                     End With
@@ -218,7 +220,7 @@ Public Class UCTCMSRolleListe
 
         Next
 
-        Dim strSQL As String = "delete from UserProfilMembers where profil_id = @1 and user_id = (select ID from Benutzer where Benutzer.Nachname + ', '+ Benutzer.Vorname =@2)"
+        Dim strSQL As String = "delete from UserProfilMembers where profil_id = @1 and user_id in (select ID from Benutzer where Benutzer.Nachname + ', '+ Benutzer.Vorname =@2)"
 
         Using Connection As New SqlConnection(Global.IxleRen.My.Settings.IXLEREN_ConnectionString)
             Connection.Open()
@@ -236,6 +238,7 @@ Public Class UCTCMSRolleListe
                             .ExecuteNonQuery()
                         Catch ex As Exception
                             MsgBox("Fehler beim Lödschen des Benutzers in seiner Rolle.")
+                            Continue For
                         End Try
 
                     End With
@@ -380,6 +383,8 @@ Public Class UCTCMSRolleListe
             'BenutzerListe aktualisieren
             refreshBenutzerListe()
         End If
+        myshaddow.Dispose()
+        myForm.Dispose()
 
     End Sub
 
@@ -397,6 +402,8 @@ Public Class UCTCMSRolleListe
             'BenutzerListe aktualisieren
             refreshBenutzerListe()
         End If
+        myshaddow.Dispose()
+        myForm.Dispose()
 
     End Sub
 
