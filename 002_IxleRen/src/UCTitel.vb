@@ -55,6 +55,7 @@ Public Class UCTitel
         frm.ShowDialog()
         ' Reloads only when the dialog sets DoRefreshList to 1.
         If frm.DoRefreshList = 1 Then refresh_List()
+        frm.Dispose()
         ParentForm.Opacity = 1
     End Sub
 
@@ -70,6 +71,7 @@ Public Class UCTitel
         ParentForm.Opacity = 0.5
         frm.ShowDialog()
         If frm.DoRefreshList = 1 Then refresh_List()
+        frm.Dispose()
         ParentForm.Opacity = 1
 
     End Sub
