@@ -196,10 +196,10 @@ Public Class Vorlage
 
                         ' OpenOrCreate does not truncate an existing file. The random prefix gives
                         ' each load its own file name.
-                        Dim DateiMitZufallsString As New FileStream(AppdataFolder & "\" & ZufallsString _
+                        Using DateiMitZufallsString As New FileStream(AppdataFolder & "\" & ZufallsString _
                                                                     & "_" & geleseneDatei, FileMode.OpenOrCreate _
                                                                         , FileAccess.Write)
-                        Dim writer As BinaryWriter = New BinaryWriter(DateiMitZufallsString)
+                        Using writer As BinaryWriter = New BinaryWriter(DateiMitZufallsString)
                         startIndex = 0
                         ' The bytes are copied in chunks of Dateigroesse. For 250 bytes, two full
                         ' chunks of 100 are written, then 50. If the size is an exact multiple,
@@ -215,6 +215,8 @@ Public Class Vorlage
                         writer.Flush()
                         writer.Close()
                         DateiMitZufallsString.Close()
+                        End Using
+                        End Using
 
                     End While
                     ' When no row matches, geleseneDatei stays empty and the path ends in "_". No
