@@ -55,6 +55,7 @@ Public Class frmAnredeNewEdit
                     _command.ExecuteNonQuery()
                 Catch ex As Exception
                     MsgBox("Fehler beim Speichern der Anrede (Fehler:" & ex.Message & ").", vbCritical, "Fehler")
+                    Exit Sub
                 Finally
                     If _connection.State = ConnectionState.Open Then
                         _connection.Close()
