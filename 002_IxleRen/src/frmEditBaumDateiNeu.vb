@@ -110,9 +110,9 @@ Private Sub openDiag()
                 ' A file name ending in _AH or _RE presets the type. The check is ordinal, so
                 ' lowercase endings are not matched and the type stays unchanged.
                 If TextEditNodeName.Text.EndsWith("_AH", StringComparison.Ordinal) Then
-                    ComboBoxEditArt.SelectedText = "Arbeitshilfe"
+                    ComboBoxEditArt.SelectedIndex = 0
                 ElseIf TextEditNodeName.Text.EndsWith("_RE", StringComparison.Ordinal) Then
-                    ComboBoxEditArt.SelectedText = "Regelung"
+                    ComboBoxEditArt.SelectedIndex = 1
 
                 End If
             End If
@@ -240,12 +240,13 @@ Private Sub openDiag()
                             ' and it becomes the file row's ID. The TreeView row links to it
                             ' through ArbeitshilfeID, and the DOCID update and the Arbeitshilfe
                             ' object both use it. If the insert throws, a message is shown and
-                            ' newNodeTableId stays 0 for every step below.
+                            ' the method returns without saving anything further.
                             newNodeTableId = myCommand.ExecuteScalar()
                             newNodeFiletID = newNodeTableId
 
                         Catch ex As Exception
                             MsgBox("ERROR")
+                            Exit Sub
                         End Try
                     End Using
                     '------------------------------------- Treeview --------------------------------------------------
@@ -281,6 +282,14 @@ Private Sub openDiag()
 
                     Catch ex As Exception
                         MsgBox("ERROR")
+                        Try
+                            Using myCommandDel As New SqlCommand("delete from [TreeviewDateien] where ID = @ID", myConn)
+                                myCommandDel.Parameters.Add("@ID", SqlDbType.Int).Value = newNodeTableId
+                                myCommandDel.ExecuteNonQuery()
+                            End Using
+                        Catch
+                        End Try
+                        Exit Sub
                     End Try
                 End Using
 
@@ -331,7 +340,7 @@ Private Sub openDiag()
                     myCommand.ExecuteNonQuery()
                 Catch ex As Exception
                     MsgBox("Fehler beim Ändern als GARRIBEX Datei")
-
+                    Exit Sub
                 End Try
             End Using
 
@@ -345,6 +354,7 @@ Private Sub openDiag()
                         myCommandboard.ExecuteNonQuery()
                     Catch ex As Exception
                         MsgBox("Fehler beim Ändern im GARRIBEX Baum")
+                        Exit Sub
                     End Try
                 End Using
                 myConn.Close()
