@@ -111,7 +111,7 @@ Public Class frmEditBaumOrdnerNeu
 
                         Catch ex As Exception
                             MsgBox("ERROR")
-
+                            Exit Sub
                         End Try
 
                     End With
@@ -143,7 +143,8 @@ Public Class frmEditBaumOrdnerNeu
                         Try
                             .ExecuteNonQuery()
                         Catch ex As Exception
-
+                            MsgBox("ERROR")
+                            Exit Sub
                         End Try
                     End With
                     Con.Close()
