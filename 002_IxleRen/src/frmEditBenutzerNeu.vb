@@ -209,7 +209,7 @@ Public Class frmEditBenutzerNeu
         Me.TextEditEMail.Text = _orgEMail
         Me.TextEditVorname.Text = _orgVorname
         Me.ComboBoxEditRolle.Text = _orgProfil
-        Me.ComboBoxEditEinheit.Text = _orgProfil
+        Me.ComboBoxEditEinheit.Text = ""
         Me.TextEditKuerzel.Text = _orgKuerzel
         Me.MemoEditBemerkungen.Text = _orgKommentar
         Me.TextEditPasswort1.Text = "Startpasswort"
@@ -332,6 +332,7 @@ Public Class frmEditBenutzerNeu
                 sqlCnnW.Close()
             Catch ex As Exception
                 MsgBox("Fehler beim Speichern (Code FEBN244).")
+                If _UniqueID = 0 Then Exit Sub
             Finally
                 ' Check whether the connection is open. If so, close it.
                 If (sqlCnnW.State = ConnectionState.Open) Then
@@ -375,6 +376,7 @@ Public Class frmEditBenutzerNeu
                 sqlCnnW.Close()
             Catch ex As Exception
                 MsgBox("Fehler beim Speichern (Code FEBN286).")
+                Exit Sub
             Finally
                 ' Check whether the connection is open. If so, close it.
                 If (sqlCnnW.State = ConnectionState.Open) Then
@@ -388,7 +390,7 @@ Public Class frmEditBenutzerNeu
             aktRow("kuerzel") = strKürzel
             aktRow("Email") = strMail
             aktRow("Abteilung") = strUnter
-            aktRow("PassGeandertAm") = Now
+            If (Me.TextEditPasswort1.Text <> "Startpasswort") Then aktRow("PassGeandertAm") = Now
             aktRow("Kommentar") = strKommentar
 
             DoRefreshList = False
