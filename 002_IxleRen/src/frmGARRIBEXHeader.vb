@@ -57,6 +57,10 @@ Public Class frmGARRIBEXHeader
         If TextEditReferenz.Text = "" Then
             Exit Sub
         End If
+        Dim mySortierung As String = getSortierString(TextEditReferenz.Text)
+        If mySortierung = "" Then
+            Exit Sub
+        End If
         Dim myConnectionString = Settings.Default.IXLEREN_ConnectionString
 
         Using con As New SqlConnection(myConnectionString)
@@ -92,7 +96,7 @@ Public Class frmGARRIBEXHeader
                 cmd.Parameters.AddWithValue("@Titel", TextEditOrdner.Text)
                 cmd.Parameters.AddWithValue("@isBold", CInt(CheckEditBold.Checked))
                 ' The key is built from the same reference text that is stored in Referenz.
-                cmd.Parameters.AddWithValue("@Reihenfolge", getSortierString(TextEditReferenz.Text))
+                cmd.Parameters.AddWithValue("@Reihenfolge", mySortierung)
 
                 cmd.Connection = con
                 Try
