@@ -46,6 +46,7 @@ Public Class frmRechtsformNewEdit
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
                     MsgBox("Fehler beim Speichern vom Titel (Fehler:" & ex.Message & ").", MsgBoxStyle.Critical, "Fehler")
+                    Exit Sub
                 Finally
                     If sdbConn.State = ConnectionState.Open Then sdbConn.Close()
                 End Try
