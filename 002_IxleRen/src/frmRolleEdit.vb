@@ -100,6 +100,8 @@ Public Class frmRolleEdit
                     Db.Close()
                 Catch ex As Exception
                     MsgBox("Fehler beim Auslesen der Profildaten")
+                    ' Without the stored flags, saving would overwrite them with the defaults.
+                    Me.btnNew.Enabled = False
                 Finally
                     ' Closes the connection when an exception was thrown after Open, because the
                     ' Close in the Try was skipped.
