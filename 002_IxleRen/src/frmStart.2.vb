@@ -49,6 +49,7 @@ Partial Public Class frmStart
 
     Public Sub setAHCaption_Wiederaufnahme()
         BarButtonItemBearbeitung.Caption = "Fertige / unfertige AP (" & AnzeigeListeGARRIBEXArbeitsplatz.anzahlProzesseInsgesamt & ")"
+        BarButtonItemWiederauflage.Caption = "Fällige AP zur Wiederaufnahme (" & AnzeigeListeGARRIBEXArbeitsplatz.anzahlZurWiederaufnahme & ")"
     End Sub
 
     Public Sub setAHCaption_Kontrolle()
@@ -180,6 +181,10 @@ Partial Public Class frmStart
                     ' The documents are closed without saving, as the prompt says.
                     myOpenWord(i).Close()
                 Next
+                If myOpenWord.Count > 0 Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             Else
                 e.Cancel = True
                 Exit Sub
@@ -287,8 +292,10 @@ Partial Public Class frmStart
         Dim frm As frmLogin
         frm = New frmLogin
         frm.ShowDialog()
+        Dim abgebrochen As Boolean = frm.abgebrochen
+        frm.Dispose()
         ' Neither a cancelled dialog nor a dialog that leaves no user changes the ribbon.
-        If frm.abgebrochen Then Exit Sub
+        If abgebrochen Then Exit Sub
         If angemeldeterBenutzer Is Nothing Then Exit Sub
 
         If angemeldeterBenutzer.istAngemeldet Then
@@ -363,7 +370,7 @@ Partial Public Class frmStart
         While (True)
             System.Threading.Thread.Sleep(30000)
             If angemeldeterBenutzer IsNot Nothing Then
-                If (Now - angemeldeterBenutzer.LastCheck).Minutes > 8 Then
+                If (Now - angemeldeterBenutzer.LastCheck).TotalMinutes >= 9 Then
                     angemeldeterBenutzer.UpdateLastCheck()
                 End If
             End If
