@@ -57,6 +57,7 @@ Public Class frmTitelNewEdit
                         .ExecuteNonQuery()
                     Catch ex As Exception
                         MsgBox("Fehler beim Speichern vom Titel (Fehler:" & ex.Message & ").", MsgBoxStyle.Critical, "Fehler")
+                        Exit Sub
                     Finally
                         If cn.State = ConnectionState.Open Then
                             cn.Close()
