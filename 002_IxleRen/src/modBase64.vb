@@ -24,7 +24,9 @@ Module modBase64
     Private Const Base64EmptyWord As Integer = 61 ' Asc("=")
 
     Public Function VarPtr(ByVal e As Object) As Integer
-        VarPtr = GCHandle.Alloc(e, GCHandleType.Pinned).AddrOfPinnedObject.ToInt32
+        Dim h As GCHandle = GCHandle.Alloc(e, GCHandleType.Pinned)
+        VarPtr = h.AddrOfPinnedObject.ToInt32
+        h.Free()
     End Function
 
     Private Declare Sub PokeLng Lib "kernel32" Alias "RtlMoveMemory" (ByVal Addr As Long, ByVal Source As Long, Optional ByVal Bytes As Long = 4)
