@@ -21,12 +21,14 @@ Module modFunction
     ''' Int32.MaxValue throws OverflowException from Convert.ToInt32.
     ''' </summary>
     Public Function GetFile(ByVal filePath As String) As Byte()
-        Dim sFile As FileStream = New FileStream(filePath, FileMode.Open, FileAccess.Read)
-        Dim fileReader As BinaryReader = New BinaryReader(sFile)
-        Dim contentFile As Byte() = fileReader.ReadBytes(Convert.ToInt32(sFile.Length))
-        fileReader.Close()
-        sFile.Close()
-        Return contentFile
+        Using sFile As FileStream = New FileStream(filePath, FileMode.Open, FileAccess.Read)
+            Using fileReader As BinaryReader = New BinaryReader(sFile)
+                Dim contentFile As Byte() = fileReader.ReadBytes(Convert.ToInt32(sFile.Length))
+                fileReader.Close()
+                sFile.Close()
+                Return contentFile
+            End Using
+        End Using
     End Function
 
     Public Function String_Random(ByVal intMinLength As Integer, ByVal intMaxLength As Integer, ByVal strPrepend As String, ByVal strAppend As String, ByVal intCase As Integer, ByVal bIncludeDigits As Boolean) As String
