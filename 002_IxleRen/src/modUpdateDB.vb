@@ -28,7 +28,7 @@ Module modUpdateDB
     End Function
     ''' <summary>
     ''' Statements run one after another on one connection with no transaction. The first failure
-    ''' shows its message and skips the rest of the list, and nothing is thrown to the caller.
+    ''' skips the rest of the list and is thrown on to the caller.
     ''' </summary>
     Private Sub UpdateTable_DBVersion(mySQLQUerylist As List(Of String))
         Dim myConnString As String = My.Settings.IXLEREN_ConnectionString
@@ -45,7 +45,7 @@ Module modUpdateDB
                 If conn.State = ConnectionState.Open Then conn.Close()
             End Using
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -152,7 +152,8 @@ Module modUpdateDB
                 mySQLQUeryList.Clear()
                 ' Uses three-part names, so this statement needs the database to be named
                 ' IXLEREN.
-                mySQLQUeryList.Add("IF NOT EXISTS (SELECT * FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME='EmailServer' AND COLUMN_NAME = 'Intervall') BEGIN alter table [IXLEREN].[dbo].[EmailServer] add [Intervall] [smallint] update [IXLEREN].[dbo].[EmailServer] Set [Intervall] = 0 END")
+                mySQLQUeryList.Add("IF NOT EXISTS (SELECT * FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME='EmailServer' AND COLUMN_NAME = 'Intervall') BEGIN alter table [IXLEREN].[dbo].[EmailServer] add [Intervall] [smallint] END")
+                mySQLQUeryList.Add("update [IXLEREN].[dbo].[EmailServer] Set [Intervall] = 0 where [Intervall] is null")
                 mySQLQUeryList.Add("Update [Arbeitshilfen] set [einheit_ID] = 1 where [einheit_ID] is null")
                 Try
                     UpdateTable_DBVersion(mySQLQUeryList)

@@ -33,22 +33,23 @@ Public Class DatenbankTests
         Assert.Equal("2.0.13", CStr(Abfrage("select Version from Datenbank")).Trim())
 
         ' From 2.0.12 the 2.0.13 block runs again: its unguarded ADD of an existing Intervall column
-        ' fails, the rest of its list is skipped with a message, and the run carries on.
+        ' fails, the rest of its list is skipped with a message, and the version stays.
         Abfrage("update Datenbank set Version = '2.0.12'")
         Using meldungen As New Meldungen
             modUpdateDB.DBUpdate()
             Assert.Contains(meldungen.Texte, Function(t) t.Contains("Intervall"))
         End Using
-        Assert.Equal("2.0.13", CStr(Abfrage("select Version from Datenbank")).Trim())
+        Assert.Equal("2.0.12", CStr(Abfrage("select Version from Datenbank")).Trim())
 
         ' Without the Datenbank table every block runs from the start: 2.0.0 creates the table, the
-        ' later ones bring it to the current version.
+        ' later ones bring it to 2.0.12, and the failing 2.0.13 block leaves it there.
         Abfrage("drop table Datenbank")
         Using meldungen As New Meldungen
             modUpdateDB.DBUpdate()
         End Using
-        Assert.Equal("2.0.13", CStr(Abfrage("select Version from Datenbank")).Trim())
+        Assert.Equal("2.0.12", CStr(Abfrage("select Version from Datenbank")).Trim())
         Assert.Equal(1, CInt(Abfrage("select count(*) from Datenbank")))
+        Abfrage("update Datenbank set Version = '2.0.13'")
         ' Blocks 2.0.9 and 2.0.12 take their new rights from every profile; the administrator's are given back.
         Abfrage("update UserProfile set ArbeitshilfebearbeitenUebersicht = 1, WiederaufnahmeAendern = 1 where profil_id = 1")
     End Sub
