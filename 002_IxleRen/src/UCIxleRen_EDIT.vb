@@ -22,6 +22,7 @@ Public Class UCIxleRen_EDIT
     Private _klicked_NodeID As Integer = 0
 
     Private emptyEditor As RepositoryItem
+    Private boldFont As Font
     Private _klicked_NodeIndex As Integer = 0
     ''' <summary>
     ''' Checked right after the document window is shown. When it is set, the tree is reloaded.
@@ -55,7 +56,8 @@ Public Class UCIxleRen_EDIT
         Else
             If e.Node.GetValue("isBold") Then
                 'Setting the current font to bold
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                If boldFont Is Nothing Then boldFont = New Font(e.Appearance.Font, FontStyle.Bold)
+                e.Appearance.Font = boldFont
             End If
         End If
 
@@ -94,7 +96,8 @@ Public Class UCIxleRen_EDIT
                             ' none of the collected updates run.
                             Referenz = reader.GetString(1)
 
-                            SQLStrings.Add(String.Format("Update TreeViewIxleRen set Reihenfolge = '{0}' where ID={1}", getSortierString(Referenz), eintragID.ToString))
+                            Dim sortierung As String = getSortierString(Referenz)
+                            If sortierung <> "" Then SQLStrings.Add(String.Format("Update TreeViewIxleRen set Reihenfolge = '{0}' where ID={1}", sortierung, eintragID.ToString))
 
                         End While
 
@@ -537,8 +540,7 @@ Public Class UCIxleRen_EDIT
             End If
 
         Else
-            ' BenutzerName must hold a number for CInt to succeed.
-            AH = New Arbeitshilfe(RefTCMSAHID, CInt(frmStart.angemeldeterBenutzer.BenutzerName), CStr(False), CStr(True))
+            AH = New Arbeitshilfe(RefTCMSAHID, frmStart.angemeldeterBenutzer, False, True)
             AH.IstNeu = False
 
 
