@@ -61,6 +61,7 @@ Public Class UCAnrede
         If F.DoRefreshList = 1 Then
             refresh_List()
         End If
+        F.Dispose()
         Me.ParentForm.Opacity = 1.0
     End Sub
 
@@ -73,6 +74,7 @@ Public Class UCAnrede
         If F.DoRefreshList = 1 Then
             refresh_List()
         End If
+        F.Dispose()
         Me.ParentForm.Opacity = 1.0
     End Sub
 
