@@ -339,6 +339,7 @@ Public Class frmEditGesellschaft
                 _Connection.Close()
             Catch ex As Exception
                 MsgBox("Fehler beim Speichern (Code FEBN286).")
+                Exit Sub
             Finally
                 If _Connection.State = ConnectionState.Open Then
                     _Connection.Close()
