@@ -282,6 +282,26 @@ Public Class BaumAnsichtenTests
     End Sub
 
     <Fact>
+    Public Sub Board_BearbeitenOeffnetDasVerknuepfteArbeitspapier()
+        Dim papier As Integer = CInt(Abfrage("insert into Arbeitshilfen_IxleRen (Daten, Anzeigename, Art, Dateiname, [Index], Endung, Eingespielt, VersionUp, VersionLo, Kommentar, [Erstellt am], [Erstellt von], istFreigegeben, ParentIDRef, ID_Orginal, InhaltSuche) " &
+                                             "values (@p0, @p1, 0, @p1, '1.1', '.docx', getdate(), 1, 0, '', getdate(), 'admin', 1, 0, 0, ''); select SCOPE_IDENTITY()",
+                                             DokumentTests.Docx("Board " & _kennung, {}), "Board " & _kennung))
+        Dim zeile As Integer = Boardzeile(0, "3")
+        Abfrage("update TreeViewIxleRen set RefTCMSAHID = @p0 where ID = @p1", papier, zeile)
+        ' A closed document window leaves the main window's list of open documents.
+        Dim hauptfenster As frmStart = IxleRen.My.MyProject.Forms.frmStart
+        If hauptfenster.myOpenWord Is Nothing Then hauptfenster.myOpenWord = New List(Of FrmWord)
+
+        Using m As New Meldungen, ansicht As New UCIxleRen, host As Form = GitterAnsichtenTests.Zeige(ansicht)
+            GitterAnsichtenTests.Knotenklick(ansicht.TreeList1, ansicht.TreeList1.FindNodeByKeyID(zeile))
+            ansicht.BarButtonItemEdit.PerformClick()
+            Dim word As FrmWord = Application.OpenForms.OfType(Of FrmWord)().Last()
+            Assert.Contains("Board " & _kennung, word.RichEditControl1.Document.GetText(word.RichEditControl1.Document.Range))
+            word.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BoardAnpassen_PunktAusblendenTrifftDenZweig_AnsichtBleibtBeimNeuladen()
         Dim wurzel As Integer = Boardzeile(0, "2")
         Dim kind As Integer = Boardzeile(wurzel, "2.1")

@@ -40,7 +40,7 @@ Public Class DokumentTests
     End Property
 
     ''' <summary>Ein .docx mit einer Textzeile, Kontrollkästchen (Name, gesetzt) und einer Tabelle.</summary>
-    Private Shared Function Docx(text As String, kaesten As (Name As String, Gesetzt As Boolean)(), Optional tabelle As String(,) = Nothing) As Byte()
+    Friend Shared Function Docx(text As String, kaesten As (Name As String, Gesetzt As Boolean)(), Optional tabelle As String(,) = Nothing) As Byte()
         Dim body As New W.Body(New W.Paragraph(New W.Run(New W.Text(text))))
         For Each k In kaesten
             Dim daten As New W.FormFieldData(New W.FormFieldName With {.Val = k.Name}, New W.CheckBox(New W.DefaultCheckBoxFormFieldState With {.Val = k.Gesetzt}))
@@ -118,13 +118,23 @@ Public Class DokumentTests
 
     <Fact>
     Public Sub Arbeitspapier_BearbeitenUndSpeichern_StehtGeaendertMitNeuerVersionInDerDatenbank()
-        Dim id As Integer = NeuesPapier(Docx("Prüfschritt " & _kennung, {("GARRIBEX_ZF_J", False), ("GARRIBEX_ZF_N", True)}), ".docx")
+        ' A one-row table that starts with "Name:" names no external contact and does not stop the save.
+        Dim id As Integer = NeuesPapier(Docx("Prüfschritt " & _kennung, {("GARRIBEX_ZF_J", False), ("GARRIBEX_ZF_N", True)}, {{"Name:", "Muster GmbH"}}), ".docx")
         Dim uc As UCTCMSArbeitsplatz = Arbeitsplatz(id)
         Using New Meldungen
             uc.APBearbeiten()
         End Using
         Dim word As FrmWord = Start.myOpenWord.Last()
         Assert.Contains("Prüfschritt " & _kennung, word.RichEditControl1.Document.GetText(word.RichEditControl1.Document.Range))
+        Assert.Equal(1, CInt(Abfrage("select count(*) from Arbeitshilfen_InBearbeitung where ID_Arbeitshilfe = @p0 and ID_Benutzer = 1", id)))
+
+        ' Cancelling the question about unsaved changes keeps the window open and the paper locked.
+        word.RichEditControl1.Modified = True
+        Using m As New Meldungen(DialogResult.Cancel)
+            word.Close()
+            Assert.Contains(m.Texte, Function(t) t.Contains("ohne Änderungen"))
+        End Using
+        Assert.Contains(word, Start.myOpenWord)
         Assert.Equal(1, CInt(Abfrage("select count(*) from Arbeitshilfen_InBearbeitung where ID_Arbeitshilfe = @p0 and ID_Benutzer = 1", id)))
 
         Kasten(word.RichEditControl1.Document, "GARRIBEX_ZF_J").DefaultState = True
@@ -190,6 +200,7 @@ Public Class DokumentTests
                                              {("GARRIBEX_Intern", True), ("GARRIBEX_extern", False), ("GARRIBEX_details", True), ("ohne Namen", True)},
                                              {{"Name:", "Muster GmbH"}, {"Ansprechpartner:", "Frau Beispiel"}}),
                                         ".docx", art:=1, freigegeben:=True, parent:=parent)
+        Abfrage("update Arbeitshilfen set [Erstellt von] = 'xyz' where ID = @p0", id)
         Dim ah As New Arbeitshilfe(id, _admin)
         ah.LetzteAenderungAM = Date.Now
         ah.LetzteAenderungVON = ah.GeöffnetVon
@@ -205,6 +216,8 @@ Public Class DokumentTests
         Assert.Equal("Muster GmbH", CStr(Abfrage("select AufgabenerfüllungExternName from TreeViewIxleRenAnlageA where ID = @p0", anlageA)))
         Assert.Equal("Frau Beispiel", CStr(Abfrage("select AufgabenerfüllungExternAnsprechpartner from TreeViewIxleRenAnlageA where ID = @p0", anlageA)))
         Assert.Equal(id, CInt(Abfrage("select ArbeitshilfeID from TreeViewIxleRenAnlageA where ID = @p0", anlageA)))
+        ' Saving by another user keeps the creator.
+        Assert.Equal("xyz", CStr(Abfrage("select [Erstellt von] from Arbeitshilfen where ID = @p0", id)))
     End Sub
 
     <Fact>

@@ -305,6 +305,8 @@ Public Class StartTests
         Dim ordner As Integer = CInt(Abfrage("select coalesce(max(ID), 0) from TreeView")) + 1
         Abfrage("insert into TreeView (ID, ParentID, Titel, Handbuch_Id, ListimageUrl, Jahr, ArbeitshilfeID, istSichtbar, istSchreibgeschuetzt) values (@p0, 1, @p1, 0, 0, 0, 0, 1, 0)", ordner, prozess)
         Anmelden(1, "admin")
+        ' An older, longer file of the template's name in the application data folder is replaced whole.
+        File.WriteAllBytes(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), titel & ".docx"), New Byte(4095) {})
 
         Using m As New Meldungen
             _start.BarButtonItemGARRIBEXInhaltVerwalten.PerformClick()
