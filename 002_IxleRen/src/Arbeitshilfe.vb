@@ -856,13 +856,21 @@ Public Class Arbeitshilfe
     End Property
 #End Region
     ''' <summary>
+    ''' The format the editor loads the file in: a .docx file as OpenXml, any other as Doc.
+    ''' </summary>
+    Private ReadOnly Property DateiFormat As DocumentFormat
+        Get
+            Return If(Path.GetExtension(_DateiPfad).ToLower() = ".docx", DocumentFormat.OpenXml, DocumentFormat.Doc)
+        End Get
+    End Property
+    ''' <summary>
     ''' Reads the checkbox form fields and the external task table from the temp file into the
     ''' flags. Flags are only ever set to True here, never reset. If the file is missing, an empty
     ''' document is scanned and nothing changes.
     ''' </summary>
     Private Sub LadeDateiVariablen()
         Using myRTF As New RichEditControl
-        If System.IO.File.Exists(DateiPfad) Then myRTF.LoadDocument(DateiPfad, If(Path.GetExtension(DateiPfad).ToLower() = ".docx", DocumentFormat.OpenXml, DocumentFormat.Doc))
+        If System.IO.File.Exists(DateiPfad) Then myRTF.LoadDocument(DateiPfad, DateiFormat)
         myRTF.Document.Selection.BeginUpdateDocument()
 
         With myRTF.Document
@@ -2859,7 +2867,7 @@ SELECT [ID]
     Public Sub speichereArbeitshilfe(ByVal myPath As String)
         FileSystem.FileCopy(_DateiPfad, myPath)
         Using myRTF As New DevExpress.XtraRichEdit.RichEditControl
-        If System.IO.File.Exists(DateiPfad) Then myRTF.LoadDocument(myPath, If(Path.GetExtension(_DateiPfad).ToLower() = ".docx", DocumentFormat.OpenXml, DocumentFormat.Doc))
+        If System.IO.File.Exists(DateiPfad) Then myRTF.LoadDocument(myPath, DateiFormat)
 
         With myRTF.Document
             .BeginUpdate()
