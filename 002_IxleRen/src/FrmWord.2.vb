@@ -395,9 +395,9 @@ Partial Public Class FrmWord
 
             End If
         Catch ex As Exception
-            ' Save errors are only written to the application log, with code 670; the user gets no
-            ' message.
+            ' Save errors are written to the application log and shown, with code 670.
             My.Application.Log.WriteEntry(Now.ToString("dd.MM.yyyy HH:mm") + " - Fehler beim Speichern FileSaveItem  (Code 670, " + ex.Message + ")", TraceEventType.Error)
+            MsgBox("Fehler beim Speichern (Code 670).", MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub BarButtonItem1_ItemClick_1(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick

@@ -24,6 +24,8 @@ Partial Class UCArbeitshilfenEdit
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.DashboardViewer1 = New DevExpress.DashboardWin.DashboardViewer(Me.components)
+        Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl()
+        Me.TreeList1 = New DevExpress.XtraTreeList.TreeList()
         CType(Me.DashboardViewer1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '

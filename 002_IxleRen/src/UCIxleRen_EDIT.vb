@@ -383,7 +383,7 @@ Public Class UCIxleRen_EDIT
 
     End Sub
 
-    Private Sub BarButtonItemOpem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItemVisibleRow.ItemClick
+    Private Sub BarButtonItemOpem_ItemClick(sender As Object, e As ItemClickEventArgs)
         openAH()
     End Sub
 
@@ -421,10 +421,6 @@ Public Class UCIxleRen_EDIT
         treeListViewState.LoadState()
     End Sub
 
-    ''' <summary>
-    ''' The same click also runs BarButtonItemOpem_ItemClick, because both handle
-    ''' BarButtonItemVisibleRow.ItemClick.
-    ''' </summary>
     Private Sub BarButtonItemVISIBLE_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItemVisibleRow.ItemClick
         For Each node As TreeListNode In TreeList1.Selection
 

@@ -216,6 +216,7 @@ Public Class UCVorlagen
     End Sub
 
     Public Sub Kopie_Erstellen()
+        If _klickedHandle < 0 Then Exit Sub
         Dim VorlagenID As Integer = 0
         Dim DateiName As String = String.Empty
         Dim AnzeigeName As String = String.Empty
@@ -282,7 +283,7 @@ Public Class UCVorlagen
         ' nothing is found.
         While fpID <> NeueID And Not RowHandle = Int32.MinValue
             RowHandle = GridView1.LocateByDisplayText(RowHandle + 1, colID, CStr(NeueID))
-            fpID = CInt(GridView1.GetRowCellDisplayText(RowHandle, colID))
+            fpID = Val(GridView1.GetRowCellDisplayText(RowHandle, colID))
         End While
 
         GridView1.FocusedRowHandle = RowHandle
@@ -304,6 +305,7 @@ Public Class UCVorlagen
     End Sub
 
     Public Sub Vorlage_Bearbeiten()
+        If _klickedHandle < 0 Then Exit Sub
         Dim VorlagenID As Integer = 0
         Dim DateiName As String = String.Empty
         Dim AnzeigeName As String = String.Empty
@@ -324,6 +326,7 @@ Public Class UCVorlagen
     End Sub
 
     Public Sub Vorlage_Oeffnen()
+        If _klickedHandle < 0 Then Exit Sub
         Dim VorlagenID As Integer = 0
         Dim DateiName As String = String.Empty
         Dim AnzeigeName As String = String.Empty

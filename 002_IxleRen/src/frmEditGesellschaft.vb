@@ -107,14 +107,14 @@ Public Class frmEditGesellschaft
     Public Sub New(ByVal myClickedHandle As Integer, ByRef GridView1 As GridView)
         _myGrid = GridView1
         _myClickedHandle = myClickedHandle
-        _org_strName = _myGrid.GetRowCellValue(_myClickedHandle, "Name")
-        _org_strStrasse = _myGrid.GetRowCellValue(_myClickedHandle, "Adresse")
+        _org_strName = Convert.ToString(_myGrid.GetRowCellValue(_myClickedHandle, "Name"))
+        _org_strStrasse = Convert.ToString(_myGrid.GetRowCellValue(_myClickedHandle, "Adresse"))
         ' The grid holds postal code and city in cells of their own, as the list and the save keep them.
-        _org_strOrt = CStr(_myGrid.GetRowCellValue(_myClickedHandle, "Ort"))
-        _org_strPLZ = CStr(_myGrid.GetRowCellValue(_myClickedHandle, "PLZ"))
-        _org_strEMail = _myGrid.GetRowCellValue(_myClickedHandle, "Email")
-        _org_strNotiz = _myGrid.GetRowCellValue(_myClickedHandle, "Notizen")
-        _org_strBranche = _myGrid.GetRowCellValue(_myClickedHandle, "Branche")
+        _org_strOrt = Convert.ToString(_myGrid.GetRowCellValue(_myClickedHandle, "Ort"))
+        _org_strPLZ = Convert.ToString(_myGrid.GetRowCellValue(_myClickedHandle, "PLZ"))
+        _org_strEMail = Convert.ToString(_myGrid.GetRowCellValue(_myClickedHandle, "Email"))
+        _org_strNotiz = Convert.ToString(_myGrid.GetRowCellValue(_myClickedHandle, "Notizen"))
+        _org_strBranche = Convert.ToString(_myGrid.GetRowCellValue(_myClickedHandle, "Branche"))
 
         ' Dieser Aufruf ist für den Designer erforderlich.
 

@@ -122,6 +122,8 @@ Public Class GitterAnsichtenTests
         For Each ort In orte
             Abfrage("insert into Einheit (Nr, Name, PLZ, Ort) values (98, @p0, '12345', @p1)", ort & " " & kennung, ort)
         Next
+        ' The second one has no sector, address or notes.
+        Abfrage("update Einheit set Branche = NULL, Adresse = NULL, Notizen = NULL where Name = @p0", orte(1) & " " & kennung)
         Using m As New Meldungen, ansicht As New UCGesellschaftenListe, host As Form = Zeige(ansicht)
             For Each ort In orte
                 Zeilenklick(ansicht.GridControl1, ZeileMit(ansicht.GridView1, "Name", ort & " " & kennung))
@@ -309,6 +311,7 @@ Public Class BaumAnsichtenTests
         Dim urenkel As Integer = Boardzeile(enkel, "2.1.1.1")
         Dim geschwister As Integer = Boardzeile(wurzel, "2.2")
         Dim nichte As Integer = Boardzeile(geschwister, "2.2.1")
+        Abfrage("update TreeViewIxleRen set ArbeitshilfeID = @p0 where ID = @p1", GitterAnsichtenTests.NeueArbeitshilfe("Board " & _kennung), kind)
 
         Using m As New Meldungen, ansicht As New UCIxleRen_EDIT, host As Form = GitterAnsichtenTests.Zeige(ansicht)
             Dim baum As TreeList = ansicht.TreeList1
@@ -323,6 +326,12 @@ Public Class BaumAnsichtenTests
             Assert.True(sichtbar(wurzel) AndAlso sichtbar(geschwister) AndAlso sichtbar(nichte))
             Assert.False(CBool(baum.FindNodeByKeyID(enkel).GetValue("Sichtbar")))
             Assert.Equal(kind, CInt(baum.FocusedNode.GetValue("ID")))
+
+            ' "Punkt einblenden" shows the branch again and opens no work aid.
+            Dim fenster As Integer = Application.OpenForms.OfType(Of FrmWord)().Count()
+            ansicht.BarButtonItemVisibleRow.PerformClick()
+            Assert.True(sichtbar(kind) AndAlso sichtbar(urenkel))
+            Assert.Equal(fenster, Application.OpenForms.OfType(Of FrmWord)().Count())
 
             ' Refill: the nodes are new, but the closed branch stays closed and the focus stays.
             baum.FindNodeByKeyID(geschwister).Expanded = False

@@ -491,6 +491,11 @@ Public Class ArbeitsplatzTests
         Dim vorlagen As UCVorlagen = f.PanelControl1.Controls.OfType(Of UCVorlagen)().Single()
         Assert.True(vorlagen.Visible)
         Assert.Contains(id, ListenIDs(vorlagen.GridView1))
+        ' No row clicked yet: "Bearbeiten" has no row to work on.
+        Using m As New Meldungen
+            f.BarButtonItemVorlageEdit.PerformClick()
+            Assert.Empty(m.Texte)
+        End Using
     End Sub
 
     <Fact>
@@ -509,6 +514,11 @@ Public Class ArbeitsplatzTests
         Assert.Equal("offene Posten", DashboardStatus(ansicht, offen))
         Dim chart As DataTable = DashboardTabelle(ansicht, "View_Dashboard_Beabeitungsstand_Chart")
         Assert.Equal({"admin"}, chart.Select("AH_ID = " & CInt(Abfrage("select ID_Orginal from Arbeitshilfen where ID = @p0", offen))).Select(Function(z) CStr(z("kuerzel"))))
+
+        ' The older view of the same dashboard loads as well.
+        Using aeltere As New UCArbeitshilfenEdit, host As Form = GitterAnsichtenTests.Zeige(aeltere)
+            Assert.True(aeltere.DashboardViewer1.Visible)
+        End Using
     End Sub
 
     Private Shared Function DashboardTabelle(ansicht As UCDashboardBearbeitungsstand, abfrage As String) As DataTable

@@ -137,6 +137,16 @@ Public Class DokumentTests
         Assert.Contains(word, Start.myOpenWord)
         Assert.Equal(1, CInt(Abfrage("select count(*) from Arbeitshilfen_InBearbeitung where ID_Arbeitshilfe = @p0 and ID_Benutzer = 1", id)))
 
+        ' A file that can't be written stops the save with a message.
+        Dim pfad As String = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "*Papier " & _kennung & ".docx").Single()
+        File.Delete(pfad)
+        Directory.CreateDirectory(pfad)
+        Using m As New Meldungen
+            word.FileSaveItem1.PerformClick()
+            Assert.Contains(m.Texte, Function(t) t.Contains("Code 670"))
+        End Using
+        Directory.Delete(pfad)
+
         Kasten(word.RichEditControl1.Document, "GARRIBEX_ZF_J").DefaultState = True
         BeiDialog(Of FrmSave)(Sub(f)
                                   f.MemoEditKommentar.Text = "geändert " & _kennung
